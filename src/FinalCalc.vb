@@ -141,13 +141,13 @@ Public Class FinalCalc
         finalCRV.ReportSource = finRep
     End Sub
     ''' <summary>
-    ''' Adds up totalSalePrice times quantity over every stock row. An empty table gives 0.
+    ''' Adds up totalPrice times quantity over every stock row. An empty table gives 0.
     ''' </summary>
     Private Function GetBeda3a(ByVal StartValue As Date, ByVal EndValue As Date)
         Dim Beda3aDT As New DataTable
         Dim res As Double = 0
         Try
-            Dim strSelect As String = "select repositoryNo, catNo,itemNo ,totalSalePrice,quantity,totalSalePrice * quantity as res from stock"
+            Dim strSelect As String = "select repositoryNo, catNo,itemNo ,totalPrice,quantity,totalPrice * quantity as res from stock"
             Dim da As New SqlDataAdapter(strSelect, Con)
             da.Fill(Beda3aDT)
             If IsDBNull(Beda3aDT.Compute("SUM(res)", "")) Then

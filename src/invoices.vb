@@ -227,7 +227,7 @@ Public Class invoices
                 ' and the comment column is left as it was.
                 If M.ExecuteScalar <> 0 Then
                     Open_Con()
-                    M1.CommandText = "update invoice set invDate=@CrDat, totalPrice=@total, payedMoney=@payed, remainedMoney=@remain  where invoiceNo=@invNo"
+                    M1.CommandText = "update invoice set invDate=@CrDat, totalPrice=@total, payedMoney=@payed, remainMoney=@remain  where invoiceNo=@invNo"
                     M1.Parameters.AddWithValue("@CrDat", dateg1)
                     M1.Parameters.AddWithValue("@total", toto.Text)
                     M1.Parameters.AddWithValue("@payed", payed.Text)

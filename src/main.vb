@@ -83,8 +83,7 @@ Public Class main
     ''' </summary>
     Private Sub mainLogOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mainLogOut.Click
         closeAll()
-        disalbleall()
-        SysLogin.ShowDialog()
+        Logingoff()
     End Sub
     Private Sub closeAll()
         ' MdiChildren returns an array copy. Closing a child inside the loop therefore does not

@@ -389,7 +389,7 @@ Public Class stors
                     tranRowdetails(2) = Val(findnum("itemNo", "items", "catNo", catVal, "itemName", drr.Cells(0).Value, "", "", "", "", "", ""))
                     tranRowdetails(3) = GetStockVal(repNum, catVal, tranRowdetails(2), "purchasePrice")
                     tranRowdetails(4) = GetStockVal(repNum, catVal, tranRowdetails(2), "singleSalePrice")
-                    tranRowdetails(5) = GetStockVal(repNum, catVal, tranRowdetails(2), "totalSalePrice")
+                    tranRowdetails(5) = GetStockVal(repNum, catVal, tranRowdetails(2), "totalPrice")
                     tranRowdetails(6) = Val(findnum("unNo", "purUnits", "unName", drr.Cells(2).Value, "", "", "", "", "", "", "", ""))
                     tranRowdetails(7) = drr.Cells(1).Value
                     tranRowdetails(8) = 10
