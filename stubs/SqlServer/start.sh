@@ -1,9 +1,11 @@
 #!/bin/bash
 # Stands in for starting SQL Server Express: starts MariaDB (private data folder) and the TDS stand-in.
-# Idempotent; returns once both listen. Env: VELDAVIK_DB (data dir), VELDAVIK_PORT, VELDAVIK_SOCK.
+# Idempotent; returns once both listen. Port: src/serverName.txt (host,port). Env overrides:
+# VELDAVIK_DB (data folder), VELDAVIK_PORT, VELDAVIK_SOCK (the user instance's Unix socket).
 set -e
 here="$(cd "$(dirname "$0")" && pwd)"
-data="${VELDAVIK_DB:-/tmp/veldavik-mariadb}"; port="${VELDAVIK_PORT:-14330}"; export VELDAVIK_SOCK="${VELDAVIK_SOCK:-/tmp/veldavik-sqlserver.sock}"
+data="${VELDAVIK_DB:-/tmp/veldavik-mariadb}"
+port="${VELDAVIK_PORT:-$(head -n1 "$here/../../src/serverName.txt" 2>/dev/null | tr -d '\r' | sed -n 's/^.*,\([0-9]*\).*$/\1/p')}"; port="${port:-14330}" export VELDAVIK_SOCK="${VELDAVIK_SOCK:-/tmp/veldavik-sqlserver.sock}"
 export VELDAVIK_MYSQL_SOCK="$data/mysql.sock"
 sql() { mariadb --protocol=socket -S "$VELDAVIK_MYSQL_SOCK" -uroot "$@"; }
 if ! sql -e 'select 1' >/dev/null 2>&1; then
