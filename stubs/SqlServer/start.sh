@@ -5,7 +5,8 @@
 set -e
 here="$(cd "$(dirname "$0")" && pwd)"
 data="${VELDAVIK_DB:-/tmp/veldavik-mariadb}"
-port="${VELDAVIK_PORT:-$(head -n1 "$here/../../src/serverName.txt" 2>/dev/null | tr -d '\r' | sed -n 's/^.*,\([0-9]*\).*$/\1/p')}"; port="${port:-14330}" export VELDAVIK_SOCK="${VELDAVIK_SOCK:-/tmp/veldavik-sqlserver.sock}"
+port="${VELDAVIK_PORT:-$(head -n1 "$here/../../src/serverName.txt" 2>/dev/null | tr -d '\r' | sed -n 's/^.*,\([0-9]*\).*$/\1/p')}"; port="${port:-14330}"
+export VELDAVIK_SOCK="${VELDAVIK_SOCK:-/tmp/veldavik-sqlserver.sock}"
 export VELDAVIK_MYSQL_SOCK="$data/mysql.sock"
 sql() { mariadb --protocol=socket -S "$VELDAVIK_MYSQL_SOCK" -uroot "$@"; }
 if ! sql -e 'select 1' >/dev/null 2>&1; then
