@@ -36,7 +36,7 @@ Class Session
                         Done(&HFD, 0, 0, 0)
                     Case 3 : Rpc(m)
                     Case 6 : Done(&HFD, &H20, 0, 0) ' attention acknowledged
-                    Case Else : SendError(Nothing, 0, "Unsupported TDS request " & type)
+                    Case Else : SendError(&HFD, 0, "Unsupported TDS request " & type)
                 End Select
                 Send()
             Loop
@@ -149,7 +149,8 @@ Class Session
                 Return
             End Try
         End If
-        If userInstance Then EnvChange(19, "\\.\pipe\" & UnixPath.Replace("/", "\"), "") ' the client reconnects there
+        ' user instance: the client reconnects to this pipe name (Mono: the Unix socket); it must precede LOGINACK
+        If userInstance Then EnvChange(19, "\\.\pipe\" & UnixPath.Replace("/", "\"), "")
         EnvChange(1, database, "master")
         w.Write(New Byte() {&HE3, 8, 0, 7, 5}) : w.Write(Collation) : w.Write(CByte(0))
         EnvChange(2, "us_english", "")
