@@ -35,7 +35,3 @@ Public Class AllImporters : Inherits Form : End Class
 Public Class ClientAccounts : Inherits Form : End Class
 Public Class AllClients : Inherits Form : End Class
 Public Class itemsValidation : Inherits Form : End Class
-Partial Class tBills
-    Private Sub remTBillv2(ByVal billNo As String) : End Sub
-    Private Sub remvItemfrom(ByVal rowIndex As Integer, ByVal catNo As Integer) : End Sub
-End Class

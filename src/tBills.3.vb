@@ -376,7 +376,7 @@ Partial Public Class tBills
                     showItems(srch.Text)
                     CHStyles()
                 Else
-                    subFromInvoice(repoNo, catNumX, itemNox, dateX)
+                    subFromInvoice(transNum.Text, catNumX, itemNox, dateX)
                     updateBill(cusNo)
                     showInvoice(transNum.Text)
                     showItems(srch.Text)

@@ -109,7 +109,7 @@ Partial Public Class tBills
                     ' Each ExecuteScalar call runs the select again, so the amount is read up to
                     ' three times.
                     total = com.ExecuteScalar - 1
-                    com2.CommandText = "update sbillDetails set amount=" & total & " where sbillNo=@invNo and catNo=" & cNo & " and itemNo=" & iNo & " and ExpireDate=@datx2"
+                    com2.CommandText = "update sbillDetails set amount=" & total & ", totalPrice=sprice*" & total & " where sbillNo=@invNo and catNo=" & cNo & " and itemNo=" & iNo & " and ExpireDate=@datx2"
                     com2.Parameters.AddWithValue("@datx2", dat)
                     com2.Parameters.AddWithValue("@invNo", invNo)
                     Open_Con()
@@ -271,6 +271,60 @@ Partial Public Class tBills
                 MsgBox("لايمكن حذف الفاتورة قبل اعادة البضاعة الى المخازن", MsgBoxStyle.Critical)
             End If
 
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Removes a bill that was not kept: each line's units go back to their stock row when that row
+    ''' still exists, then the lines, the insurance row and the header are deleted, and the screen is
+    ''' cleared as remTBill does. A number with no rows in the database changes nothing there.
+    ''' </summary>
+    Private Sub remTBillv2(ByVal billNo As String)
+        Try
+            Dim lines As New DataTable
+            Dim adp As New SqlDataAdapter("select catNo,itemNo,amount,ExpireDate,repositoryNo from sbillDetails where sbillNo=@billNo", Con)
+            adp.SelectCommand.Parameters.AddWithValue("@billNo", billNo)
+            adp.Fill(lines)
+            For Each r As DataRow In lines.Rows
+                If Not IsDBNull(r(3)) AndAlso checkDuple(r(4), r(0), r(1), r(3)) Then
+                    updateNStock(r(4), r(0), r(1), r(3), r(2))
+                End If
+            Next
+            For Each tabl In {"sbillDetails", "sbillInsData", "salesBills"}
+                Dim com As New SqlCommand("delete from " & tabl & " where sbillNo=@billNo", Con)
+                com.Parameters.AddWithValue("@billNo", billNo)
+                Open_Con()
+                com.ExecuteNonQuery()
+            Next
+            ' transNum is emptied first, so the TextChanged handlers below write no bill.
+            UpdatedDT.Clear()
+            transNum.Text = ""
+            toto.Text = 0
+            payed.Text = 0
+            remain.Text = 0
+            customer.Text = ""
+            showItems(srch.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Takes the whole line at rowIndex off the bill, giving its amount back to stock when the stock
+    ''' row still exists. The grid is left as it is, so a caller can go on through purDG.Rows.
+    ''' </summary>
+    Private Sub remvItemfrom(ByVal rowIndex As Integer, ByVal catNo As Integer)
+        Try
+            Dim row As DataGridViewRow = purDG.Rows(rowIndex)
+            Dim itemDate As Date = row.Cells(3).Value
+            Dim repoNo As Integer = row.Cells(7).Value
+            Dim itemNo As Integer = Val(findnum("itemNo", "items", "catNo", catNo, "itemName", row.Cells(0).Value))
+            If checkDuple(repoNo, catNo, itemNo, itemDate) Then
+                updateNStock(repoNo, catNo, itemNo, itemDate, row.Cells(1).Value)
+            End If
+            removItem(transNum.Text, catNo, itemNo, itemDate)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -483,7 +483,7 @@ Partial Public Class tBills
 
     Private Sub commen_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles commen.TextChanged
         ' Every keystroke in the comment box causes a bill update.
-        updateBill(1)
+        updateBill(Val(findnum("clientNo", "clients", "clientName", customer.Text)))
     End Sub
 
     Private Sub confirmIt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles confirmIt.Click
