@@ -60,21 +60,21 @@ Partial Class Findibill
         '
         'mozakiNo
         '
-        Me.mozakiNo.DataPropertyName = "patNo"
+        Me.mozakiNo.DataPropertyName = "sbillNo"
         Me.mozakiNo.HeaderText = "رقم الفاتورة"
         Me.mozakiNo.Name = "mozakiNo"
         Me.mozakiNo.Width = 120
         '
         'mozakNo
         '
-        Me.mozakNo.DataPropertyName = "patName"
+        Me.mozakNo.DataPropertyName = "customerName"
         Me.mozakNo.HeaderText = "اسم صاحب الفاتورة"
         Me.mozakNo.Name = "mozakNo"
         Me.mozakNo.Width = 200
         '
         'IssueDate
         '
-        Me.IssueDate.DataPropertyName = "ibillDate"
+        Me.IssueDate.DataPropertyName = "sbillDate"
         Me.IssueDate.HeaderText = "تاريخ الاصدار"
         Me.IssueDate.Name = "IssueDate"
         '
@@ -85,7 +85,7 @@ Partial Class Findibill
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(39, 13)
         Me.Label1.TabIndex = 2
-        Me.Label1.Text = "الشركة"
+        Me.Label1.Text = "اسم العميل"
         '
         'theName
         '
@@ -130,7 +130,7 @@ Partial Class Findibill
         Me.Controls.Add(Me.GroupBox1)
         Me.Name = "Findibill"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.Text = "بحث فاتورة مشتريات"
+        Me.Text = "بحث فاتورة مبيعات"
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
         CType(Me.dg, System.ComponentModel.ISupportInitialize).EndInit()

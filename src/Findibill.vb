@@ -18,9 +18,9 @@ Public Class Findibill
         Dim Qs As String = ""
         Dim dt As DataTable = New DataTable
         Try
-            Qs = "select sbillNo,customerName,sbillDate from salesBills where icompanyNo in (select icompanyNo from importCompanies where icompanyName like @var)"
+            Qs = "select sbillNo,customerName,sbillDate from salesBills where customerName like @var"
             Dim sqlDA As SqlDataAdapter = New SqlDataAdapter(Qs, connect.Con)
-            ' The trailing % makes this a prefix match, e.g. "Al" matches any company name
+            ' The trailing % makes this a prefix match, e.g. "Al" matches any customer name
             ' starting with "Al".
             sqlDA.SelectCommand.Parameters.AddWithValue("@var", var & "%")
             dt.Reset()
@@ -28,11 +28,11 @@ Public Class Findibill
 
             Msg.Text = CStr(dt.Rows.Count)
             Dim dr As DataRow
-            ' Rows are appended to srchDT, which this method never clears.
+            srchDT.Clear()
             For Each row As DataRow In dt.Rows
                 dr = srchDT.NewRow
                 dr(0) = row(0)
-                dr(1) = cotrolsfill.findname("icompanyName", "importCompanies", "icompanyNo", CStr(row(1)), "", "", "", "", "", "", "", "")
+                dr(1) = row(1)
                 dr(2) = row(2)
                 srchDT.Rows.Add(dr)
             Next
@@ -53,10 +53,9 @@ Public Class Findibill
 
     Private Sub InsertUnNo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsertUnNo.Click
         Try
-            If systemVariables.purchasingSource = "purchasing" Then
-
-            End If
-            Me.Close()
+            ' Cell 0 is the bill number; tBills shows the bill once this dialog returns OK.
+            tBills.transNum.Text = dg.CurrentRow.Cells(0).Value
+            Me.DialogResult = DialogResult.OK
         Catch ex As Exception
             Dim x As String
             x = ex.Message
@@ -69,5 +68,6 @@ Public Class Findibill
     End Sub
 
     Private Sub theName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles theName.TextChanged
+        fetch(theName.Text)
     End Sub
 End Class

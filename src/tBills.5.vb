@@ -320,7 +320,7 @@ Partial Public Class tBills
         Return myNo
     End Function
 
-    Private Sub delZero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles delZero.Click
+    Private Sub delZero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles delZero.Click, delIyemPerm.Click
 
         Dim catNo1, itemNo1, unNo As Integer
         Dim result As Long
@@ -365,7 +365,30 @@ Partial Public Class tBills
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Empties the chosen warehouse of its used-up lines: after the user agrees, every stock row of
+    ''' it whose quantity is 0 is deleted. Rows that still hold goods stay, as in delZeroStock.
+    ''' </summary>
+    Private Sub emptStock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles emptStock.Click
+        If MsgBox("هل تريد حذف كل البيانات الصفرية في هذا المستودع", MsgBoxStyle.YesNo, "worning") = MsgBoxResult.Yes Then
+            Try
+                Dim sqlC As New SqlCommand("delete from stock where repositoryNo=@repoNo and quantity=0", connect.Con)
+                sqlC.Parameters.AddWithValue("@repoNo", Val(findnum("repositoryNo", "repositories", "repositoryName", repos.Text)))
+                Open_Con()
+                sqlC.ExecuteNonQuery()
+                showItems(srch.Text)
+            Catch ex As System.Exception
+                MsgBox(ex.Message)
+            End Try
+        End If
+    End Sub
+
     Private Sub GenNumbers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GenNumbers.Click
+        ' Findibill puts the chosen bill's number into transNum.
+        Dim finder As New Findibill
+        If finder.ShowDialog() = DialogResult.OK Then
+            showInvoice(transNum.Text)
+        End If
     End Sub
     Private Sub autocomIns()
 
@@ -518,8 +541,8 @@ Partial Public Class tBills
             If rowE.IsNewRow Then
                 Continue For
             Else
-                ' Cell 1 of each invoice row is passed on as the category number.
-                catNoI = rowE.Cells(1).Value
+                ' Cell 6 of each invoice row is the category number.
+                catNoI = rowE.Cells(6).Value
                 remvItemfrom(rowE.Index, catNoI)
 
             End If
