@@ -157,8 +157,8 @@ Public Class tbillBack
         End Try
     End Sub
     ''' <summary>
-    ''' Fills the header from the first salesBills row. Columns are read by position (1 company, 2
-    ''' client, 6 date, 8 currency), so this relies on the table's column order.
+    ''' Fills the header from the first salesBills row, reading its columns by name; the company is
+    ''' the one of the bill's client.
     ''' </summary>
     Private Sub showmain(ByVal ibillNum As String)
         Dim maindt As New DataTable
@@ -167,10 +167,10 @@ Public Class tbillBack
             Dim da As New SqlDataAdapter(sql, Con)
             da.SelectCommand.Parameters.AddWithValue("@billNo", ibillNum)
             da.Fill(maindt)
-            ComName.Text = cotrolsfill.findname("tcompanyName", "clientCompanies", "tcompanyNo", maindt.Rows(0).Item(1), "", "", "", "", "", "", "", "")
-            clientName.Text = cotrolsfill.findname("clientName", "clients", "clientNo", maindt.Rows(0).Item(2), "", "", "", "", "", "", "", "")
-            DTP1.Text = maindt.Rows(0).Item(6)
-            currn.Text = maindt.Rows(0).Item(8)
+            ComName.Text = cotrolsfill.findname("tcompanyName", "clientCompanies", "tcompanyNo", findname("tcompanyNo", "clients", "clientNo", maindt.Rows(0).Item("clientNo")), "", "", "", "", "", "", "", "")
+            clientName.Text = cotrolsfill.findname("clientName", "clients", "clientNo", maindt.Rows(0).Item("clientNo"), "", "", "", "", "", "", "", "")
+            DTP1.Text = maindt.Rows(0).Item("sbillDate")
+            currn.Text = maindt.Rows(0).Item("scurrency")
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -466,8 +466,8 @@ Public Class tbillBack
         Try
             Dim com As New SqlCommand
             com.Connection = Con
-            ' Eight positional values for sbillDetails; the new invoice line starts with amount 1.
-            com.CommandText = "insert into " & tabl & " values(@billNo," & cNo & "," & iNo & "," & num & "," & unNo & "," & itemPrice & "," & totVal & ",0)"
+            ' Eight named sbillDetails columns (no ExpireDate); the new invoice line starts with amount 1.
+            com.CommandText = "insert into " & tabl & " (sbillNo,catNo,itemNo,amount,unNo,sprice,totalPrice,repositoryNo) values(@billNo," & cNo & "," & iNo & "," & num & "," & unNo & "," & itemPrice & "," & totVal & ",0)"
             com.Parameters.AddWithValue("@billNo", transNum.Text)
             Open_Con()
             com.ExecuteNonQuery()
@@ -511,12 +511,13 @@ Public Class tbillBack
                     ' invoice line of 3 becomes 4 with total 40.
                     newTotal = newamount * backGV.Rows(backGV.CurrentRow.Index).Cells(4).Value
                     sbillDGV.CurrentCell = sbillDGV.Rows(indox).Cells(0)
+                    ' The counter is read before updateData, which counts one more unit "down".
+                    Dim newamm As Integer = countNewItems(Vcat, Vitem, defectItem, "up")
                     updateData(transNum.Text, "salesBillsBack", newamount, newTotal, Vcat, Vitem, defectItem)
                     cBackCurVal = sbillDGV.Rows(indox).Cells(2).Value + 1
                     BillTotal = cBackCurVal * sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells(4).Value
                     updateData(transNum.Text, "sbillDetails", cBackCurVal, BillTotal, Vcat, Vitem)
 
-                    Dim newamm As Integer = countNewItems(Vcat, Vitem, defectItem, "up")
                     updateNewItemCounter(newamm, Vcat, Vitem, defectItem)
                     If newamount <= 0 Then
                         ' Deletes only the return row with this defect flag, leaving the item's
@@ -527,11 +528,10 @@ Public Class tbillBack
             Else 'we have to add a new row in the sales invoice
                 newamount = backGV.Rows(backGV.CurrentRow.Index).Cells(2).Value - 1
                 newTotal = newamount * backGV.Rows(backGV.CurrentRow.Index).Cells(4).Value
+                Dim newamm As Integer = countNewItems(Vcat, Vitem, defectItem, "up")
                 updateData(transNum.Text, "salesBillsBack", newamount, newTotal, Vcat, Vitem, defectItem)
                 uNo = Val(cotrolsfill.findnum("unNo", "purUnits", "unName", backGV.Rows(backGV.CurrentRow.Index).Cells(3).Value, "", "", "", "", "", "", "", ""))
                 insertDataBack(transNum.Text, "sbillDetails", uNo, backGV.Rows(backGV.CurrentRow.Index).Cells(4).Value, Vcat, Vitem)
-                Dim newamm As Integer = countNewItems(Vcat, Vitem, defectItem, "up")
-                MsgBox(newamm)
                 updateNewItemCounter(newamm, Vcat, Vitem, defectItem)
                 If newamount <= 0 Then
                     remItem(transNum.Text, "salesBillsBack", Vcat, Vitem, defectItem)
@@ -653,9 +653,9 @@ Public Class tbillBack
         End Try
     End Sub
     ''' <summary>
-    ''' nitem starts at 0, so the result is 1 for "down" unless the stored counter is NULL, -1 for
-    ''' "up" when the stored counter is above 0, and 0 otherwise. The value is also written into
-    ''' column 7 of backGV's current row.
+    ''' Counts from the stored counter: "down" adds one, "up" takes one off while it is above 0 and
+    ''' gives 0 otherwise; a NULL counter gives 0. The value is also written into column 7 of
+    ''' backGV's current row.
     ''' </summary>
     Private Function countNewItems(ByVal cNo As Integer, ByVal iNo As Integer, ByVal def As Integer, ByVal dir As String)
         Dim nitem As Integer
@@ -668,6 +668,7 @@ Public Class tbillBack
             Open_Con()
 
             If Not IsDBNull(com.ExecuteScalar) Then
+                nitem = com.ExecuteScalar
                 If dir = "up" And com.ExecuteScalar > 0 Then
                     nitem -= 1
 
@@ -740,7 +741,6 @@ Public Class tbillBack
     Private Sub updateNewItemCounter(ByVal NCounter As Integer, ByVal cNo As Integer, ByVal iNo As Integer, ByVal def As Integer)
         'this prosidure will update the counter of the new items to the back invoice
         Try
-            MsgBox("called")
             Dim com As New SqlCommand
             com.Connection = Con
             ' Depends on Con already being open; in MovToBill the preceding updateData calls
