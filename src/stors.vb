@@ -440,9 +440,8 @@ Public Class stors
             Open_Con()
 
             If cmdC.ExecuteScalar() = 0 Then
-                ' The insert names no columns, so values go in stock's physical column order. Note
-                ' that index 5 (totalPrice) is written before index 4 (singlePrice).
-                cmdC.CommandText = "insert into stock values(" & dr1(0) & "," & dr1(1) & "," & dr1(2) & "," & dr1(3) & "," & dr1(5) & "," & dr1(4) & "," & dr1(6) & "," & dr1(7) & "," & dr1(8) & ")"
+                ' The insert names the nine columns it fills; ExpireDate and barcode stay empty.
+                cmdC.CommandText = "insert into stock (repositoryNo,catNo,itemNo,purchasePrice,totalPrice,singleSalePrice,unNo,quantity,demandBoundery) values(" & dr1(0) & "," & dr1(1) & "," & dr1(2) & "," & dr1(3) & "," & dr1(5) & "," & dr1(4) & "," & dr1(6) & "," & dr1(7) & "," & dr1(8) & ")"
                 cmdC.ExecuteNonQuery()
             Else
                 updateStock(dr1)
