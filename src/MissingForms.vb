@@ -32,6 +32,3 @@ Public Class SPimporter : Inherits Form : End Class
 Public Class AllImporters : Inherits Form : End Class
 
 ' Sales
-Public Class ClientAccounts : Inherits Form : End Class
-Public Class AllClients : Inherits Form : End Class
-Public Class itemsValidation : Inherits Form : End Class

@@ -5,6 +5,16 @@ Public Class sAccStatementsvb
 
     Private Sub sAccStatementsvb_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         prepareData()
+        ' The viewer's own Load runs before this one, so the statement is filled and shown here.
+        Try
+            fillData()
+            Dim rep As New CrystalDecisions.CrystalReports.Engine.ReportDocument
+            rep.Load(System.IO.Directory.GetCurrentDirectory & "\reps\sAccStatement.rpt")
+            rep.SetDataSource(AccDataTable)
+            CrystalReportViewer1.ReportSource = rep
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     ''' <summary>
@@ -33,8 +43,30 @@ Public Class sAccStatementsvb
 
     End Sub
 
+    ''' <summary>
+    ''' One row per line of each sales bill of the client chosen in ClientAccounts. A bill's total is
+    ''' its stored total less the returns on it (salesBillsBack), and what remains is total - paid.
+    ''' </summary>
     Private Sub fillData()
-
+        Dim clientNo As Integer = Val(findnum("clientNo", "clients", "clientName", ClientAccounts.clientName.Text))
+        Dim company As String = findname("tcompanyName", "clientCompanies", "tcompanyNo", findname("tcompanyNo", "clients", "clientNo", clientNo))
+        Dim bills As New DataTable
+        Dim da As New SqlDataAdapter("select sbillNo,sbillDate,scurrency,customerName,totalPrice,payedMoney,disscount,comments," &
+            "(select sum(totalPrice) from salesBillsBack k where k.sbillNo=b.sbillNo) from salesBills b where clientNo=@clientNo order by sbillDate", Con)
+        da.SelectCommand.Parameters.AddWithValue("@clientNo", clientNo)
+        da.Fill(bills)
+        For Each b As DataRow In bills.Rows
+            Dim total As Double = b(4) - If(IsDBNull(b(8)), 0, b(8))
+            Dim lines As New DataTable
+            Dim la As New SqlDataAdapter("select catNo,itemNo,amount,unNo,sprice,totalPrice from sbillDetails where sbillNo=@sbillNo", Con)
+            la.SelectCommand.Parameters.AddWithValue("@sbillNo", b(0))
+            la.Fill(lines)
+            For Each l As DataRow In lines.Rows
+                AccDataTable.Rows.Add(company, ClientAccounts.clientName.Text, b(3), b(0), b(1), b(2),
+                                      findname("itemName", "items", "catNo", l(0), "itemNo", l(1)), l(2),
+                                      findname("unName", "purUnits", "unNo", l(3)), l(4), l(5), total, b(5), b(6), total - b(5), b(7))
+            Next
+        Next
     End Sub
 
     Private Sub CrystalReportViewer1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CrystalReportViewer1.Load

@@ -1,0 +1,226 @@
+' Sales: bills, finding, management, returns, daily sales, stock transfer, client accounts, goods
+' near expiry. Stock of 10 units of one item priced 10 in warehouse 1; bill B1 (arranged when needed)
+' sells 3 of them to client 1.
+Imports System.Reflection
+
+Public Class SalesTests
+    Sub New()
+        PrepareHere()
+        currency.setDefaults()
+        For Each t In {"stock", "sbillDetails", "salesBills", "salesBillsBack", "sbillInsData", "items", "cats", "repositories", "transPermission", "TPermissionDetails"}
+            Table("delete from " & t)
+        Next
+        Table("delete from clients where clientNo<>0")
+        Table("insert into clients values (1,N'سعيد',0,0)")
+        Table("insert into repositories values (1,N'مخزن أ'),(2,N'مخزن ب')")
+        Table("insert into cats values (1,N'أدوية')")
+        Table("insert into items values (1,1,N'بنادول',1,'111')")
+        Table("insert into stock values (1,1,1,'2027-01-01',5,10,1,10,10,'111',100)")
+    End Sub
+
+    Sub BillB1(Optional ByVal amount As Integer = 3)
+        Table("insert into salesBills values ('B1','Agil',@p1,@p1,0,@p0,N'لا تعليق',N'الجنيه السوداني',N'سعيد',0,1,N'صباحي')", Today, amount * 10)
+        Table("insert into sbillDetails values ('B1',1,1,@p0,1,'2027-01-01',10,@p1,1)", amount, amount * 10)
+    End Sub
+
+    Function Q(ByVal sql As String, ByVal ParamArray args() As Object) As Object
+        Return Scalar(sql, args)
+    End Function
+
+    Function Field(ByVal o As Object, ByVal name As String) As Object
+        Return o.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
+    End Function
+
+    Sub Invoke(ByVal o As Object, ByVal name As String)
+        o.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(o, {Nothing, Nothing})
+    End Sub
+
+    <Fact>
+    Sub BillSavesItsLinesTakesStockAndRemovingAUnitPutsItBack()
+        Dim f = VeldaVik.My.MyProject.Forms.tBills
+        Run(Sub()
+                f.Show()
+                f.refitems.PerformClick()
+                For i = 1 To 3
+                    f.CDGV.CurrentCell = f.CDGV.Rows(0).Cells(0)
+                    f.insItems.PerformClick()
+                Next
+            End Sub)
+        Dim no = f.transNum.Text
+        Assert.Equal(3, Q("select amount from sbillDetails where sbillNo=@p0", no))
+        Assert.Equal(7, Q("select quantity from stock"))
+        Run(Sub()
+                f.purDG.CurrentCell = f.purDG.Rows(0).Cells(0)
+                f.remItems.PerformClick()
+                f.commen.Text = "نقدا"
+            End Sub)
+        Assert.Equal({2.0, 20.0}, Table("select amount,totalPrice from sbillDetails where sbillNo=@p0", no).Rows(0).ItemArray.Select(Function(v) CDbl(v)))
+        Assert.Equal(8, Q("select quantity from stock"))
+        Assert.Equal({20.0, 0.0}, Table("select totalPrice,clientNo from salesBills where sbillNo=@p0", no).Rows(0).ItemArray.Select(Function(v) CDbl(v)))
+        ' Bill numbers are made from the time to the second; the next number must differ.
+        Threading.Thread.Sleep(1100)
+        Run(Sub() f.confirmIt.PerformClick())
+        Run(Sub() f.Close())
+        Assert.Equal(2, Q("select amount from sbillDetails where sbillNo=@p0", no))
+    End Sub
+
+    <Fact>
+    Sub ClosingAnUnconfirmedBillRemovesItAndRestoresStock()
+        Dim f = VeldaVik.My.MyProject.Forms.tBills
+        Run(Sub()
+                f.Show()
+                f.refitems.PerformClick()
+                f.CDGV.CurrentCell = f.CDGV.Rows(0).Cells(0)
+                f.insItems.PerformClick()
+            End Sub)
+        Assert.Equal(9, Q("select quantity from stock"))
+        Dim m = Run(Sub() f.Close(), DialogResult.Yes)
+        Assert.Contains("الفاتورة الحالية لم يتم تأكيد حفظها، هل تريد حذفها؟", m)
+        Assert.Equal(0, Q("select count(*) from salesBills"))
+        Assert.Equal(0, Q("select count(*) from sbillDetails"))
+        Assert.Equal(10, Q("select quantity from stock"))
+    End Sub
+
+    <Fact>
+    Sub SearchButtonShowsTheBillFoundByCustomerName()
+        BillB1()
+        Dim f = VeldaVik.My.MyProject.Forms.tBills
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               Dim d = Application.OpenForms.OfType(Of Findibill).FirstOrDefault()
+                               If d IsNot Nothing AndAlso d.Visible Then
+                                   t.Stop()
+                                   d.theName.Text = "سع"
+                                   d.dg.CurrentCell = d.dg.Rows(0).Cells(0)
+                                   d.InsertUnNo.PerformClick()
+                               End If
+                           End Sub
+        Run(Sub()
+                f.Show()
+                t.Start()
+                f.GenNumbers.PerformClick()
+            End Sub)
+        Assert.Equal("B1", f.transNum.Text)
+        Assert.Equal("30", f.toto.Text)
+        Run(Sub() f.Close(), DialogResult.No)
+        Assert.Equal(1, Q("select count(*) from salesBills"))
+    End Sub
+
+    <Fact>
+    Sub ManagementListsShowsAndDeletesOnlyEmptyBills()
+        BillB1()
+        Table("insert into salesBills values ('B2','Agil',0,0,0,@p0,'',N'الجنيه السوداني','',0,1,N'صباحي')", Today)
+        Dim f = VeldaVik.My.MyProject.Forms.tbillManagement
+        For Each no In {"B1", "B2"}
+            Dim m = Run(Sub()
+                            f.Show()
+                            f.dgrid2.CurrentCell = f.dgrid2.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(0).Value = no).Cells(0)
+                            Invoke(f, "dgrid2_CellClick")
+                            Assert.Equal(no, f.transNum.Text)
+                            f.delete.PerformClick()
+                        End Sub, DialogResult.Yes)
+            Assert.Equal(no = "B1", m.Contains("لا يمكن ازالة الفاتورة التي تحتوي على ادوية"))
+        Next
+        Assert.Equal({"B1"}, Table("select sbillNo from salesBills").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Sub ReturnMovesUnitsBackAndCommitRestocksThem()
+        BillB1(2)
+        Dim f = VeldaVik.My.MyProject.Forms.tbillBack
+        Run(Sub()
+                f.Show()
+                f.transNum.Text = "B1"
+                f.GenNumbers.PerformClick()
+                For i = 1 To 2
+                    f.sbillDGV.CurrentCell = f.sbillDGV.Rows(0).Cells(0)
+                    f.toBack.PerformClick()
+                Next
+                f.backGV.CurrentCell = f.backGV.Rows(0).Cells(0)
+                f.toBill.PerformClick()
+            End Sub)
+        Assert.Equal("سعيد", f.clientName.Text)
+        Assert.Equal(1, Q("select amount from sbillDetails"))
+        Assert.Equal({1, 1}, Table("select amount,newDefCounter from salesBillsBack").Rows(0).ItemArray.Select(Function(v) CInt(v)))
+        Run(Sub()
+                f.repos.SelectedIndex = 0
+                f.commToRep.PerformClick()
+            End Sub)
+        Assert.Equal(11, Q("select quantity from stock"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Sub DailySalesSumTodaysBillsPerItem()
+        BillB1()
+        Dim f = VeldaVik.My.MyProject.Forms.dailySales
+        Run(Sub()
+                f.Show()
+                f.todaySys.Checked = True
+            End Sub)
+        Dim rows = CType(Field(f, "sbillDT"), DataTable).Rows
+        Assert.Equal({"بنادول", "أدوية", "3", "30"}, rows.Cast(Of DataRow).Single().ItemArray.Select(Function(v) CStr(v)))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Sub TransferMovesTheUnitsToTheTargetWarehouse()
+        Dim f = VeldaVik.My.MyProject.Forms.stors
+        Run(Sub()
+                f.Show()
+                f.sourceRepo.SelectedIndex = 0
+                f.targetRepo.SelectedIndex = 1
+                Invoke(f, "catCName_SelectedIndexChanged")
+                f.GenNumbers.PerformClick()
+                For i = 1 To 2
+                    f.CDGV.CurrentCell = f.CDGV.Rows(0).Cells(0)
+                    f.insItems.PerformClick()
+                Next
+                f.savetransp.PerformClick()
+            End Sub)
+        Assert.Equal(2, Q("select amount from TPermissionDetails"))
+        Run(Sub() f.transNow.PerformClick(), DialogResult.Yes)
+        Assert.Equal({8, 2}, Table("select quantity from stock order by repositoryNo").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Sub ClientAccountsSumTheBillsLessTheirReturns()
+        BillB1()
+        Table("update salesBills set payedMoney=20 where sbillNo='B1'")
+        Table("insert into salesBills values ('B2','Agil',10,10,0,@p0,'',N'الجنيه السوداني',N'سعيد',0,1,N'صباحي')", Today)
+        Table("insert into sbillDetails values ('B2',1,1,1,1,'2027-01-01',10,10,1)")
+        Table("insert into salesBillsBack values ('B1',1,1,0,1,1,10,10,0,0,1)")
+        Dim all = VeldaVik.My.MyProject.Forms.AllClients
+        Run(Sub() all.Show())
+        Dim row = CType(all.dgrid.DataSource, DataTable).Select("clientName='سعيد'").Single()
+        Assert.Equal({40.0, 10.0, 30.0, 0.0}, row.ItemArray.Skip(1).Select(Function(v) CDbl(v)))
+        all.Close()
+        Dim f = VeldaVik.My.MyProject.Forms.ClientAccounts
+        Assert.Equal({"يجب اختيار العميل"}, Run(Sub()
+                                                     f.Show()
+                                                     f.clientName.Text = ""
+                                                     f.showAcc.PerformClick()
+                                                 End Sub))
+        ' The statement reads the client from ClientAccounts; shown on its own, as main is not open here.
+        f.clientName.Text = "سعيد"
+        Dim st As New sAccStatementsvb
+        Run(Sub() st.Show())
+        Dim lines = CType(Field(st, "AccDataTable"), DataTable).Rows.Cast(Of DataRow)
+        Assert.Equal({"B1:3:20:0", "B2:1:10:0"}, lines.Select(Function(r) r("sbillNo") & ":" & r("amount") & ":" & r("total") & ":" & r("remaind")).OrderBy(Function(x) x))
+        st.Close()
+        f.Close()
+    End Sub
+
+    <Fact>
+    Sub GoodsNearExpiryComeNearestFirst()
+        Table("insert into stock values (2,1,1,'2026-12-31',5,10,1,4,10,'111',100)")
+        Dim f = VeldaVik.My.MyProject.Forms.itemsValidation
+        Run(Sub() f.Show())
+        Dim rows = CType(f.itemsGV.DataSource, DataTable).Rows
+        Assert.Equal({"مخزن ب", "أدوية", "بنادول", "12/31/2026", "4"}, rows(0).ItemArray.Select(Function(v) If(TypeOf v Is Date, CDate(v).ToString("MM/dd/yyyy"), CStr(v))))
+        Assert.Equal(2, rows.Count)
+        f.Close()
+    End Sub
+End Class
