@@ -222,14 +222,15 @@ Partial Public Class tBills
             adp2.Fill(tblBill)
 
             ' The header comes from the first salesBills row. If the bill has no header row this
-            ' throws, and the error is shown as a message.
+            ' throws, and the error is shown as a message. Customer and total come first, because
+            ' setting payed and commen writes the bill back through updateBill.
+            customer.Text = findname("clientName", "clients", "clientNo", tblBill.Rows(0)(6))
+            toto.Text = tblBill.Rows(0)(4)
             DTP1.Text = tblBill.Rows(0)(0)
             currName.Text = tblBill.Rows(0)(1)
             payed.Text = tblBill.Rows(0)(2)
             remain.Text = tblBill.Rows(0)(3)
-            toto.Text = tblBill.Rows(0)(4)
             commen.Text = tblBill.Rows(0)(5)
-            customer.Text = findname("clientName", "clients", "clientNo", tblBill.Rows(0)(6))
 
             If purDG.Rows.Count > 1 Then
                 purDG.CurrentCell = purDG.Rows(DRowListIndex).Cells(0)

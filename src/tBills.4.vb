@@ -374,7 +374,8 @@ Partial Public Class tBills
                 If row.IsNewRow Then Continue For
 
                 dr = PrintDT.NewRow()
-                dr(0) = patient.Text
+                ' The customer is named as addNewBill names it: the patient only with insurance.
+                dr(0) = If(wIns.Checked, patient.Text, customer.Text)
                 dr(1) = transNum.Text
                 ' Text values are converted to the column types on assignment. Text that doesn't
                 ' convert throws, the loop stops, and rows added before it stay.

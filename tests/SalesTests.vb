@@ -82,7 +82,7 @@ Public Class SalesTests
     End Sub
 
     <Fact>
-    Sub SearchButtonShowsTheBillFoundByCustomerName()
+    Sub SearchButtonShowsTheBillFoundByCustomerNameAndItsPrintNamesTheCustomer()
         BillB1()
         Dim f = VeldaVik.My.MyProject.Forms.tBills
         Dim t As New Timer With {.Interval = 100}
@@ -102,6 +102,9 @@ Public Class SalesTests
             End Sub)
         Assert.Equal("B1", f.transNum.Text)
         Assert.Equal("30", f.toto.Text)
+        Assert.Equal(1, Q("select clientNo from salesBills"))
+        Run(Sub() f.GetType().GetMethod("fillData", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing))
+        Assert.Equal("سعيد", CType(Field(f, "PrintDT"), DataTable).Rows(0)(0))
         Run(Sub() f.Close(), DialogResult.No)
         Assert.Equal(1, Q("select count(*) from salesBills"))
     End Sub
