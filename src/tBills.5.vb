@@ -194,6 +194,7 @@ Partial Public Class tBills
         insLoad.Text = cotrolsfill.findnum("insuranceLoad", "insurance", "insuranceNo", insNo, "", "", "", "", "", "", "", "")
         ' A change of insurer updates the stored insurance row right away, using the load just
         ' read.
+        InsTotal.Text = (getTotal() * Val(insLoad.Text)) / 100
         updateInsurance(transNum.Text)
 
     End Sub
