@@ -15,8 +15,8 @@ Public Class BillsViewer
             SalesDT.Columns.Add("payedMoney", GetType(Double))
             SalesDT.Columns.Add("remainedMoney", GetType(Double))
             SalesDT.Columns.Add("comments", GetType(String))
-            SalesDT.Columns.Add("EDate", GetType(Date))
             SalesDT.Columns.Add("SDate", GetType(Date))
+            SalesDT.Columns.Add("EDate", GetType(Date))
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -117,8 +117,8 @@ Public Class BillsViewer
             SpentDT.Columns.Add("payedMoney", GetType(Double))
             SpentDT.Columns.Add("remainMoney", GetType(Double))
             SpentDT.Columns.Add("comments", GetType(String))
-            SpentDT.Columns.Add("EDate", GetType(Date))
             SpentDT.Columns.Add("SDate", GetType(Date))
+            SpentDT.Columns.Add("EDate", GetType(Date))
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -143,7 +143,7 @@ Public Class FinalCalc
     ''' <summary>
     ''' Adds up totalPrice times quantity over every stock row. An empty table gives 0.
     ''' </summary>
-    Private Function GetBeda3a(ByVal StartValue As Date, ByVal EndValue As Date)
+    Public Function GetBeda3a(ByVal StartValue As Date, ByVal EndValue As Date)
         Dim Beda3aDT As New DataTable
         Dim res As Double = 0
         Try

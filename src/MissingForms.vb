@@ -22,10 +22,6 @@ Public Class JobAlawa : Inherits Form : End Class
 Public Class JobDepet : Inherits Form : End Class
 
 ' Accounts and reports
-Public Class cashDisk : Inherits Form : End Class
-Public Class cashTrans : Inherits Form : End Class
-Public Class BillsPars : Inherits Form : End Class
-Public Class Zakat : Inherits Form : End Class
 
 ' Purchases
 Public Class SPimporter : Inherits Form : End Class

@@ -15,7 +15,7 @@ Module currency
             If Not IsDBNull(cmd.ExecuteScalar) And Not IsDBNull(cmd2.ExecuteScalar) Then
                 Dim rate1 As Double = cmd.ExecuteScalar
                 Dim rate2 As Double = cmd2.ExecuteScalar
-                MoneyAftrConv = money * (Math.Round(rate1 / rate2, 3))
+                MoneyAftrConv = Math.Round(money * rate1 / rate2, 3)
 
             Else
                 MsgBox("not found")

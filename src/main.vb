@@ -177,13 +177,9 @@ Public Class main
     Private Sub SettingsStr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsStr.Click
 
     End Sub
-    ''' <summary>
-    ''' The toolbar button and the menu handlers for SalarySetting and emSalIco all open the same
-    ''' prepareSalary instance.
-    ''' </summary>
     Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FMlist.Click
-        prepareSalary.MdiParent = Me
-        prepareSalary.Show()
+        currencyList.MdiParent = Me
+        currencyList.Show()
     End Sub
     Private Sub mozACtss_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles finalMItem.Click
 

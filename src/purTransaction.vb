@@ -276,6 +276,6 @@ Public Class purTransaction
     End Sub
 
     Private Sub remZero_CheckedChanged(sender As Object, e As EventArgs) Handles remZero.CheckedChanged
-
+        duration_SelectedIndexChanged(sender, e)
     End Sub
 End Class

@@ -38,7 +38,7 @@ Public Class salesTransaction
         ' shorter than seven days gives no rows.
         For i As Integer = RS.ToOADate + 6 To RE.ToOADate Step 7
             rw = RT.NewRow
-            rw(0) = "مصروفات حتى   " & Date.FromOADate(i)
+            rw(0) = "مبيعات حتى   " & Date.FromOADate(i)
             rw(1) = GetTotalMoney(Date.FromOADate(i - 6), Date.FromOADate(i))
             If remZero.CheckState = CheckState.Checked And rw(1) = 0 Then
             Else : RT.Rows.Add(rw)
@@ -63,7 +63,7 @@ Public Class salesTransaction
             Else
                 tmonth = Date.FromOADate(i).Month
                 rw = RT.NewRow
-                rw(0) = "مصروفات شهر   " & Date.FromOADate(i).Month & "من عام " & Date.FromOADate(i).Year
+                rw(0) = "مبيعات شهر   " & Date.FromOADate(i).Month & "من عام " & Date.FromOADate(i).Year
                 rw(1) = GetTotalMoney(Date.FromOADate(i).Year, Date.FromOADate(i).Month)
                 If remZero.CheckState = CheckState.Checked And rw(1) = 0 Then
                 Else : RT.Rows.Add(rw)
@@ -83,7 +83,7 @@ Public Class salesTransaction
         ' Totals cover whole calendar years, whatever the start and end days are.
         For i = RS.Year To RE.Year
             rw = RT.NewRow
-            rw(0) = "مصروفات للعام   " & i
+            rw(0) = "مبيعات للعام   " & i
             rw(1) = GetTotalMoney(i)
             If remZero.CheckState = CheckState.Checked And rw(1) = 0 Then
             Else : RT.Rows.Add(rw)

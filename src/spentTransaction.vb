@@ -43,6 +43,7 @@ Public Class spentTransaction
             Dim dr As DataRow = dt.NewRow()
             dr(0) = "مصروفات حتى   " & DateTime.FromOADate(i)
             dr(1) = GetTotalMoney(DateTime.FromOADate(i - 6), DateTime.FromOADate(i))
+            If remZero.CheckState = CheckState.Checked And dr(1) = 0 Then Continue For
             dt.Rows.Add(dr)
         Next
         dgrid.DataSource = dt
@@ -89,6 +90,7 @@ Public Class spentTransaction
             Dim dr As DataRow = dt.NewRow()
             dr(0) = "مصروفات للعام   " & i
             dr(1) = GetTotalMoney(i)
+            If remZero.CheckState = CheckState.Checked And dr(1) = 0 Then Continue For
             dt.Rows.Add(dr)
         Next
         dgrid.DataSource = dt
@@ -178,6 +180,9 @@ Public Class spentTransaction
     End Sub
     Private Sub exitFrom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles exitFrom.Click
         Me.Close()
+    End Sub
+    Private Sub remZero_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles remZero.CheckedChanged
+        duration_SelectedIndexChanged(sender, e)
     End Sub
 
     Private Sub purTrans_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles purTrans.LinkClicked

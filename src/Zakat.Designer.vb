@@ -1,0 +1,177 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Zakat
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Me.G11 = New System.Windows.Forms.GroupBox
+        Me.Label11 = New System.Windows.Forms.Label
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.GYear = New System.Windows.Forms.Label
+        Me.dgrid = New System.Windows.Forms.DataGridView
+        Me.ClicName = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.inPounds = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.Comm = New System.Windows.Forms.ToolStrip
+        Me.exitFrom = New System.Windows.Forms.ToolStripButton
+        Me.G11.SuspendLayout()
+        CType(Me.dgrid, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox1.SuspendLayout()
+        Me.Comm.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'G11
+        '
+        Me.G11.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.G11.Controls.Add(Me.Label11)
+        Me.G11.Dock = System.Windows.Forms.DockStyle.Left
+        Me.G11.Location = New System.Drawing.Point(0, 0)
+        Me.G11.Name = "G11"
+        Me.G11.Size = New System.Drawing.Size(171, 436)
+        Me.G11.TabIndex = 31
+        Me.G11.TabStop = False
+        '
+        'Label11
+        '
+        Me.Label11.AutoSize = True
+        Me.Label11.Font = New System.Drawing.Font("AD-STOOR", 15.0!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label11.ForeColor = System.Drawing.Color.DarkSlateBlue
+        Me.Label11.Location = New System.Drawing.Point(18, 28)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(115, 31)
+        Me.Label11.TabIndex = 15
+        Me.Label11.Text = "حساب زكاة الأموال"
+        Me.Label11.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(373, 15)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(100, 14)
+        Me.Label1.TabIndex = 40
+        Me.Label1.Text = "السنة المالية"
+        '
+        'GYear
+        '
+        Me.GYear.Location = New System.Drawing.Point(240, 15)
+        Me.GYear.Name = "GYear"
+        Me.GYear.Size = New System.Drawing.Size(129, 14)
+        Me.GYear.TabIndex = 42
+        '
+        'dgrid
+        '
+        DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.ButtonFace
+        DataGridViewCellStyle1.Font = New System.Drawing.Font("AD-STOOR", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle1.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle1.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle1.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.dgrid.AllowUserToAddRows = False
+        Me.dgrid.AllowUserToDeleteRows = False
+        Me.dgrid.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
+        Me.dgrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dgrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ClicName, Me.inPounds})
+        Me.dgrid.EnableHeadersVisualStyles = False
+        Me.dgrid.Location = New System.Drawing.Point(14, 40)
+        Me.dgrid.Name = "dgrid"
+        Me.dgrid.ReadOnly = True
+        Me.dgrid.Size = New System.Drawing.Size(463, 350)
+        Me.dgrid.TabIndex = 41
+        '
+        'ClicName
+        '
+        Me.ClicName.DataPropertyName = "items"
+        Me.ClicName.HeaderText = "البيان"
+        Me.ClicName.Name = "ClicName"
+        Me.ClicName.Width = 220
+        '
+        'inPounds
+        '
+        Me.inPounds.DataPropertyName = "amount"
+        Me.inPounds.HeaderText = "المبلغ بالجنيه"
+        Me.inPounds.Name = "inPounds"
+        Me.inPounds.Width = 160
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.Comm)
+        Me.GroupBox1.Controls.Add(Me.Label1)
+        Me.GroupBox1.Controls.Add(Me.GYear)
+        Me.GroupBox1.Controls.Add(Me.dgrid)
+        Me.GroupBox1.Location = New System.Drawing.Point(184, 6)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(494, 422)
+        Me.GroupBox1.TabIndex = 46
+        Me.GroupBox1.TabStop = False
+        '
+        'Comm
+        '
+        Me.Comm.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.Comm.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Comm.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.exitFrom})
+        Me.Comm.Location = New System.Drawing.Point(3, 394)
+        Me.Comm.Name = "Comm"
+        Me.Comm.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
+        Me.Comm.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.Comm.Size = New System.Drawing.Size(488, 25)
+        Me.Comm.TabIndex = 47
+        Me.Comm.Text = "ToolStrip1"
+        '
+        'exitFrom
+        '
+        Me.exitFrom.Name = "exitFrom"
+        Me.exitFrom.Size = New System.Drawing.Size(53, 22)
+        Me.exitFrom.Text = "إغلاق"
+        '
+        'Zakat
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(688, 436)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.G11)
+        Me.Name = "Zakat"
+        Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "حساب زكاة الأموال"
+        Me.G11.ResumeLayout(False)
+        Me.G11.PerformLayout()
+        CType(Me.dgrid, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        Me.Comm.ResumeLayout(False)
+        Me.Comm.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents G11 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents GYear As System.Windows.Forms.Label
+    Friend WithEvents dgrid As System.Windows.Forms.DataGridView
+    Friend WithEvents ClicName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents inPounds As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Comm As System.Windows.Forms.ToolStrip
+    Friend WithEvents exitFrom As System.Windows.Forms.ToolStripButton
+End Class

@@ -1,0 +1,108 @@
+' Accounts and reports: movements, currencies, bill reports, stock count, cash desk, cash operations and zakat,
+' each opened from main's menu or toolbar after logging in as admin.
+Public Class AccountsTests
+    Shared ReadOnly D As New Date(2031, 3, 10)
+    Sub New()
+        PrepareHere()
+    End Sub
+
+    ''' <summary>A sales bill, a purchase bill and an expense invoice of a day, each fully paid.</summary>
+    Private Shared Sub Bills(ByVal no As String, ByVal day As Date, ByVal sales As Double, ByVal pur As Double, ByVal spent As Double)
+        Table("insert into salesBills (sbillNo, totalPrice, payedMoney, remainedMoney, sbillDate) values (@p0, @p1, @p1, 0, @p2)", "s" & no, sales, day)
+        Table("insert into importBills (ibillNo, icompanyNo, totalPrice, payedMoney, remainedMoney, ibillDate) values (@p0, 91, @p1, @p1, 0, @p2)", "i" & no, pur, day)
+        Table("insert into invoice (invoiceNo, invDate, totalPrice, payedMoney, remainMoney) values (@p0, @p2, @p1, @p1, 0)", "v" & no, spent, day)
+    End Sub
+
+    ''' <summary>main, shown once and logged in as admin through its own login dialog.</summary>
+    Private Shared Function ShowMain() As main
+        Dim m = VeldaVik.My.MyProject.Forms.main
+        If m.Visible Then Return m
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               Dim l = Application.OpenForms.OfType(Of SysLogin).FirstOrDefault
+                               If l Is Nothing OrElse Not l.Visible Then Return
+                               t.Stop() : l.UserIdtxt.Text = "admin" : l.Password.Text = "1234" : l.OK.PerformClick()
+                           End Sub
+        t.Start()
+        Run(Sub() m.Show())
+        Return m
+    End Function
+
+    Private Shared Function Grid(ByVal g As Control) As DataTable
+        Return CType(CType(If(TryCast(g, DataGridView), g.Controls(0)), DataGridView).DataSource, DataTable)
+    End Function
+
+    Private Shared Function C(Of T As Control)(ByVal f As Control, ByVal name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    <Fact>
+    Sub MovementsSumTheBillsOfTheDayHideZeroRowsAndPrint()
+        Bills("m1", D, 100, 300, 40) : Bills("m2", D, 50, 0, 0)
+        Dim m = ShowMain()
+        Dim menus() As ToolStripMenuItem = {m.salesTrans, m.purTrans, m.spentTrans}
+        Dim forms() As Form = {VeldaVik.My.MyProject.Forms.salesTransaction, VeldaVik.My.MyProject.Forms.purTransaction, VeldaVik.My.MyProject.Forms.spentTransaction}
+        Dim sums() As Double = {150, 300, 40}
+        Dim words() As String = {"مبيعات", "مشتريات", "مصروفات"}
+        Dim reps() As String = {"SalesTotals1.rpt", "purchaseRep.rpt", "spentRep.rpt"}
+        Dim printer As New Timer With {.Interval = 50}
+        AddHandler printer.Tick, Sub() Application.OpenForms.OfType(Of showPrinters).FirstOrDefault()?.OK_Button.PerformClick()
+        Dim std = Console.Out, out As New IO.StringWriter
+        For i = 0 To 2
+            menus(i).PerformClick()
+            Dim f = forms(i)
+            C(Of DateTimePicker)(f, "RStat").Value = D.AddDays(-1) : C(Of DateTimePicker)(f, "REnd").Value = D.AddDays(1)
+            C(Of ComboBox)(f, "duration").SelectedIndex = 0
+            Assert.Equal(3, Grid(C(Of DataGridView)(f, "dgrid")).Rows.Count)
+            C(Of CheckBox)(f, "remZero").Checked = True
+            Assert.Equal(sums(i), Grid(C(Of DataGridView)(f, "dgrid")).Rows.Cast(Of DataRow).Single()(1))
+            C(Of DateTimePicker)(f, "RStat").Value = D.AddDays(-6) : C(Of DateTimePicker)(f, "REnd").Value = D.AddDays(7)
+            C(Of ComboBox)(f, "duration").SelectedIndex = 1
+            Dim w = Grid(C(Of DataGridView)(f, "dgrid")).Rows.Cast(Of DataRow).Single()
+            Assert.Equal(sums(i), w(1)) : Assert.StartsWith(words(i), w(0))
+            Console.SetOut(out) : printer.Start()
+            Try
+                C(Of ToolStrip)(f, "Comm").Items("savPrCard").PerformClick()
+            Finally
+                printer.Stop() : Console.SetOut(std)
+            End Try
+            Assert.Contains(reps(i), out.ToString) : Assert.Contains(vbTab & sums(i) & vbLf, out.ToString)
+            f.Close()
+        Next
+    End Sub
+
+    <Fact>
+    Sub ExchangeRatesButtonOpensTheCurrencyListAndTheConverterConverts()
+        Table("insert into currency values (91, @p0, 600)", "دولار")
+        Dim m = ShowMain()
+        m.FMlist.PerformClick()
+        Dim l = VeldaVik.My.MyProject.Forms.currencyList
+        Assert.True(l.Visible)
+        Assert.Contains("دولار", CType(l.dgrid.DataSource, DataSet).Tables(0).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(1))))
+        m.curTransf.PerformClick()
+        Dim t = VeldaVik.My.MyProject.Forms.currTransformer
+        t.curr11.Text = "الجنيه السوداني" : t.curr12.Text = "دولار" : t.curr1.Text = "1200"
+        t.convertNow.PerformClick()
+        Assert.Equal("2", t.curr2.Text)
+        l.Close() : t.Close()
+    End Sub
+
+    <Fact>
+    Sub BillsParsOpensTheViewerWithTheTypeAndPeriod()
+        Table("insert into importCompanies values (91, @p0)", "شركة الاختبار")
+        Bills("b1", D.AddDays(20), 70, 80, 90)
+        Dim m = ShowMain()
+        Dim menus() As ToolStripMenuItem = {m.PurBillRep, m.sbillRep, m.spentItemMenu}
+        Dim types() As String = {"Purchase", "Sales", "Spent"}
+        For i = 0 To 2
+            menus(i).PerformClick()
+            Dim p = VeldaVik.My.MyProject.Forms.BillsPars
+            p.RStat.Value = D.AddDays(20) : p.REnd.Value = D.AddDays(21)
+            Assert.Empty(Run(Sub() p.showRep.PerformClick()))
+            Assert.Equal(types(i), PRepType)
+            Dim r = Grid(VeldaVik.My.MyProject.Forms.BillsViewer.BillsCRV).Rows.Cast(Of DataRow).Single()
+            Assert.Equal(D.AddDays(20), r("SDate")) : Assert.Equal(D.AddDays(21), r("EDate"))
+        Next
+        VeldaVik.My.MyProject.Forms.BillsViewer.Close() : VeldaVik.My.MyProject.Forms.BillsPars.Close()
+    End Sub
+End Class
