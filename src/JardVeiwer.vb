@@ -61,13 +61,13 @@ Public Class JardVeiwer
         End Try
     End Sub
     ''' <summary>
-    ''' Returns 0 when no defective return matches, when amount is NULL, and after an error message.
+    ''' The defective returns of the item added up; 0 when there are none, and after an error message.
     ''' </summary>
     Private Function getDefItems(cNo As Integer, iNo As Integer)
         Dim res As Integer = 0
         Dim defCmd As New SqlCommand
         Try
-            Dim strCmd As String = "select amount from salesBillsBack  where defectFlag=1 and catNo=" & cNo & " and itemNo=" & iNo
+            Dim strCmd As String = "select sum(amount) from salesBillsBack  where defectFlag=1 and catNo=" & cNo & " and itemNo=" & iNo
             defCmd.Connection = Con
             defCmd.CommandText = strCmd
             Open_Con()

@@ -16,7 +16,7 @@ Public Class cashTrans
             cmd.Connection = Con
             cmd.CommandText = "select sbillDate as transDate, N'فاتورة مبيعات' as transKind, sbillNo as transNo, payedMoney as moneyIn, 0 as moneyOut from salesBills where payedMoney > 0 and sbillDate between @d1 and @d2" &
                 " union all select ibillDate, N'فاتورة مشتريات', ibillNo, 0, payedMoney from importBills where payedMoney > 0 and ibillDate between @d1 and @d2" &
-                " union all select invDate, N'فاتورة مصروفات', invoiceNo, 0, payedMoney from invoice where payedMoney > 0 and invDate between @d1 and @d2 order by transDate"
+                " union all select invDate, N'فاتورة مصروفات', invoiceNo, 0, payedMoney from invoice where payedMoney > 0 and invDate between @d1 and @d2 order by transDate, transNo"
             cmd.Parameters.AddWithValue("@d1", RStat.Value.Date)
             cmd.Parameters.AddWithValue("@d2", REnd.Value.Date)
             Call New SqlClient.SqlDataAdapter(cmd).Fill(RT)

@@ -79,11 +79,16 @@ Public Class AccountsTests
         Dim l = VeldaVik.My.MyProject.Forms.currencyList
         Assert.True(l.Visible)
         Assert.Contains("دولار", CType(l.dgrid.DataSource, DataSet).Tables(0).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(1))))
+        CType(l.dgrid.DataSource, DataSet).Tables(0).Rows.Add(92, "ريال", 160)
+        Assert.Equal({"تم حفظ البيانات"}, Run(Sub() l.save.PerformClick()))
+        Assert.Equal(160.0, Scalar("select inPounds from currency where currencyName=@p0", "ريال"))
         m.curTransf.PerformClick()
         Dim t = VeldaVik.My.MyProject.Forms.currTransformer
         t.curr11.Text = "الجنيه السوداني" : t.curr12.Text = "دولار" : t.curr1.Text = "1200"
         t.convertNow.PerformClick()
         Assert.Equal("2", t.curr2.Text)
+        t.curr1.Text = "" : t.convertNow.PerformClick()
+        Assert.Equal("0", t.curr2.Text)
         l.Close() : t.Close()
     End Sub
 
@@ -104,5 +109,53 @@ Public Class AccountsTests
             Assert.Equal(D.AddDays(20), r("SDate")) : Assert.Equal(D.AddDays(21), r("EDate"))
         Next
         VeldaVik.My.MyProject.Forms.BillsViewer.Close() : VeldaVik.My.MyProject.Forms.BillsPars.Close()
+    End Sub
+
+    <Fact>
+    Sub StockCountListsEachStockRowWithNamesAndDefects()
+        Table("insert into repositories values (91, @p0)", "مخزن الاختبار")
+        Table("insert into cats values (91, @p0)", "صنف الاختبار")
+        Table("insert into items (catNo, itemNo, itemName) values (91, 1, @p0)", "دواء الاختبار")
+        For Each q In {7, 9}
+            Table("insert into stock (repositoryNo, catNo, itemNo, quantity, totalPrice) values (91, 91, 1, @p0, 10)", q)
+        Next
+        Table("insert into salesBillsBack (sbillNo, catNo, itemNo, defectFlag, amount) values ('x', 91, 1, 1, 2), ('y', 91, 1, 1, 3), ('z', 91, 1, 0, 4)")
+        ShowMain().stockCount.PerformClick()
+        Dim rows = Grid(VeldaVik.My.MyProject.Forms.JardVeiwer.CRViewer).Rows.Cast(Of DataRow)
+        Assert.Equal(CInt(Scalar("select count(*) from stock")), rows.Count)
+        Dim mine = rows.Where(Function(r) r(0).ToString = "مخزن الاختبار")
+        Assert.Equal({"صنف الاختبار|دواء الاختبار|7|5", "صنف الاختبار|دواء الاختبار|9|5"}, mine.Select(Function(r) String.Join("|", r.ItemArray.Skip(1).Take(4))))
+        VeldaVik.My.MyProject.Forms.JardVeiwer.Close()
+    End Sub
+
+    <Fact>
+    Sub CashDeskAndItsOperationsOfAPeriod()
+        Bills("c1", D.AddDays(40), 500, 120, 30) : Bills("c2", D.AddDays(41), 60, 0, 0)
+        Dim m = ShowMain()
+        m.cashDesk.PerformClick()
+        Dim f = VeldaVik.My.MyProject.Forms.cashDisk
+        f.RStat.Value = D.AddDays(40) : f.REnd.Value = D.AddDays(41)
+        Assert.Equal({560.0, 120, 30, 410}, Grid(f.dgrid).Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(1))))
+        f.REnd.Value = D.AddDays(40)
+        Assert.Equal(350.0, Grid(f.dgrid).Rows(3)(1))
+        m.cashTra.PerformClick()
+        Dim t = VeldaVik.My.MyProject.Forms.cashTrans
+        t.RStat.Value = D.AddDays(40) : t.REnd.Value = D.AddDays(41)
+        Assert.Equal({"ic1|0|120", "sc1|500|0", "vc1|0|30", "sc2|60|0"}, Grid(t.dgrid).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray.Skip(2))))
+        f.Close() : t.Close()
+    End Sub
+
+    <Fact>
+    Sub ZakatIsAQuarterOfATenthOfStockAndCashOfTheFinancialYear()
+        Table("update settings set GFinancialYear = 2032")
+        Bills("z1", New Date(2032, 5, 1), 1000, 400, 100) : Bills("z2", New Date(2033, 1, 1), 5000, 0, 0)
+        Dim stock = Val(Scalar("select sum(totalPrice * quantity) from stock").ToString) + 300
+        Table("insert into stock (repositoryNo, catNo, itemNo, quantity, totalPrice) values (92, 91, 2, 30, 10)")
+        ShowMain().zakatIco.PerformClick()
+        Dim z = VeldaVik.My.MyProject.Forms.Zakat
+        Table("update settings set GFinancialYear = 2026")
+        Assert.Equal("2032", z.GYear.Text)
+        Assert.Equal({stock, 500, stock + 500, (stock + 500) * 0.025}, Grid(z.dgrid).Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(1))))
+        z.Close()
     End Sub
 End Class
