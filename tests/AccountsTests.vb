@@ -94,7 +94,7 @@ Public Class AccountsTests
 
     <Fact>
     Sub BillsParsOpensTheViewerWithTheTypeAndPeriod()
-        Table("insert into importCompanies values (91, @p0)", "شركة الاختبار")
+        Table("insert into importCompanies values (91, @p0)", "مورد الاختبار")
         Bills("b1", D.AddDays(20), 70, 80, 90)
         Dim m = ShowMain()
         Dim menus() As ToolStripMenuItem = {m.PurBillRep, m.sbillRep, m.spentItemMenu}
@@ -120,7 +120,9 @@ Public Class AccountsTests
             Table("insert into stock (repositoryNo, catNo, itemNo, quantity, totalPrice) values (91, 91, 1, @p0, 10)", q)
         Next
         Table("insert into salesBillsBack (sbillNo, catNo, itemNo, defectFlag, amount) values ('x', 91, 1, 1, 2), ('y', 91, 1, 1, 3), ('z', 91, 1, 0, 4)")
-        ShowMain().stockCount.PerformClick()
+        ' Stock rows without a warehouse or item, which no screen writes, stop the count with a message.
+        Table("delete from stock where repositoryNo is null or catNo is null or itemNo is null")
+        Assert.Empty(Run(Sub() ShowMain().stockCount.PerformClick()))
         Dim rows = Grid(VeldaVik.My.MyProject.Forms.JardVeiwer.CRViewer).Rows.Cast(Of DataRow)
         Assert.Equal(CInt(Scalar("select count(*) from stock")), rows.Count)
         Dim mine = rows.Where(Function(r) r(0).ToString = "مخزن الاختبار")
@@ -151,7 +153,7 @@ Public Class AccountsTests
         Bills("z1", New Date(2032, 5, 1), 1000, 400, 100) : Bills("z2", New Date(2033, 1, 1), 5000, 0, 0)
         Dim stock = Val(Scalar("select sum(totalPrice * quantity) from stock").ToString) + 300
         Table("insert into stock (repositoryNo, catNo, itemNo, quantity, totalPrice) values (92, 91, 2, 30, 10)")
-        ShowMain().zakatIco.PerformClick()
+        Assert.Empty(Run(Sub() ShowMain().zakatIco.PerformClick()))
         Dim z = VeldaVik.My.MyProject.Forms.Zakat
         Table("update settings set GFinancialYear = 2026")
         Assert.Equal("2032", z.GYear.Text)
