@@ -92,10 +92,10 @@ Public Class BillsViewer
             For Each b As DataRow In bdt.Rows
                 dr = PurchaseDT.NewRow
                 dr(0) = b(0)
-                ' The stored company number is turned into a name for the report. CStr fails on a
-                ' null number, which ends the loop and keeps only the rows copied so far.
+                ' The stored company and importer numbers are turned into names for the report. CStr
+                ' fails on a null number, which ends the loop and keeps only the rows copied so far.
                 dr(1) = findname("icompanyName", "importCompanies", "icompanyNo", CStr(b(1)), "", "", "", "", "", "", "", "")
-                dr(2) = b(2)
+                dr(2) = findname("importerName", "importers", "importerNo", CStr(b(2)), "", "", "", "", "", "", "", "")
                 dr(3) = b(4)
                 dr(4) = b(5)
                 dr(5) = b(6)

@@ -9,7 +9,7 @@ Public Class AccountsTests
     ''' <summary>A sales bill, a purchase bill and an expense invoice of a day, each fully paid.</summary>
     Private Shared Sub Bills(ByVal no As String, ByVal day As Date, ByVal sales As Double, ByVal pur As Double, ByVal spent As Double)
         Table("insert into salesBills (sbillNo, totalPrice, payedMoney, remainedMoney, sbillDate) values (@p0, @p1, @p1, 0, @p2)", "s" & no, sales, day)
-        Table("insert into importBills (ibillNo, icompanyNo, totalPrice, payedMoney, remainedMoney, ibillDate) values (@p0, 91, @p1, @p1, 0, @p2)", "i" & no, pur, day)
+        Table("insert into importBills (ibillNo, icompanyNo, importerNo, totalPrice, payedMoney, remainedMoney, ibillDate) values (@p0, 91, 91, @p1, @p1, 0, @p2)", "i" & no, pur, day)
         Table("insert into invoice (invoiceNo, invDate, totalPrice, payedMoney, remainMoney) values (@p0, @p2, @p1, @p1, 0)", "v" & no, spent, day)
     End Sub
 
@@ -95,6 +95,7 @@ Public Class AccountsTests
     <Fact>
     Sub BillsParsOpensTheViewerWithTheTypeAndPeriod()
         Table("insert into importCompanies values (91, @p0)", "مورد الاختبار")
+        Table("insert into importers values (91, @p0, 91)", "مستورد الاختبار")
         Bills("b1", D.AddDays(20), 70, 80, 90)
         Dim m = ShowMain()
         Dim menus() As ToolStripMenuItem = {m.PurBillRep, m.sbillRep, m.spentItemMenu}
@@ -107,6 +108,7 @@ Public Class AccountsTests
             Assert.Equal(types(i), PRepType)
             Dim r = Grid(VeldaVik.My.MyProject.Forms.BillsViewer.BillsCRV).Rows.Cast(Of DataRow).Single()
             Assert.Equal(D.AddDays(20), r("SDate")) : Assert.Equal(D.AddDays(21), r("EDate"))
+            If i = 0 Then Assert.Equal("مستورد الاختبار", r("importerName"))
         Next
         VeldaVik.My.MyProject.Forms.BillsViewer.Close() : VeldaVik.My.MyProject.Forms.BillsPars.Close()
     End Sub
