@@ -33,10 +33,10 @@ Public Class JobTypes
 
             Dim i As Integer = 0
             For Each r As DataGridViewRow In JCat.Rows
-                If Not r.IsNewRow Then
-                    ' i counts only non-new rows. It lines up with r because the grid's new row is
-                    ' always last.
-                    saveJobs(JCat.Rows(i).Cells(0).Value, JCat.Rows(i).Cells(1).Value)
+                ' A row without a number (the blank row Mono's grid commits when the first job is
+                ' typed into an empty list) is skipped.
+                If Not (r.IsNewRow OrElse IsDBNull(r.Cells(0).Value) OrElse r.Cells(0).Value Is Nothing) Then
+                    saveJobs(r.Cells(0).Value, r.Cells(1).Value)
                     i = i + 1
                 End If
             Next
@@ -50,7 +50,7 @@ Public Class JobTypes
     ''' <summary>
     ''' Insert-or-update keyed on jobNo. Each row costs two round trips on the shared connection.
     ''' </summary>
-    Private Sub saveJobs(ByVal JNo As Integer, ByVal JName As String)
+    Private Sub saveJobs(ByVal JNo As Integer, ByVal JName As Object)
         Dim c1 As New SqlCommand
         Dim c2 As New SqlCommand
         c1.Connection = connect.Con
@@ -63,8 +63,8 @@ Public Class JobTypes
             ' The insert has no column list, so the Jobs table must have jobNo then jobTitle.
             c2.CommandText = "insert into Jobs values(@jobNo,@jobTitle)"
             c2.Parameters.AddWithValue("@jobNo", JNo)
-            ' An empty title becomes DBNull, because a parameter whose value is Nothing is not
-            ' sent at all.
+            ' An empty title cell holds DBNull and is stored as NULL; Nothing becomes DBNull too,
+            ' because a parameter whose value is Nothing is not sent at all.
             c2.Parameters.AddWithValue("@jobTitle", If(JName, CObj(DBNull.Value)))
             c2.ExecuteNonQuery()
         Else

@@ -16,10 +16,6 @@ Public Class spent : Inherits Form : End Class
 Public Class incomeItems : Inherits Form : End Class
 
 ' Salaries
-Public Class staff : Inherits Form : End Class
-Public Class JobRanks : Inherits Form : End Class
-Public Class JobAlawa : Inherits Form : End Class
-Public Class JobDepet : Inherits Form : End Class
 
 ' Accounts and reports
 Public Class cashDisk : Inherits Form : End Class
