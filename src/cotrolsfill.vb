@@ -370,8 +370,10 @@ Optional ByVal s6 As String = "", Optional ByVal s7 As String = "", Optional ByV
             source = New BindingSource
             source.DataSource = ds
             source.DataMember = "data"
-            ComboName.DataSource = source
+            ' DisplayMember goes first, so the SelectedIndexChanged that binding raises already sees the
+            ' item's text (not "System.Data.DataRowView") and the dependent lists fill for it.
             ComboName.DisplayMember = ComboField
+            ComboName.DataSource = source
             Close_Con()
         Catch ex As Exception
             MessageBox.Show(ex.Message)

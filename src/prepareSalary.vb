@@ -171,8 +171,10 @@ Public Class prepareSalary
             ElseIf HasLoan = False Then
                 MsgBox("لاتوجد خصومات في ملف الراتب حالياً", MsgBoxStyle.Information)
             End If
-            AlawaDG.DataSource = AawDT
-            LDGV.DataSource = LonDT
+            ' Each load binds a new view: Mono's grid shows only some of the rows added to a list it
+            ' is already bound to.
+            AlawaDG.DataSource = New DataView(AawDT)
+            LDGV.DataSource = New DataView(LonDT)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -227,8 +229,8 @@ Public Class prepareSalary
                 DebetSalary += LonRow(1)
                 LonDT.Rows.Add(NLonRow)
             Next
-            AlawaDG.DataSource = AawDT
-            LDGV.DataSource = LonDT
+            AlawaDG.DataSource = New DataView(AawDT)
+            LDGV.DataSource = New DataView(LonDT)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -256,6 +258,8 @@ Public Class prepareSalary
             jobnumber = findnum("jobNo", "Jobs", "jobTitle", DJob.Text, "", "", "", "", "", "", "", "")
             rankNo = findnum("rankNo", "ranks", "jobNo", jobnumber, "rankName", Drank.Text, "", "", "", "", "", "")
             MonthNo = findnum("MonthNo", "monthes", "month", Smonth.Text, "", "", "", "", "", "", "", "")
+            ' The month before: DateSerial turns month 0 of a year into December of the year before.
+            Dim LastMonth As Date = DateSerial(Syear.Text, MonthNo - 1, 1)
             AawCmdStr = "select alawaNo,salary from credit where jobNo=@jobNo and rankNo= @rankNo and staffNo=@staffNo and Syear=@Syear and Smonth=@Smonth"
             LonCmdStr = "select DepetNo,salary from Depet   where jobNo=@jobNo and rankNo= @rankNo and staffNo=@staffNo and Syear=@Syear and Smonth=@Smonth"
 
@@ -263,16 +267,14 @@ Public Class prepareSalary
             AawDA.SelectCommand.Parameters.AddWithValue("@jobNo", jobnumber)
             AawDA.SelectCommand.Parameters.AddWithValue("@rankNo", rankNo)
             AawDA.SelectCommand.Parameters.AddWithValue("@staffNo", empNo.Text)
-            AawDA.SelectCommand.Parameters.AddWithValue("@Syear", Syear.Text)
-            ' The month number is reduced by one while Syear is passed unchanged. Example: a
-            ' MonthNo of "5" sends 4, with the same year.
-            AawDA.SelectCommand.Parameters.AddWithValue("@Smonth", MonthNo - 1)
+            AawDA.SelectCommand.Parameters.AddWithValue("@Syear", LastMonth.Year)
+            AawDA.SelectCommand.Parameters.AddWithValue("@Smonth", LastMonth.Month)
             LonDA = New SqlClient.SqlDataAdapter(LonCmdStr, Con)
             LonDA.SelectCommand.Parameters.AddWithValue("@jobNo", jobnumber)
             LonDA.SelectCommand.Parameters.AddWithValue("@rankNo", rankNo)
             LonDA.SelectCommand.Parameters.AddWithValue("@staffNo", empNo.Text)
-            LonDA.SelectCommand.Parameters.AddWithValue("@Syear", Syear.Text)
-            LonDA.SelectCommand.Parameters.AddWithValue("@Smonth", MonthNo - 1)
+            LonDA.SelectCommand.Parameters.AddWithValue("@Syear", LastMonth.Year)
+            LonDA.SelectCommand.Parameters.AddWithValue("@Smonth", LastMonth.Month)
 
             Dim MonthSalary, DebetSalary As Double
             MonthSalary = 0
@@ -316,8 +318,8 @@ Public Class prepareSalary
             ElseIf HasLoan = False Then
                 MsgBox("لاتوجد خصومات في ملف الراتب حالياً", MsgBoxStyle.Information)
             End If
-            AlawaDG.DataSource = AawDT
-            LDGV.DataSource = LonDT
+            AlawaDG.DataSource = New DataView(AawDT)
+            LDGV.DataSource = New DataView(LonDT)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -349,8 +351,9 @@ Public Class prepareSalary
     Private Sub saveCredits()
         Open_Con()
         For Each row As DataGridViewRow In AlawaDG.Rows
-            ' Skips the grid's blank entry row so an empty line is not written as an item.
-            If row.IsNewRow Then Continue For
+            ' Skips the grid's blank entry row, and the blank rows Mono's grid adds, so an empty
+            ' line is not written as an item.
+            If row.IsNewRow OrElse IsNothing(row.Cells(0).Value) OrElse IsDBNull(row.Cells(0).Value) Then Continue For
             ' Cells(0) is the item name and Cells(1) is the amount, following the column order set
             ' in the designer.
             CrRow(row.Cells(0).Value, row.Cells(1).Value, "Credit", "alawaNo")
@@ -358,7 +361,7 @@ Public Class prepareSalary
     End Sub
     Private Sub savedepets()
         For Each row As DataGridViewRow In LDGV.Rows
-            If row.IsNewRow Then Continue For
+            If row.IsNewRow OrElse IsNothing(row.Cells(0).Value) OrElse IsDBNull(row.Cells(0).Value) Then Continue For
             CrRow(row.Cells(0).Value, row.Cells(1).Value, "Depet", "DepetNo")
         Next
     End Sub

@@ -114,4 +114,56 @@ Public Class SalaryTests
         Assert.Equal("100", Shown(f.dgrid, 2))
         Assert.Equal(100.0, Scalar("select LAmount from Loans where jobNo=31 and rankNo=2 and loanNo=1"))
     End Sub
+    ' Name:amount of each line a prepareSalary grid shows.
+    Shared Function Lines(ByVal g As DataGridView) As String
+        Return String.Join(",", CType(g.DataSource, DataView).Cast(Of DataRowView).Select(Function(r) r(0) & ":" & r(1)))
+    End Function
+
+    ' Shows prepareSalary for a month, job and rank, picks the first employee listed, then runs the buttons.
+    Shared Function Salary(ByVal day As Date, ByVal job As String, ByVal ParamArray buttons() As String) As List(Of String)
+        Dim f = VeldaVik.My.MyProject.Forms.prepareSalary
+        Return Run(Sub()
+                       f.Show()
+                       f.SDate.Value = day
+                       Pick(f.Smonth, Scalar("select month from monthes where MonthNo=@p0", day.Month))
+                       Pick(f.DJob, job)
+                       Pick(f.Drank, "أول")
+                       f.dgrid2.CurrentCell = f.dgrid2.Rows(0).Cells(0)
+                       f.GetType().GetMethod("dgrid2_CellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {Nothing, New DataGridViewCellEventArgs(0, 0)})
+                       For Each b In buttons
+                           CType(M(f, b), ToolStripButton).PerformClick()
+                       Next
+                   End Sub)
+    End Function
+
+    Shared Sub Employee(ByVal job As Integer, ByVal title As String, ByVal no As Integer)
+        JobWithRanks(job, title)
+        Table("insert into staff values(@p0,@p1,@p2,1)", no, "علي", job)
+        Table("insert into Alawat values(1,@p0,500,@p2,1),(2,@p1,200,@p2,1)", "بدل سكن", "بدل نقل", job)
+        Table("insert into Loans values(1,@p0,100,@p1,1)", "سلفية", job)
+    End Sub
+
+    <Fact>
+    Sub PrepareSalarySavesTheMonthAndReadsItBack()
+        Employee(40, "فني", 9)
+        Dim m = Salary(Today, "فني", "DefValues", "Sava", "currValues")
+        Dim f = VeldaVik.My.MyProject.Forms.prepareSalary
+        f.Close()
+        Assert.Equal({"لاتوجد علاوات أو خصومات في ملف الراتب حالياً", "تم حفظ البيانات"}, m)
+        Assert.Equal("بدل سكن:500,بدل نقل:200", Lines(f.AlawaDG))
+        Assert.Equal("سلفية:100", Lines(f.LDGV))
+        Assert.Equal(700.0, Scalar("select sum(salary) from Credit where staffNo=9 and Syear=@p0 and Smonth=@p1", Today.Year, Today.Month))
+        Assert.Equal(100.0, Scalar("select salary from Depet where staffNo=9 and jobNo=40 and DepetNo=1 and Smonth=@p0", Today.Month))
+    End Sub
+
+    <Fact>
+    Sub LastMonthOfJanuaryIsDecemberOfTheYearBefore()
+        Employee(41, "مساعد", 11)
+        Table("insert into Credit values(41,1,11,2026,12,1,450)")
+        Dim m = Salary(#1/15/2027#, "مساعد", "LastMonthVal")
+        Dim f = VeldaVik.My.MyProject.Forms.prepareSalary
+        f.Close()
+        Assert.Equal("لاتوجد خصومات في ملف الراتب حالياً", m.Last)
+        Assert.Equal("بدل سكن:450", Lines(f.AlawaDG))
+    End Sub
 End Class
