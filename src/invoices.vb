@@ -7,6 +7,9 @@ Public Class invoices
         cotrolsfill.fillcombo("catname", "category", clicName, "", "", "", "", "", "", "", "", "", "")
         ' Column 2 is the unit combo column. Its item list limits which unit names a row may hold.
         cotrolsfill.DgridCombo("unName", "purUnits", purDG.Columns(2), Nothing, Nothing, "")
+        ' Binding raised SelectedIndexChanged before the first category's name was shown, so its
+        ' items are listed here.
+        If clicName.Items.Count > 0 Then clicName_SelectedIndexChanged(clicName, EventArgs.Empty)
     End Sub
 
     Private Sub clicName_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clicName.SelectedIndexChanged
