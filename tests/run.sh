@@ -11,6 +11,9 @@ mariadb -S "$VELDAVIK_DB/mysql.sock" -uroot -e 'drop database pharma'
 bash "$root/stubs/SqlServer/start.sh"
 export MONO_IOMAP=all LANG=en_US.UTF-8 NTLM_USER_FILE="$root/stubs/ntlm_user"
 cd "$root/tests/bin/Debug/net48"
+# importBill loads its lock images with Image.FromFile(cwd & "\6x.png"): MONO_IOMAP does not reach
+# libgdiplus, so each also stands beside the folder under the name with the backslash.
+for f in 6?.png; do cp "$f" "../net48\\$f"; done
 echo "127.0.0.1,$VELDAVIK_PORT" > serverName.txt
 set +e
 xvfb-run -a mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
