@@ -7,13 +7,6 @@ Public Class DeleteUser : Inherits Form : End Class
 Public Class Privilege : Inherits Form : End Class
 
 ' Basic data
-Public Class repositories : Inherits Form : End Class
-Public Class clients : Inherits Form : End Class
-Public Class parUnits : Inherits Form : End Class
-Public Class importComps : Inherits Form : End Class
-Public Class importers : Inherits Form : End Class
-Public Class spent : Inherits Form : End Class
-Public Class incomeItems : Inherits Form : End Class
 
 ' Salaries
 Public Class staff : Inherits Form : End Class

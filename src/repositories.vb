@@ -1,0 +1,97 @@
+Public Class repositories
+    Dim DS As New DataSet
+
+    Private Sub Disp()
+        Try
+            DS = Display("repositories", "", "", "", "", "", "", "", "")
+            Me.dgrid.DataSource = DS
+            Me.dgrid.DataMember = "repositories"
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles delete.Click
+        ReDim CondFileds(0), values(0)
+        Try
+            Dim x As Long = MsgBox("هل تريد حذف هذا المخزن", MsgBoxStyle.YesNo, "worning")
+            If x = vbYes Then
+                CondFileds(0) = "repositoryNo"
+                values(0) = Me.dgrid.CurrentRow.Cells(0).Value
+                deletion("repositories", CondFileds, values)
+                Disp()
+            End If
+        Catch ex As Exception
+            MsgBox("لا يمكن حذف هذا المخزن ... يجب حذف كل السجلات المتعلقة به أولاً")
+        End Try
+    End Sub
+
+    Private Sub save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles save.Click
+        ' The table has two columns, repositoryNo first, as saveIt's positional insert needs.
+        ReDim UpdateSet(1), UpdateValues(1), CondFileds(0), values(0), chkfiled(0), chkval(0)
+        Try
+            Me.dgrid.EndEdit()
+            Me.dgrid.CurrentCell = Me.dgrid.Rows(dgrid.Rows.Count - 1).Cells(0)
+            Dim diff As DataSet = DS.GetChanges
+            Dim newrow As DataRow = diff.Tables(0).NewRow()
+            chkfiled(0) = "repositoryNo"
+            CondFileds(0) = "repositoryNo"
+            For Each dr As DataRow In diff.Tables(0).Rows
+                For i = 0 To diff.Tables(0).Columns.Count - 1
+                    newrow(i) = dr(i)
+                    UpdateSet(i) = diff.Tables(0).Columns(i).ColumnName
+                Next
+                values(0) = dr(0)
+                chkval(0) = values(0)
+                saveIt("repositories", UpdateSet, newrow, CondFileds, values, 1, 2, chkfiled, chkval)
+            Next
+            MsgBox("تم حفظ البيانات", MsgBoxStyle.ApplicationModal + MsgBoxStyle.Information)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub deleteall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles deleteall.Click
+        Try
+            Dim x As Long = MsgBox("سيتم حذف كل المخازن!", MsgBoxStyle.YesNo, "worning")
+            If x = vbYes Then
+                deletion("repositories", Nothing, Nothing)
+                Disp()
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub refrech_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles refrech.Click
+        Disp()
+    End Sub
+
+    Private Sub exitFrom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles exitFrom.Click
+        Me.Close()
+    End Sub
+
+    Private Sub repositories_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Disp()
+    End Sub
+
+    Private Sub itemsLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles itemsLink.LinkClicked
+        items.MdiParent = main
+        items.Show()
+    End Sub
+
+    Private Sub catsLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles catsLink.LinkClicked
+        cats.MdiParent = main
+        cats.Show()
+    End Sub
+
+    Private Sub iBillLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles iBillLink.LinkClicked
+        importBill.MdiParent = main
+        importBill.Show()
+    End Sub
+
+    Private Sub tBillLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles tBillLink.LinkClicked
+        tBills.MdiParent = main
+        tBills.Show()
+    End Sub
+End Class
