@@ -12,10 +12,10 @@ Module currency
             cmd2.CommandText = "select inPounds from currency where currencyName=@curr"
             cmd2.Parameters.AddWithValue("@curr", If(currTo, ""))
             Open_Con()
-            If Not IsDBNull(cmd.ExecuteScalar) And Not IsDBNull(cmd2.ExecuteScalar) Then
+            If IsNumeric(cmd.ExecuteScalar) And IsNumeric(cmd2.ExecuteScalar) Then
                 Dim rate1 As Double = cmd.ExecuteScalar
                 Dim rate2 As Double = cmd2.ExecuteScalar
-                MoneyAftrConv = money * (Math.Round(rate1 / rate2, 3))
+                MoneyAftrConv = Math.Round(money * rate1 / rate2, 3)
 
             Else
                 MsgBox("not found")

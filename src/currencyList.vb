@@ -177,9 +177,10 @@ Public Class currencyList
         Dim condition As Boolean
         CListDT.Rows.Clear()
 
-        ' Skips the grid's empty new-row placeholder so it is not printed.
+        ' Skips the grid's empty new-row placeholder so it is not printed, and the unbound empty row
+        ' Mono's grid keeps from binding to the DataSet before its DataMember.
         For Each workS In dgrid.Rows
-            condition = workS.IsNewRow
+            condition = workS.IsNewRow Or workS.DataBoundItem Is Nothing
             If condition Then
             Else
                 rowcl = CListDT.NewRow

@@ -1,5 +1,7 @@
 Public Class importers
-    Dim dtab As New DataTable
+    ' Bound through a DataSet as cats.vb binds it: Mono's grid adds blank rows to a DataTable bound
+    ' directly while it is empty.
+    Dim DS As New DataSet
     Private Sub importers_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         cotrolsfill.fillcombo("icompanyName", "importCompanies", Me.icompanyName, "", "", "", "", "", "", "", "", "", "")
         Disp()
@@ -11,13 +13,10 @@ Public Class importers
         cmd1.Connection = Con
         Try
             Dim compNo As Integer = Val(findnum("icompanyNo", "importCompanies", "icompanyName", Me.icompanyName.Text, "", "", "", "", "", "", "", ""))
-            For Each row As DataGridViewRow In dgrid.Rows
-                If row.IsNewRow Then
-                    Continue For
-                End If
+            For Each row As DataRow In DS.Tables(0).Select()
                 cmd1.Parameters.Clear()
-                cmd1.Parameters.AddWithValue("@importerNo", row.Cells(0).Value)
-                cmd1.Parameters.AddWithValue("@importerName", Convert.ToString(row.Cells(1).Value))
+                cmd1.Parameters.AddWithValue("@importerNo", row(0))
+                cmd1.Parameters.AddWithValue("@importerName", Convert.ToString(row(1)))
                 cmd1.Parameters.AddWithValue("@icompanyNo", compNo)
                 ' Company number plus importer number identify a row, as items.vb keys an item.
                 cmd1.CommandText = "select count(*) from importers where icompanyNo=@icompanyNo and importerNo=@importerNo"
@@ -40,12 +39,14 @@ Public Class importers
     ''' </summary>
     Private Sub Disp()
         Try
-            dtab.Clear()
+            DS = New DataSet
+            dgrid.DataSource = Nothing
             If Me.icompanyName.Text <> "" Then
                 Dim da As New SqlClient.SqlDataAdapter("select importerNo, importerName from importers where icompanyNo=@icompanyNo", Con)
                 da.SelectCommand.Parameters.AddWithValue("@icompanyNo", Val(findnum("icompanyNo", "importCompanies", "icompanyName", Me.icompanyName.Text, "", "", "", "", "", "", "", "")))
-                da.Fill(dtab)
-                dgrid.DataSource = dtab
+                da.Fill(DS, "importers")
+                dgrid.DataSource = DS
+                dgrid.DataMember = "importers"
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -1,5 +1,7 @@
 Public Class incomeItems
-    Dim dtab As New DataTable
+    ' Bound through a DataSet as cats.vb binds it: Mono's grid adds blank rows to a DataTable bound
+    ' directly while it is empty.
+    Dim DS As New DataSet
     Private Sub incomeItems_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         cotrolsfill.fillcombo("catName", "category", Me.catName, "", "", "", "", "", "", "", "", "", "")
         Disp()
@@ -11,13 +13,10 @@ Public Class incomeItems
         cmd1.Connection = Con
         Try
             Dim compNo As Integer = Val(findnum("catNo", "category", "catName", Me.catName.Text, "", "", "", "", "", "", "", ""))
-            For Each row As DataGridViewRow In dgrid.Rows
-                If row.IsNewRow Then
-                    Continue For
-                End If
+            For Each row As DataRow In DS.Tables(0).Select()
                 cmd1.Parameters.Clear()
-                cmd1.Parameters.AddWithValue("@purItemNo", row.Cells(0).Value)
-                cmd1.Parameters.AddWithValue("@purItemName", Convert.ToString(row.Cells(1).Value))
+                cmd1.Parameters.AddWithValue("@purItemNo", row(0))
+                cmd1.Parameters.AddWithValue("@purItemName", Convert.ToString(row(1)))
                 cmd1.Parameters.AddWithValue("@catNo", compNo)
                 ' Category number plus item number identify a row, as items.vb keys an item.
                 cmd1.CommandText = "select count(*) from spentItems where catNo=@catNo and purItemNo=@purItemNo"
@@ -40,12 +39,14 @@ Public Class incomeItems
     ''' </summary>
     Private Sub Disp()
         Try
-            dtab.Clear()
+            DS = New DataSet
+            dgrid.DataSource = Nothing
             If Me.catName.Text <> "" Then
                 Dim da As New SqlClient.SqlDataAdapter("select purItemNo, purItemName from spentItems where catNo=@catNo", Con)
                 da.SelectCommand.Parameters.AddWithValue("@catNo", Val(findnum("catNo", "category", "catName", Me.catName.Text, "", "", "", "", "", "", "", "")))
-                da.Fill(dtab)
-                dgrid.DataSource = dtab
+                da.Fill(DS, "spentItems")
+                dgrid.DataSource = DS
+                dgrid.DataMember = "spentItems"
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
