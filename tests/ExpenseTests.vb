@@ -10,6 +10,8 @@ Public Class ExpenseTests
 
     <Fact>
     Sub InvoiceIsSavedAndSavedAgainAfterAChange()
+        ' The only category, so the screen opens on it; it is taken away again for the other tests.
+        Table("delete from category")
         Table("insert into category values(3,@p0)", "كهرباء")
         Table("insert into spentItems values(1,@p0,3),(2,@p1,3)", "فاتورة الكهرباء", "صيانة")
         Dim f = VeldaVik.My.MyProject.Forms.invoices
@@ -32,6 +34,7 @@ Public Class ExpenseTests
                         f.saveInvoice.PerformClick()
                     End Sub)
         f.Close()
+        Table("delete from category")
         Assert.Equal({"تم الحفظ", "تم الحفظ"}, m)
         Assert.Equal("200,120,80", first)
         Assert.Equal("300,120,180", Rows("select totalPrice,payedMoney,remainMoney from invoice where invoiceNo=@p0", no))
