@@ -62,7 +62,8 @@ Public Class JobDepet
         End Try
     End Sub
     ''' <summary>
-    ''' Insert-or-update keyed on jobNo, rankNo and loanNo.
+    ''' Insert-or-update keyed on jobNo, rankNo and loanNo. An empty amount is stored as 0, since
+    ''' prepareSalary adds the amounts up.
     ''' </summary>
     Private Sub saveLine(ByVal JNo As String, ByVal RNo As String, ByVal No As Integer, ByVal Name As Object, ByVal Amount As Object)
         Dim c1 As New SqlClient.SqlCommand("select count(*) from Loans where jobNo=@jobNo and rankNo=@rankNo and loanNo=@no", connect.Con)
@@ -76,7 +77,7 @@ Public Class JobDepet
         c2.Parameters.AddWithValue("@rankNo", RNo)
         c2.Parameters.AddWithValue("@no", No)
         c2.Parameters.AddWithValue("@name", Name)
-        c2.Parameters.AddWithValue("@amount", Amount)
+        c2.Parameters.AddWithValue("@amount", If(IsDBNull(Amount), 0, Amount))
         c2.ExecuteNonQuery()
         connect.Close_Con()
     End Sub

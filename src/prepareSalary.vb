@@ -355,14 +355,14 @@ Public Class prepareSalary
             ' line is not written as an item.
             If row.IsNewRow OrElse IsNothing(row.Cells(0).Value) OrElse IsDBNull(row.Cells(0).Value) Then Continue For
             ' Cells(0) is the item name and Cells(1) is the amount, following the column order set
-            ' in the designer.
-            CrRow(row.Cells(0).Value, row.Cells(1).Value, "Credit", "alawaNo")
+            ' in the designer. An emptied amount is saved as 0.
+            CrRow(row.Cells(0).Value, If(IsDBNull(row.Cells(1).Value), 0, row.Cells(1).Value), "Credit", "alawaNo")
         Next
     End Sub
     Private Sub savedepets()
         For Each row As DataGridViewRow In LDGV.Rows
             If row.IsNewRow OrElse IsNothing(row.Cells(0).Value) OrElse IsDBNull(row.Cells(0).Value) Then Continue For
-            CrRow(row.Cells(0).Value, row.Cells(1).Value, "Depet", "DepetNo")
+            CrRow(row.Cells(0).Value, If(IsDBNull(row.Cells(1).Value), 0, row.Cells(1).Value), "Depet", "DepetNo")
         Next
     End Sub
     ''' <summary>

@@ -97,10 +97,10 @@ Public Class SalaryTests
     Sub JobAlawaSavesAnAllowance()
         JobWithRanks(30, "كاتب")
         Dim f = VeldaVik.My.MyProject.Forms.JobAlawa
-        Dim m = SaveRows(f, "كاتب", "أول", {1, "بدل سكن", 500})
+        Dim m = SaveRows(f, "كاتب", "أول", {1, "بدل سكن", 500}, {2, "بدل نقل", DBNull.Value})
         f.Close()
         Assert.Equal({"تم حفظ التعديلات"}, m)
-        Assert.Equal("500", Shown(f.dgrid, 2))
+        Assert.Equal("500,0", Shown(f.dgrid, 2))
         Assert.Equal("بدل سكن", Scalar("select alawaName from Alawat where jobNo=30 and rankNo=1 and alawaNo=1"))
     End Sub
 
@@ -154,6 +154,19 @@ Public Class SalaryTests
         Assert.Equal("سلفية:100", Lines(f.LDGV))
         Assert.Equal(700.0, Scalar("select sum(salary) from Credit where staffNo=9 and Syear=@p0 and Smonth=@p1", Today.Year, Today.Month))
         Assert.Equal(100.0, Scalar("select salary from Depet where staffNo=9 and jobNo=40 and DepetNo=1 and Smonth=@p0", Today.Month))
+    End Sub
+
+    <Fact>
+    Sub PrepareSalarySavesAnEmptiedAmountAsZero()
+        Employee(42, "عامل", 12)
+        Dim f = VeldaVik.My.MyProject.Forms.prepareSalary
+        Salary(Today, "عامل", "DefValues")
+        CType(f.AlawaDG.DataSource, DataView)(1)(1) = DBNull.Value
+        Dim m = Run(Sub() f.Sava.PerformClick())
+        f.Close()
+        Assert.Equal({"تم حفظ البيانات"}, m)
+        Assert.Equal(500.0, Scalar("select sum(salary) from Credit where staffNo=12"))
+        Assert.Equal(2L, Scalar("select count(*) from Credit where staffNo=12"))
     End Sub
 
     <Fact>
