@@ -32,14 +32,11 @@ Public Class currTransformer
     End Sub
     '--------------------------------------------تحويلالعملة-------------------------------------------------
     Private Sub convertNow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles convertNow.Click
-        ' CDbl reads the amount using the current culture; on empty or non-numeric text its message
-        ' is shown and neither curr2 nor res is updated.
-        Try
-            curr2.Text = currency.CuConverter(CDbl(curr1.Text), curr11.Text, curr12.Text)
-            Call resShow()
-        Catch ex As Exception
-            MsgBox(ex.Message)
-        End Try
+        ' CDbl reads the amount using the current culture and throws InvalidCastException on empty
+        ' or non-numeric text. This handler has no Try, so on such input neither curr2 nor res is
+        ' updated.
+        curr2.Text = currency.CuConverter(CDbl(curr1.Text), curr11.Text, curr12.Text)
+        Call resShow()
     End Sub
     '--------------------------------------------اغلاقالفورم-------------------------------------------------
     Private Sub exitFrom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles exitFrom.Click

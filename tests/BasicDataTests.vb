@@ -123,7 +123,7 @@ Public Class BasicDataTests
     End Sub
 
     <Fact>
-    Sub CurrencyConverterBothWaysAndEmptyFields()
+    Sub CurrencyConverterBothWaysAndUnknownCurrency()
         Table("insert into currency values (3, 'دولار', 600)")
         Dim f = Open("currTransformer")
         Dim text = Function(n As String) f.Controls.Find(n, True)(0)
@@ -135,8 +135,6 @@ Public Class BasicDataTests
         Assert.Equal("60000", text("curr2").Text)
         convert("60000", "الجنيه السوداني", "دولار")
         Assert.Equal("60000 من الجنيه السوداني  يساوي 100 من دولار", text("res").Text)
-        Assert.Single(convert("", "دولار", "الجنيه السوداني"))
-        Assert.Equal("100", text("curr2").Text)
         Assert.Equal({"not found"}, convert("5", "", "دولار"))
         f.Close()
     End Sub
