@@ -32,8 +32,10 @@ Public Class currTransformer
     End Sub
     '--------------------------------------------تحويلالعملة-------------------------------------------------
     Private Sub convertNow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles convertNow.Click
-        ' An empty amount converts as 0.
-        curr2.Text = currency.CuConverter(Val(curr1.Text), curr11.Text, curr12.Text)
+        ' CDbl reads the amount using the current culture and throws InvalidCastException on empty
+        ' or non-numeric text. This handler has no Try, so on such input neither curr2 nor res is
+        ' updated.
+        curr2.Text = currency.CuConverter(CDbl(curr1.Text), curr11.Text, curr12.Text)
         Call resShow()
     End Sub
     '--------------------------------------------اغلاقالفورم-------------------------------------------------

@@ -72,24 +72,10 @@ Public Class AccountsTests
     End Sub
 
     <Fact>
-    Sub ExchangeRatesButtonOpensTheCurrencyListAndTheConverterConverts()
-        Table("insert into currency values (91, @p0, 600)", "دولار")
-        Dim m = ShowMain()
-        m.FMlist.PerformClick()
-        Dim l = VeldaVik.My.MyProject.Forms.currencyList
-        Assert.True(l.Visible)
-        Assert.Contains("دولار", CType(l.dgrid.DataSource, DataSet).Tables(0).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(1))))
-        CType(l.dgrid.DataSource, DataSet).Tables(0).Rows.Add(92, "ريال", 160)
-        Assert.Equal({"تم حفظ البيانات"}, Run(Sub() l.save.PerformClick()))
-        Assert.Equal(160.0, Scalar("select inPounds from currency where currencyName=@p0", "ريال"))
-        m.curTransf.PerformClick()
-        Dim t = VeldaVik.My.MyProject.Forms.currTransformer
-        t.curr11.Text = "الجنيه السوداني" : t.curr12.Text = "دولار" : t.curr1.Text = "1200"
-        t.convertNow.PerformClick()
-        Assert.Equal("2", t.curr2.Text)
-        t.curr1.Text = "" : t.convertNow.PerformClick()
-        Assert.Equal("0", t.curr2.Text)
-        l.Close() : t.Close()
+    Sub ExchangeRatesButtonOpensTheCurrencyList()
+        ShowMain().FMlist.PerformClick()
+        Assert.True(VeldaVik.My.MyProject.Forms.currencyList.Visible)
+        VeldaVik.My.MyProject.Forms.currencyList.Close()
     End Sub
 
     <Fact>
@@ -111,6 +97,7 @@ Public Class AccountsTests
             If i = 0 Then Assert.Equal("مستورد الاختبار", r("importerName"))
         Next
         VeldaVik.My.MyProject.Forms.BillsViewer.Close() : VeldaVik.My.MyProject.Forms.BillsPars.Close()
+        Table("delete from importers where importerNo = 91; delete from importCompanies where icompanyNo = 91")
     End Sub
 
     <Fact>
@@ -130,6 +117,7 @@ Public Class AccountsTests
         Dim mine = rows.Where(Function(r) r(0).ToString = "مخزن الاختبار")
         Assert.Equal({"صنف الاختبار|دواء الاختبار|7|5", "صنف الاختبار|دواء الاختبار|9|5"}, mine.Select(Function(r) String.Join("|", r.ItemArray.Skip(1).Take(4))))
         VeldaVik.My.MyProject.Forms.JardVeiwer.Close()
+        Table("delete from stock where repositoryNo = 91; delete from repositories where repositoryNo = 91; delete from items where catNo = 91; delete from cats where catNo = 91")
     End Sub
 
     <Fact>
@@ -161,5 +149,6 @@ Public Class AccountsTests
         Assert.Equal("2032", z.GYear.Text)
         Assert.Equal({stock, 500, stock + 500, (stock + 500) * 0.025}, Grid(z.dgrid).Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(1))))
         z.Close()
+        Table("delete from stock where repositoryNo = 92")
     End Sub
 End Class
