@@ -2,9 +2,6 @@
 ' so that main compiles. The issue that writes a form deletes its line here.
 
 ' Security
-Public Class NewUser : Inherits Form : End Class
-Public Class DeleteUser : Inherits Form : End Class
-Public Class Privilege : Inherits Form : End Class
 
 ' Basic data
 Public Class repositories : Inherits Form : End Class
