@@ -10,7 +10,7 @@ Public Class backup
     Sub blank(ByVal str As String)
         If str = "backup" Then
             Dim dbname As String
-            connect.Con.Open()
+            Open_Con()
             ' Strips slashes from the culture-formatted date and keeps its first nine characters
             ' for the file name.
             dbname = Replace(Date.Today.ToString, "/", "").Remove(9)
@@ -19,7 +19,7 @@ Public Class backup
             Dim path As String = SaveFileDialog1.FileName
             ' Doubling ] and ' escapes the path inside a bracketed name and inside a quoted T-SQL
             ' literal.
-            Dim sd As String = "backup database [" & Application.StartupPath.Replace("]", "]]") & "\zakat.mdf] TO DISK = '" & path.Replace("'", "''") & "'"
+            Dim sd As String = "backup database [" & IO.Directory.GetCurrentDirectory.Replace("]", "]]") & "\pharma.mdf] TO DISK = '" & path.Replace("'", "''") & "'"
             query(sd)
             ' query catches its own errors, so this Close runs even when the backup fails.
             connect.Con.Close()

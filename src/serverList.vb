@@ -46,7 +46,6 @@ Public Class serverList
     Private Sub upServerName()
 
         systemVariables.serverInstanceName = cmbServers.Text()
-        systemVariables.prepareConnection()
         ' The path follows the current working directory, not the program folder. Only the first
         ' line is replaced and the rest are written back, so the file must already exist with at
         ' least one line.
@@ -54,6 +53,7 @@ Public Class serverList
         Dim strSourceData() As String = System.IO.File.ReadAllLines(filePath)
         strSourceData(0) = cmbServers.Text
         System.IO.File.WriteAllLines(System.IO.Directory.GetCurrentDirectory & "\serverName.txt", strSourceData)
+        systemVariables.prepareConnection()
 
     End Sub
 
