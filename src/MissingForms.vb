@@ -4,19 +4,8 @@
 ' Security
 
 ' Basic data
-Public Class repositories : Inherits Form : End Class
-Public Class clients : Inherits Form : End Class
-Public Class parUnits : Inherits Form : End Class
-Public Class importComps : Inherits Form : End Class
-Public Class importers : Inherits Form : End Class
-Public Class spent : Inherits Form : End Class
-Public Class incomeItems : Inherits Form : End Class
 
 ' Salaries
-Public Class staff : Inherits Form : End Class
-Public Class JobRanks : Inherits Form : End Class
-Public Class JobAlawa : Inherits Form : End Class
-Public Class JobDepet : Inherits Form : End Class
 
 ' Accounts and reports
 Public Class cashDisk : Inherits Form : End Class
