@@ -219,7 +219,8 @@ Public Class SalesTests
     <Fact>
     Sub GoodsNearExpiryComeNearestFirst()
         Table("insert into stock values (2,1,1,'2026-12-31',5,10,1,4,10,'111',100)")
-        Dim f = VeldaVik.My.MyProject.Forms.itemsValidation
+        ' A new form: security.secur may have opened the default one after another test's login.
+        Dim f As New itemsValidation
         Run(Sub() f.Show())
         Dim rows = CType(f.itemsGV.DataSource, DataTable).Rows
         Assert.Equal({"مخزن ب", "أدوية", "بنادول", "12/31/2026", "4"}, rows(0).ItemArray.Select(Function(v) If(TypeOf v Is Date, CDate(v).ToString("MM/dd/yyyy"), CStr(v))))
