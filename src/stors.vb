@@ -440,8 +440,9 @@ Public Class stors
             Open_Con()
 
             If cmdC.ExecuteScalar() = 0 Then
-                ' The insert names the nine columns it fills; ExpireDate and barcode stay empty.
-                cmdC.CommandText = "insert into stock (repositoryNo,catNo,itemNo,purchasePrice,totalPrice,singleSalePrice,unNo,quantity,demandBoundery) values(" & dr1(0) & "," & dr1(1) & "," & dr1(2) & "," & dr1(3) & "," & dr1(5) & "," & dr1(4) & "," & dr1(6) & "," & dr1(7) & "," & dr1(8) & ")"
+                ' The insert names the columns it fills; the expiry date and barcode, which sales look
+                ' up, are the item's own in stock.
+                cmdC.CommandText = "insert into stock (repositoryNo,catNo,itemNo,purchasePrice,totalPrice,singleSalePrice,unNo,quantity,demandBoundery,ExpireDate,barcode) values(" & dr1(0) & "," & dr1(1) & "," & dr1(2) & "," & dr1(3) & "," & dr1(5) & "," & dr1(4) & "," & dr1(6) & "," & dr1(7) & "," & dr1(8) & ",(select min(ExpireDate) from stock where catNo=" & dr1(1) & " and itemNo=" & dr1(2) & "),(select min(barcode) from stock where catNo=" & dr1(1) & " and itemNo=" & dr1(2) & "))"
                 cmdC.ExecuteNonQuery()
             Else
                 updateStock(dr1)

@@ -185,6 +185,7 @@ Public Class SalesTests
         Assert.Equal(2, Q("select amount from TPermissionDetails"))
         Run(Sub() f.transNow.PerformClick(), DialogResult.Yes)
         Assert.Equal({8, 2}, Table("select quantity from stock order by repositoryNo").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
+        Assert.Equal(#1/1/2027#, Q("select ExpireDate from stock where repositoryNo=2 and barcode='111'"))
         f.Close()
     End Sub
 
