@@ -7,8 +7,8 @@ Public Class importBill
     Private UpdatedDT As New DataTable
     Private scbutton As New TextBox
     ''' <summary>
-    ''' Column order and names must match purDG's DataPropertyNames, because showInvoice fills these
-    ''' columns by position 0 to 7. Call it once only; adding an existing column name a second time
+    ''' Column order must match purDG's columns, because showInvoice adds these rows to the grid
+    ''' by position 0 to 7. Call it once only; adding an existing column name a second time
     ''' throws.
     ''' </summary>
     Private Sub iniDT()
@@ -35,7 +35,7 @@ Public Class importBill
         Call cotrolsfill.DgridCombo("unName", "purUnits", purDG.Columns(2))
         Call genNewNumber()
         ' Lock images: 68 for a new bill, 67 for a saved or unlocked one, 66 for a locked one.
-        theLock.BackgroundImage = Image.FromFile(System.IO.Directory.GetCurrentDirectory & "\68.png")
+        theLock.BackgroundImage = My.Resources._68
         theLock.BackgroundImageLayout = ImageLayout.Stretch
     End Sub
 
@@ -153,7 +153,6 @@ Public Class importBill
                 getunit = cotrolsfill.findname("unName", "purUnits", "unNo", itemdt.Rows(0).Item(1))
                 ' Values go in purDG column order: name, barcode, unit, amount, expiry, price,
                 ' total, catNo. A new line starts at quantity 1, today's expiry and price 0.
-                ' Rows.Add needs purDG to have no DataSource, and showInvoice sets one.
                 purDG.Rows.Add(itemdt.Rows(0).Item(0), itemdt.Rows(0).Item(2), getunit, 1, Today.Date, 0, 0, catN)
                 toto.Text = getTotal()
                 payed.Text = toto.Text
@@ -218,7 +217,7 @@ Public Class importBill
             ' saveiBill reports its own errors and does not throw, so the lock image and blocking
             ' below change even when nothing was saved.
             Call saveiBill(transNum.Text)
-            theLock.BackgroundImage = Image.FromFile(System.IO.Directory.GetCurrentDirectory & "\67.png")
+            theLock.BackgroundImage = My.Resources._67
             ' Pricing is offered only after a save; every add or edit disables blocking again.
             blocking.Enabled = True
             blocking.CheckState = CheckState.Unchecked
@@ -386,11 +385,11 @@ Public Class importBill
         Call showInvoice(transNum.Text)
         If checkIfLocked(transNum.Text) = True Then
             Call lockItems()
-            theLock.BackgroundImage = Image.FromFile(System.IO.Directory.GetCurrentDirectory & "\66.png")
+            theLock.BackgroundImage = My.Resources._66
             theLock.BackgroundImageLayout = ImageLayout.Stretch
         Else
             Call unlockItems()
-            theLock.BackgroundImage = Image.FromFile(System.IO.Directory.GetCurrentDirectory & "\67.png")
+            theLock.BackgroundImage = My.Resources._67
             theLock.BackgroundImageLayout = ImageLayout.Stretch
         End If
     End Sub
@@ -431,8 +430,9 @@ Public Class importBill
                 'Add the new row to your new Table
                 UpdatedDT.Rows.Add(newRow)
             Next
-            'Go with your datasource
-            purDG.DataSource = UpdatedDT
+            ' The lines go into the grid as unbound rows, so lines can still be added with Rows.Add.
+            purDG.Rows.Clear()
+            For Each rs In UpdatedDT.Rows : purDG.Rows.Add(rs.ItemArray) : Next
 
             Dim sqlmast As String = "select * from importBills where ibillNo=@ibillNum"
             Dim sqlmastapt As New SqlDataAdapter(sqlmast, Con)
@@ -556,7 +556,7 @@ Public Class importBill
         systemVariables.Pcurrncy = currName.Text
         pricing.ShowDialog()
         Call lockItems()
-        theLock.BackgroundImage = Image.FromFile(System.IO.Directory.GetCurrentDirectory & "\66.png")
+        theLock.BackgroundImage = My.Resources._66
         theLock.BackgroundImageLayout = ImageLayout.Stretch
     End Sub
 
@@ -565,6 +565,9 @@ Public Class importBill
     ''' and paid is reset to the full total.
     ''' </summary>
     Private Sub purDG_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles purDG.CellValueChanged
+        ' The line total set below raises this event again (Mono raises it even for an equal
+        ' value), so a change of the read-only total column itself ends here.
+        If e.ColumnIndex = 6 Then Exit Sub
         Try
             purDG.CurrentRow.Cells(6).Value = purDG.CurrentRow.Cells(3).Value * purDG.CurrentRow.Cells(5).Value
             toto.Text = getTotal()
@@ -582,7 +585,7 @@ Public Class importBill
 
     Private Sub newBill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles newBill.Click
         Call genNewNumber()
-        theLock.BackgroundImage = Image.FromFile(System.IO.Directory.GetCurrentDirectory & "\68.png")
+        theLock.BackgroundImage = My.Resources._68
         theLock.BackgroundImageLayout = ImageLayout.Stretch
         Call unlockItems()
     End Sub
@@ -593,8 +596,6 @@ Public Class importBill
             ' Parts are joined without zero padding, so different moments can give the same
             ' number. For example, month 1 day 12 and month 11 day 2 both produce "112".
             transNum.Text = CStr(Today.Year) & CStr(Today.Month) & CStr(Today.Day) & CStr(Now.Hour) & CStr(Now.Minute) & CStr(Now.Second)
-            ' Rows.Clear throws while purDG is bound to UpdatedDT, and the catch then empties
-            ' UpdatedDT instead.
             purDG.Rows.Clear()
         Catch ex As Exception
             UpdatedDT.Clear()

@@ -94,6 +94,8 @@ Public Class pricing
                 ' Commits the cell being typed in, and moving the current cell to another row
                 ' commits that row's edit to the bound table before the grid is read.
                 purDG.EndEdit()
+                ' Under Mono moving the current cell does not commit the bound row's edit.
+                BindingContext(purDG.DataSource).EndCurrentEdit()
                 purDG.CurrentCell = purDG.Rows(purDG.Rows.Count - 1).Cells(0)
                 ' PriceAndCommit shows its own errors and does not rethrow, so the invoice is
                 ' blocked whenever the user confirms.
@@ -125,10 +127,10 @@ Public Class pricing
             dt.Columns.Add("demandBoundery", GetType(Integer))
             dt.Columns.Add("barcode", GetType(String))
             dt.Columns.Add("totalPrice", GetType(Double))
-            ' Grid cells are addressed by their position in the grid's column collection, so
-            ' reordering columns in the designer changes which value each index reads.
+            ' Grid cells are read by column name, because the grid's column order differs from the
+            ' order of the table showBill binds to it.
             For Each row As DataGridViewRow In purDG.Rows
-                If IsDBNull(row.Cells(0).Value) = True Then
+                If row.IsNewRow OrElse IsDBNull(row.Cells(0).Value) = True Then
                     Continue For
                 End If
                 Dim dr As DataRow = dt.NewRow
@@ -142,15 +144,15 @@ Public Class pricing
                 ' Stock rows are keyed with today's date as ExpireDate, so the same item stocked
                 ' on another day gets its own stock row instead of adding to an existing one.
                 dr(3) = Today
-                dr(4) = row.Cells(5).Value
+                dr(4) = row.Cells("price").Value
 
-                dr(5) = row.Cells(7).Value
+                dr(5) = row.Cells("Column1").Value
                 dr(6) = findnum("unNo", "purUnits", "unName", row.Cells(2).Value, "", "", "", "", "", "", "", "")
-                dr(7) = row.Cells(8).Value
+                dr(7) = row.Cells("amount").Value
                 ' Every new stock row gets a fixed demandBoundery of 10.
                 dr(8) = 10
                 dr(9) = row.Cells(3).Value
-                dr(10) = row.Cells(4).Value
+                dr(10) = row.Cells("totalPrice").Value
                 commitItem(dr)
 
             Next
@@ -311,7 +313,7 @@ Public Class pricing
             Label2.Visible = True
             Label3.Visible = True
             For Each row As DataGridViewRow In purDG.Rows
-                row.Cells(7).Value = row.Cells(6).Value
+                row.Cells("Column1").Value = row.Cells("oldPrice").Value
             Next
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -328,7 +330,7 @@ Public Class pricing
             Label2.Visible = True
             Label3.Visible = True
             For Each row As DataGridViewRow In purDG.Rows
-                row.Cells(7).Value = row.Cells(6).Value * Val(PFactor.Text)
+                row.Cells("Column1").Value = row.Cells("oldPrice").Value * Val(PFactor.Text)
             Next
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -341,7 +343,7 @@ Public Class pricing
             For Each row As DataGridViewRow In purDG.Rows
                 ' Val reads only the leading number, with '.' as the decimal point whatever the
                 ' culture; empty or non-numeric text gives 0, which zeroes every row.
-                row.Cells(7).Value = row.Cells(5).Value * Val(PFactor.Text)
+                row.Cells("Column1").Value = row.Cells("price").Value * Val(PFactor.Text)
             Next
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -363,7 +365,7 @@ Public Class pricing
 
             For Each row As DataGridViewRow In purDG.Rows
                 ' E.g. a factor of 1.25 on a value of 8 gives 10.
-                row.Cells(4).Value = row.Cells(5).Value * Val(Jumla.Text)
+                row.Cells("totalPrice").Value = row.Cells("price").Value * Val(Jumla.Text)
             Next
         Catch ex As Exception
             MsgBox(ex.Message)

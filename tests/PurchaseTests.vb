@@ -1,0 +1,114 @@
+' Purchases: bills, management, returns, pricing into stock, prices and the suppliers' accounts.
+Imports System.Reflection
+
+Public Class PurchaseTests
+    Sub New()
+        PrepareHere()
+        Scalar("delete from cats; delete from items; delete from importCompanies; delete from importers; delete from repositories; delete from importBills; delete from ibillDetails; delete from importBillsBack; delete from stock")
+        Scalar("insert into cats values (1, N'مسكنات'); insert into items values (1, 1, N'بنادول', 1, '111'), (1, 2, N'فيفادول', 1, '222'), (1, 3, N'ريفانين', 1, '333')")
+        Scalar("insert into importCompanies values (1, N'شركة النيل'); insert into importers values (1, N'أحمد', 1), (2, N'علي', 1); insert into repositories values (1, N'المخزن')")
+    End Sub
+
+    Private Shared Sub Bill(ByVal no As String, ByVal importer As Integer, ByVal total As Double, ByVal payed As Double, ByVal ParamArray lines()() As Object)
+        Scalar("insert into importBills values (@p0, 1, @p1, @p2, @p3, @p4, '2026-12-01', N'الجنيه السوداني', '', 1, 0)", no, importer, total, payed, total - payed)
+        For Each l In lines
+            Scalar("insert into ibillDetails values (@p0, 1, @p1, @p2, 1, '2027-06-30', @p3, @p4, 0, '')", no, l(0), l(1), l(2), l(1) * l(2))
+        Next
+    End Sub
+
+    ''' <summary>Runs act on the first shown form of type T once a modal loop shows it.</summary>
+    Private Shared Sub OnDialog(Of T As Form)(ByVal act As Action(Of T))
+        Dim tm As New Timer With {.Interval = 100}
+        AddHandler tm.Tick, Sub()
+                                Dim d = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
+                                If d IsNot Nothing Then tm.Stop() : act(d)
+                            End Sub
+        tm.Start()
+    End Sub
+
+    ''' <summary>Types text into a grid cell as a user does: edit, type, end the edit.</summary>
+    Private Shared Sub Type(ByVal dg As DataGridView, ByVal row As Integer, ByVal col As String, ByVal text As String)
+        dg.CurrentCell = dg.Rows(row).Cells(col)
+        dg.BeginEdit(True)
+        dg.EditingControl.Text = text
+        dg.EndEdit()
+    End Sub
+
+    Private Shared Sub Invoke(ByVal f As Object, ByVal name As String, ByVal ParamArray args() As Object)
+        f.GetType.GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, args)
+    End Sub
+
+    Private Shared Function Lines(ByVal dg As DataGridView, ByVal ParamArray cols() As Integer) As String()
+        Return dg.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) String.Join(" ", cols.Select(Function(c) r.Cells(c).Value))).ToArray()
+    End Function
+
+    <Fact>
+    Sub ASavedBillReadsBackWithItsLinesAndIsDeleted()
+        Dim f = VeldaVik.My.MyProject.Forms.importBill
+        f.Show()
+        f.icomps.Text = "شركة النيل" : f.impos.Text = "أحمد"
+        f.srch.Text = "ب" : f.srch.Text = ""
+        f.transNum.Text = "P1"
+        Dim add = Sub(r As Integer)
+                      f.CDGV.CurrentCell = f.CDGV.Rows(r).Cells(0)
+                      f.addIt.PerformClick()
+                  End Sub
+        Dim shown = Run(Sub()
+                            add(0) : add(1) : add(1)
+                            f.purDG.CurrentCell = f.purDG.Rows(0).Cells(5)
+                            f.purDG.Rows(0).Cells(5).Value = 2.5
+                            f.saveBill.PerformClick()
+                            f.newBill.PerformClick()
+                            OnDialog(Of FindBill)(Sub(d)
+                                                      d.theName.Text = "شركة"
+                                                      d.InsertUnNo.PerformClick()
+                                                  End Sub)
+                            f.GenNumbers.PerformClick()
+                            f.disBill.PerformClick()
+                        End Sub)
+        Assert.Equal({"تم الحفظ"}, shown)
+        Assert.Equal("P1", f.transNum.Text)
+        Assert.Equal({"بنادول 1 2.5 2.5", "فيفادول 2 0 0"}, Lines(f.purDG, 0, 3, 5, 6))
+        Assert.Equal("أحمد", f.impos.Text)
+        Assert.Equal("2.5", f.toto.Text)
+        shown = Run(Sub()
+                        add(2)
+                        f.saveBill.PerformClick()
+                    End Sub)
+        Assert.Equal(3, Scalar("select count(*) from ibillDetails where ibillNo='P1'"))
+        shown = Run(Sub() f.delete.PerformClick(), DialogResult.Yes)
+        Assert.Equal({"هل تريد حذف هذه الفاتورة "}, shown)
+        Assert.Equal(0, Scalar("select count(*) from ibillDetails"))
+        Assert.Equal(0, Scalar("select count(*) from importBills"))
+        Assert.Empty(Lines(f.purDG, 0))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Sub PricingPutsQuantityAndPricesIntoStockAndLocksTheBill()
+        Bill("P2", 1, 10, 10, {1, 2.5, 4})
+        Dim f = VeldaVik.My.MyProject.Forms.importBill
+        f.Show()
+        f.transNum.Text = "P2"
+        Dim shown = Run(Sub()
+                            f.disBill.PerformClick()
+                            f.blocking.Checked = True
+                            f.repos.Text = "المخزن"
+                            OnDialog(Of pricing)(Sub(d)
+                                                     Type(d.purDG, 0, "Column1", "5")
+                                                     Type(d.purDG, 0, "totalPrice", "4.5")
+                                                     d.saveBill.PerformClick()
+                                                     d.Close()
+                                                 End Sub)
+                            f.submit.PerformClick()
+                        End Sub, DialogResult.Yes)
+        Assert.Equal(1, shown.Count)
+        Dim st = Table("select repositoryNo, catNo, itemNo, purchasePrice, singleSalePrice, unNo, quantity, barcode, totalPrice from stock").Rows
+        Assert.Equal(1, st.Count)
+        Assert.Equal(New Object() {1, 1, 1, 2.5, 5.0, 1, 4, "", 4.5}, st(0).ItemArray)
+        Assert.Equal(True, Scalar("select isblocked from importBills"))
+        f.disBill.PerformClick()
+        Assert.False(f.saveBill.Enabled Or f.addIt.Enabled Or f.delete.Enabled)
+        f.Close()
+    End Sub
+End Class
