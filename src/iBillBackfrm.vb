@@ -280,10 +280,10 @@ Public Class iBillBackfrm
         Try
             Dim cmd As New SqlClient.SqlCommand
             cmd.Connection = Con
-            ' Values go in by position: bill number, category, item, price, unit, amount, total,
-            ' then 0. The table's column order must match. The amount is always 1, so the total
-            ' equals the unit price.
-            cmd.CommandText = "insert into " & tabl & " values(@ibillNo," & cNo & _
+            ' The columns are named, because ibillDetails has more columns than importBillsBack
+            ' (expiry and barcode stay empty). The amount is always 1, so the total equals the
+            ' unit price.
+            cmd.CommandText = "insert into " & tabl & "(ibillNo,catNo,itemNo,itemPrice,unNo,amount,totalPrice,stocked) values(@ibillNo," & cNo & _
                               "," & iNo & "," & itemPrice & _
                               "," & unNo & "," & amnt & _
                               "," & totVal & ",0)"

@@ -106,6 +106,7 @@ Public Class ibillManagement
         Me.Close()
     End Sub
     Private Sub delete_Click(sender As System.Object, e As System.EventArgs) Handles delete.Click
+        DeliBill()
     End Sub
     ''' <summary>
     ''' Acts on the number in transNum, so the target is whatever invoice was last shown or typed.

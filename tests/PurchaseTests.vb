@@ -111,4 +111,49 @@ Public Class PurchaseTests
         Assert.False(f.saveBill.Enabled Or f.addIt.Enabled Or f.delete.Enabled)
         f.Close()
     End Sub
+
+    <Fact>
+    Sub ManagementListsShowsUnlocksAndDeletesBills()
+        Bill("P3", 1, 10, 4, {1, 2.5, 4})
+        Bill("P4", 2, 6, 6, {2, 3, 2})
+        Scalar("update importBills set isblocked=1")
+        Dim f = VeldaVik.My.MyProject.Forms.ibillManagement
+        f.Show()
+        Assert.Equal({"P3 شركة النيل", "P4 شركة النيل"}, Lines(f.dgrid2, 0, 1))
+        f.dgrid2.CurrentCell = f.dgrid2.Rows(1).Cells(0)
+        Invoke(f, "dgrid2_CellClick", Nothing, Nothing)
+        Assert.Equal({"فيفادول 2 3 6"}, Lines(f.ibillDG, 0, 1, 3, 4))
+        Assert.Equal("علي", f.imprtr.Text)
+        Run(Sub() f.unlockIt.PerformClick(), DialogResult.Yes)
+        Assert.Equal(False, Scalar("select isblocked from importBills where ibillNo='P4'"))
+        Assert.Equal(True, Scalar("select isblocked from importBills where ibillNo='P3'"))
+        Run(Sub() f.delete.PerformClick(), DialogResult.Yes)
+        Assert.Equal(0, Scalar("select count(*) from ibillDetails where ibillNo='P4'"))
+        Assert.Equal("P3", Scalar("select ibillNo from importBills"))
+        Assert.Empty(Lines(f.ibillDG, 0))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Sub AReturnMovesTheUnitsAndBack()
+        Bill("P5", 1, 5, 5, {1, 2.5, 2})
+        Dim f = VeldaVik.My.MyProject.Forms.iBillBackfrm
+        f.Show()
+        f.transNum.Text = "P5"
+        f.GenNumbers.PerformClick()
+        Dim amounts = Function() Table("select 'd', amount, totalPrice from ibillDetails union all select 'b', amount, totalPrice from importBillsBack").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)).ToArray()
+        Dim shown = Run(Sub()
+                            For i = 1 To 2
+                                f.ibillDG.CurrentCell = f.ibillDG.Rows(0).Cells(0)
+                                f.addButton.PerformClick()
+                            Next
+                        End Sub)
+        Assert.Equal({"b 2 5"}, amounts())
+        f.backGV.CurrentCell = f.backGV.Rows(0).Cells(0)
+        shown.AddRange(Run(Sub() f.remButton.PerformClick()))
+        Assert.Empty(shown)
+        Assert.Equal({"d 1 2.5", "b 1 2.5"}, amounts())
+        Assert.Equal({"2.5", "2.5", "0"}, {f.toto1.Text, f.BTotal.Text, f.NetVal.Text})
+        f.Close()
+    End Sub
 End Class
