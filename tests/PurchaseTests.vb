@@ -156,4 +156,37 @@ Public Class PurchaseTests
         Assert.Equal({"2.5", "2.5", "0"}, {f.toto1.Text, f.BTotal.Text, f.NetVal.Text})
         f.Close()
     End Sub
+
+    <Fact>
+    Sub PricesFiltersRePricesAndPrints()
+        Scalar("insert into currency values (2, N'دولار', 500)")
+        Scalar("insert into stock values (1, 1, 1, '2027-06-30', 2.5, 5, 1, 4, 10, '111', 4.5), (1, 1, 2, '2027-06-30', 2, 3, 1, 2, 10, '222', 2.8)")
+        currency.setDefaults()
+        Dim f = VeldaVik.My.MyProject.Forms.Prices
+        f.Show()
+        Assert.Equal({"بنادول 5 4.5", "فيفادول 3 2.8"}, Lines(f.purDG, 0, 3, 4))
+        f.cName.Text = "مسكنات"
+        f.iName.Text = "فيفادول"
+        f.currName.Text = "دولار"
+        Assert.Equal({"فيفادول 0.006 0.0056"}, Lines(f.purDG, 0, 3, 4))
+        Dim shown = Run(Sub()
+                            OnDialog(Of RePricing)(Sub(d)
+                                                       Dim r = d.purDG.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells(0).Value = "بنادول").Index
+                                                       Type(d.purDG, r, "Column1", "6")
+                                                       d.saveBill.PerformClick()
+                                                       d.Close()
+                                                   End Sub)
+                            f.rePrice.PerformClick()
+                        End Sub, DialogResult.Yes)
+        Assert.Equal("تم تعديل الاسعار", shown.Last)
+        Assert.Equal({6.0, 3.0}, Table("select singleSalePrice from stock order by itemNo").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+        Dim std = Console.Out, out As New IO.StringWriter
+        Console.SetOut(out)
+        OnDialog(Of showPrinters)(Sub(d) d.OK_Button.PerformClick())
+        f.PrCard.PerformClick()
+        Console.SetOut(std)
+        Assert.Contains("pricesRep.rpt", out.ToString)
+        Assert.Contains("دولار	فيفادول	مسكنات	6/30/2027 12:00:00 AM	0.006	0.0056", out.ToString)
+        f.Close()
+    End Sub
 End Class
