@@ -28,8 +28,6 @@ Public Class BillsPars : Inherits Form : End Class
 Public Class Zakat : Inherits Form : End Class
 
 ' Purchases
-Public Class SPimporter : Inherits Form : End Class
-Public Class AllImporters : Inherits Form : End Class
 
 ' Sales
 Public Class ClientAccounts : Inherits Form : End Class

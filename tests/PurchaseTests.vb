@@ -2,11 +2,18 @@
 Imports System.Reflection
 
 Public Class PurchaseTests
+    Implements IDisposable
+    Const Clean = "delete from cats; delete from items; delete from importCompanies; delete from importers; delete from repositories; delete from importBills; delete from ibillDetails; delete from importBillsBack; delete from stock; delete from currency where currencyNo>1"
+
     Sub New()
         PrepareHere()
-        Scalar("delete from cats; delete from items; delete from importCompanies; delete from importers; delete from repositories; delete from importBills; delete from ibillDetails; delete from importBillsBack; delete from stock")
+        Scalar(Clean)
         Scalar("insert into cats values (1, N'مسكنات'); insert into items values (1, 1, N'بنادول', 1, '111'), (1, 2, N'فيفادول', 1, '222'), (1, 3, N'ريفانين', 1, '333')")
         Scalar("insert into importCompanies values (1, N'شركة النيل'); insert into importers values (1, N'أحمد', 1), (2, N'علي', 1); insert into repositories values (1, N'المخزن')")
+    End Sub
+
+    Sub Dispose() Implements IDisposable.Dispose
+        Scalar(Clean)
     End Sub
 
     Private Shared Sub Bill(ByVal no As String, ByVal importer As Integer, ByVal total As Double, ByVal payed As Double, ByVal ParamArray lines()() As Object)
@@ -188,5 +195,26 @@ Public Class PurchaseTests
         Assert.Contains("pricesRep.rpt", out.ToString)
         Assert.Contains("دولار	فيفادول	مسكنات	6/30/2027 12:00:00 AM	0.006	0.0056", out.ToString)
         f.Close()
+    End Sub
+
+    <Fact>
+    Sub TheSupplierAccountsSumTheBills()
+        Bill("P6", 1, 10, 4, {1, 2.5, 4})
+        Bill("P7", 1, 6, 6, {2, 3, 2})
+        Bill("P8", 2, 9, 0, {3, 3, 3})
+        Scalar("insert into importBillsBack values ('P6', 1, 1, 2.5, 1, 1, 2.5, 0)")
+        Dim one = VeldaVik.My.MyProject.Forms.SPimporter
+        one.Show()
+        one.impos.Text = "علي"
+        Assert.Equal({"P8 9 0 9 0"}, Lines(one.dgrid, 0, 3, 4, 5, 6))
+        one.impos.Text = "أحمد"
+        Assert.Equal({"P6 10 4 6 2.5", "P7 6 6 0 0"}, Lines(one.dgrid, 0, 3, 4, 5, 6))
+        Assert.Equal({"16", "10", "6", "2.5"}, {one.toto.Text, one.payd.Text, one.remn.Text, one.back.Text})
+        one.Close()
+        Dim all = VeldaVik.My.MyProject.Forms.AllImporters
+        all.Show()
+        Assert.Equal({"أحمد 16 10 6 2.5", "علي 9 0 9 0"}, Lines(all.dgrid, 0, 2, 3, 4, 5))
+        Assert.Equal({"25", "10", "15", "2.5"}, {all.toto.Text, all.payd.Text, all.remn.Text, all.back.Text})
+        all.Close()
     End Sub
 End Class
