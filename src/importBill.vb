@@ -303,6 +303,12 @@ Public Class importBill
     Private Sub saveiBilldet(ByVal ibNo As String)
         Dim itemNum As String
         Try
+            ' Lines not yet stocked are written anew from the grid, so a line removed from the
+            ' grid, or one whose expiry changed, does not keep its old stored row.
+            Dim delcmd As New SqlCommand("delete from ibillDetails where ibillNo=@ibNo and stocked=0", Con)
+            delcmd.Parameters.AddWithValue("@ibNo", ibNo)
+            Open_Con()
+            delcmd.ExecuteNonQuery()
             For Each DRB As DataGridViewRow In purDG.Rows
                 If IsDBNull(DRB.Cells(0).Value) Then Continue For
                 itemNum = Val(cotrolsfill.findnum("itemNo", "items", "catNo", DRB.Cells(7).Value, "itemName", DRB.Cells(0).Value))
