@@ -152,8 +152,9 @@ Public Class importBill
             If itemdt.Rows.Count <> 0 Then
                 getunit = cotrolsfill.findname("unName", "purUnits", "unNo", itemdt.Rows(0).Item(1))
                 ' Values go in purDG column order: name, barcode, unit, amount, expiry, price,
-                ' total, catNo. A new line starts at quantity 1, today's expiry and price 0.
-                purDG.Rows.Add(itemdt.Rows(0).Item(0), itemdt.Rows(0).Item(2), getunit, 1, Today.Date, 0, 0, catN)
+                ' total, catNo. A new line starts at quantity 1, today's expiry and price 0 (a Double:
+                ' Mono parses a typed price by the type of the cell's value).
+                purDG.Rows.Add(itemdt.Rows(0).Item(0), itemdt.Rows(0).Item(2), getunit, 1, Today.Date, 0.0, 0, catN)
                 toto.Text = getTotal()
                 payed.Text = toto.Text
             End If

@@ -62,8 +62,7 @@ Public Class PurchaseTests
                   End Sub
         Dim shown = Run(Sub()
                             add(0) : add(1) : add(1)
-                            f.purDG.CurrentCell = f.purDG.Rows(0).Cells(5)
-                            f.purDG.Rows(0).Cells(5).Value = 2.5
+                            Type(f.purDG, 0, "price", "2.5")
                             f.saveBill.PerformClick()
                             f.newBill.PerformClick()
                             OnDialog(Of FindBill)(Sub(d)
