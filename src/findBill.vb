@@ -25,6 +25,8 @@ Public Class FindBill
             Msg.Text = companyName.Rows.Count
             ' Clears the previous keystroke's results so rows don't pile up.
             srchDT.Clear()
+            ' Unbound while refilled, so Mono's grid shows the new rows; it keeps stale rows otherwise.
+            dg.DataSource = Nothing
             For Each rw As DataRow In companyName.Rows
                 dr = srchDT.NewRow
                 dr(0) = rw(0)

@@ -40,6 +40,8 @@ Public Class iBillBackfrm
             ' empty when nothing is found.
             UpDT.Clear()
             orDT.Clear()
+            ' Unbound while refilled, so Mono's grid shows the new rows; it keeps stale rows otherwise.
+            DGV.DataSource = Nothing
             Dim da As SqlClient.SqlDataAdapter
             Dim dr As DataRow
             ' Field positions 0..5 in this select are read by index below.

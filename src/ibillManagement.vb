@@ -43,6 +43,8 @@ Public Class ibillManagement
         Dim reader2 As New DataTable
         ' Clear keeps the columns and drops the previous invoice's rows.
         UpdatedDT.Clear()
+        ' Unbound while refilled, so Mono's grid shows the new rows; it keeps stale rows otherwise.
+        ibillDG.DataSource = Nothing
         Dim sql As String = "select itemNo,amount,unNo,itemPrice,totalPrice,catNo from ibillDetails where ibillNo=@ibillNo"
         Dim ad As New SqlDataAdapter(sql, Con)
         ad.SelectCommand.Parameters.AddWithValue("@ibillNo", ibillNum)

@@ -130,7 +130,7 @@ Public Class pricing
             ' Grid cells are read by column name, because the grid's column order differs from the
             ' order of the table showBill binds to it.
             For Each row As DataGridViewRow In purDG.Rows
-                If row.IsNewRow OrElse IsDBNull(row.Cells(0).Value) = True Then
+                If row.Cells(0).Value Is Nothing OrElse IsDBNull(row.Cells(0).Value) = True Then
                     Continue For
                 End If
                 Dim dr As DataRow = dt.NewRow

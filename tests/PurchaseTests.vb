@@ -66,7 +66,9 @@ Public Class PurchaseTests
                             f.saveBill.PerformClick()
                             f.newBill.PerformClick()
                             OnDialog(Of FindBill)(Sub(d)
+                                                      d.theName.Text = "x"
                                                       d.theName.Text = "شركة"
+                                                      d.dg.CurrentCell = d.dg.Rows(0).Cells(0)
                                                       d.InsertUnNo.PerformClick()
                                                   End Sub)
                             f.GenNumbers.PerformClick()
@@ -129,8 +131,10 @@ Public Class PurchaseTests
         Dim f = VeldaVik.My.MyProject.Forms.ibillManagement
         f.Show()
         Assert.Equal({"P3 شركة النيل", "P4 شركة النيل"}, Lines(f.dgrid2, 0, 1))
-        f.dgrid2.CurrentCell = f.dgrid2.Rows(1).Cells(0)
-        Invoke(f, "dgrid2_CellClick", Nothing, Nothing)
+        For Each r In {0, 1}
+            f.dgrid2.CurrentCell = f.dgrid2.Rows(r).Cells(0)
+            Invoke(f, "dgrid2_CellClick", Nothing, Nothing)
+        Next
         Assert.Equal({"فيفادول 2 3 6"}, Lines(f.ibillDG, 0, 1, 3, 4))
         Assert.Equal("علي", f.imprtr.Text)
         Run(Sub() f.unlockIt.PerformClick(), DialogResult.Yes)
