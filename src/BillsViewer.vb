@@ -15,8 +15,8 @@ Public Class BillsViewer
             SalesDT.Columns.Add("payedMoney", GetType(Double))
             SalesDT.Columns.Add("remainedMoney", GetType(Double))
             SalesDT.Columns.Add("comments", GetType(String))
-            SalesDT.Columns.Add("EDate", GetType(Date))
             SalesDT.Columns.Add("SDate", GetType(Date))
+            SalesDT.Columns.Add("EDate", GetType(Date))
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -92,10 +92,10 @@ Public Class BillsViewer
             For Each b As DataRow In bdt.Rows
                 dr = PurchaseDT.NewRow
                 dr(0) = b(0)
-                ' The stored company number is turned into a name for the report. CStr fails on a
-                ' null number, which ends the loop and keeps only the rows copied so far.
+                ' The stored company and importer numbers are turned into names for the report. CStr
+                ' fails on a null number, which ends the loop and keeps only the rows copied so far.
                 dr(1) = findname("icompanyName", "importCompanies", "icompanyNo", CStr(b(1)), "", "", "", "", "", "", "", "")
-                dr(2) = b(2)
+                dr(2) = findname("importerName", "importers", "importerNo", CStr(b(2)), "", "", "", "", "", "", "", "")
                 dr(3) = b(4)
                 dr(4) = b(5)
                 dr(5) = b(6)
@@ -117,8 +117,8 @@ Public Class BillsViewer
             SpentDT.Columns.Add("payedMoney", GetType(Double))
             SpentDT.Columns.Add("remainMoney", GetType(Double))
             SpentDT.Columns.Add("comments", GetType(String))
-            SpentDT.Columns.Add("EDate", GetType(Date))
             SpentDT.Columns.Add("SDate", GetType(Date))
+            SpentDT.Columns.Add("EDate", GetType(Date))
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
