@@ -35,7 +35,7 @@ Public Class importBill
         Call cotrolsfill.DgridCombo("unName", "purUnits", purDG.Columns(2))
         Call genNewNumber()
         ' Lock images: 68 for a new bill, 67 for a saved or unlocked one, 66 for a locked one.
-        theLock.BackgroundImage = My.Resources._68
+        theLock.BackgroundImage = Image.FromFile(System.IO.Directory.GetCurrentDirectory & "\68.png")
         theLock.BackgroundImageLayout = ImageLayout.Stretch
     End Sub
 
@@ -218,7 +218,7 @@ Public Class importBill
             ' saveiBill reports its own errors and does not throw, so the lock image and blocking
             ' below change even when nothing was saved.
             Call saveiBill(transNum.Text)
-            theLock.BackgroundImage = My.Resources._67
+            theLock.BackgroundImage = Image.FromFile(System.IO.Directory.GetCurrentDirectory & "\67.png")
             ' Pricing is offered only after a save; every add or edit disables blocking again.
             blocking.Enabled = True
             blocking.CheckState = CheckState.Unchecked
@@ -392,11 +392,11 @@ Public Class importBill
         Call showInvoice(transNum.Text)
         If checkIfLocked(transNum.Text) = True Then
             Call lockItems()
-            theLock.BackgroundImage = My.Resources._66
+            theLock.BackgroundImage = Image.FromFile(System.IO.Directory.GetCurrentDirectory & "\66.png")
             theLock.BackgroundImageLayout = ImageLayout.Stretch
         Else
             Call unlockItems()
-            theLock.BackgroundImage = My.Resources._67
+            theLock.BackgroundImage = Image.FromFile(System.IO.Directory.GetCurrentDirectory & "\67.png")
             theLock.BackgroundImageLayout = ImageLayout.Stretch
         End If
     End Sub
@@ -563,7 +563,7 @@ Public Class importBill
         systemVariables.Pcurrncy = currName.Text
         pricing.ShowDialog()
         Call lockItems()
-        theLock.BackgroundImage = My.Resources._66
+        theLock.BackgroundImage = Image.FromFile(System.IO.Directory.GetCurrentDirectory & "\66.png")
         theLock.BackgroundImageLayout = ImageLayout.Stretch
     End Sub
 
@@ -592,7 +592,7 @@ Public Class importBill
 
     Private Sub newBill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles newBill.Click
         Call genNewNumber()
-        theLock.BackgroundImage = My.Resources._68
+        theLock.BackgroundImage = Image.FromFile(System.IO.Directory.GetCurrentDirectory & "\68.png")
         theLock.BackgroundImageLayout = ImageLayout.Stretch
         Call unlockItems()
     End Sub

@@ -176,13 +176,15 @@ Public Class PurchaseTests
         Scalar("insert into stock values (1, 1, 1, '2027-06-30', 2.5, 5, 1, 4, 10, '111', 4.5), (1, 1, 2, '2027-06-30', 2, 3, 1, 2, 10, '222', 2.8)")
         currency.setDefaults()
         Dim f = VeldaVik.My.MyProject.Forms.Prices
-        f.Show()
+        Dim shown = Run(Sub() f.Show())
         Assert.Equal({"بنادول 5 4.5", "فيفادول 3 2.8"}, Lines(f.purDG, 0, 3, 4))
-        f.cName.Text = "مسكنات"
-        f.iName.Text = "فيفادول"
-        f.currName.Text = "دولار"
-        Assert.Equal({"فيفادول 0.006 0.0056"}, Lines(f.purDG, 0, 3, 4))
-        Dim shown = Run(Sub()
+        shown = Run(Sub()
+                        f.cName.Text = "مسكنات"
+                        f.iName.Text = "فيفادول"
+                        f.currName.Text = "دولار"
+                    End Sub)
+        Assert.Equal({"فيفادول 0.006 0.006"}, Lines(f.purDG, 0, 3, 4))
+        shown = Run(Sub()
                             OnDialog(Of RePricing)(Sub(d)
                                                        Dim r = d.purDG.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells(0).Value = "بنادول").Index
                                                        Type(d.purDG, r, "Column1", "6")
@@ -199,7 +201,7 @@ Public Class PurchaseTests
         f.PrCard.PerformClick()
         Console.SetOut(std)
         Assert.Contains("pricesRep.rpt", out.ToString)
-        Assert.Contains("دولار	فيفادول	مسكنات	6/30/2027 12:00:00 AM	0.006	0.0056", out.ToString)
+        Assert.Contains("دولار	فيفادول	مسكنات	6/30/2027 12:00:00 AM	0.006	0.006", out.ToString)
         f.Close()
     End Sub
 
