@@ -10,7 +10,5 @@
 ' Accounts and reports
 
 ' Purchases
-Public Class SPimporter : Inherits Form : End Class
-Public Class AllImporters : Inherits Form : End Class
 
 ' Sales

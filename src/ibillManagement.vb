@@ -43,6 +43,8 @@ Public Class ibillManagement
         Dim reader2 As New DataTable
         ' Clear keeps the columns and drops the previous invoice's rows.
         UpdatedDT.Clear()
+        ' Unbound while refilled, so Mono's grid shows the new rows; it keeps stale rows otherwise.
+        ibillDG.DataSource = Nothing
         Dim sql As String = "select itemNo,amount,unNo,itemPrice,totalPrice,catNo from ibillDetails where ibillNo=@ibillNo"
         Dim ad As New SqlDataAdapter(sql, Con)
         ad.SelectCommand.Parameters.AddWithValue("@ibillNo", ibillNum)
@@ -106,6 +108,7 @@ Public Class ibillManagement
         Me.Close()
     End Sub
     Private Sub delete_Click(sender As System.Object, e As System.EventArgs) Handles delete.Click
+        DeliBill()
     End Sub
     ''' <summary>
     ''' Acts on the number in transNum, so the target is whatever invoice was last shown or typed.

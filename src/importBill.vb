@@ -7,8 +7,8 @@ Public Class importBill
     Private UpdatedDT As New DataTable
     Private scbutton As New TextBox
     ''' <summary>
-    ''' Column order and names must match purDG's DataPropertyNames, because showInvoice fills these
-    ''' columns by position 0 to 7. Call it once only; adding an existing column name a second time
+    ''' Column order must match purDG's columns, because showInvoice adds these rows to the grid
+    ''' by position 0 to 7. Call it once only; adding an existing column name a second time
     ''' throws.
     ''' </summary>
     Private Sub iniDT()
@@ -152,9 +152,9 @@ Public Class importBill
             If itemdt.Rows.Count <> 0 Then
                 getunit = cotrolsfill.findname("unName", "purUnits", "unNo", itemdt.Rows(0).Item(1))
                 ' Values go in purDG column order: name, barcode, unit, amount, expiry, price,
-                ' total, catNo. A new line starts at quantity 1, today's expiry and price 0.
-                ' Rows.Add needs purDG to have no DataSource, and showInvoice sets one.
-                purDG.Rows.Add(itemdt.Rows(0).Item(0), itemdt.Rows(0).Item(2), getunit, 1, Today.Date, 0, 0, catN)
+                ' total, catNo. A new line starts at quantity 1, today's expiry and price 0 (a Double:
+                ' Mono parses a typed price by the type of the cell's value).
+                purDG.Rows.Add(itemdt.Rows(0).Item(0), itemdt.Rows(0).Item(2), getunit, 1, Today.Date, 0.0, 0, catN)
                 toto.Text = getTotal()
                 payed.Text = toto.Text
             End If
@@ -304,6 +304,12 @@ Public Class importBill
     Private Sub saveiBilldet(ByVal ibNo As String)
         Dim itemNum As String
         Try
+            ' Lines not yet stocked are written anew from the grid, so a line removed from the
+            ' grid, or one whose expiry changed, does not keep its old stored row.
+            Dim delcmd As New SqlCommand("delete from ibillDetails where ibillNo=@ibNo and stocked=0", Con)
+            delcmd.Parameters.AddWithValue("@ibNo", ibNo)
+            Open_Con()
+            delcmd.ExecuteNonQuery()
             For Each DRB As DataGridViewRow In purDG.Rows
                 If IsDBNull(DRB.Cells(0).Value) Then Continue For
                 itemNum = Val(cotrolsfill.findnum("itemNo", "items", "catNo", DRB.Cells(7).Value, "itemName", DRB.Cells(0).Value))
@@ -431,8 +437,9 @@ Public Class importBill
                 'Add the new row to your new Table
                 UpdatedDT.Rows.Add(newRow)
             Next
-            'Go with your datasource
-            purDG.DataSource = UpdatedDT
+            ' The lines go into the grid as unbound rows, so lines can still be added with Rows.Add.
+            purDG.Rows.Clear()
+            For Each rs In UpdatedDT.Rows : purDG.Rows.Add(rs.ItemArray) : Next
 
             Dim sqlmast As String = "select * from importBills where ibillNo=@ibillNum"
             Dim sqlmastapt As New SqlDataAdapter(sqlmast, Con)
@@ -565,6 +572,9 @@ Public Class importBill
     ''' and paid is reset to the full total.
     ''' </summary>
     Private Sub purDG_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles purDG.CellValueChanged
+        ' The line total set below raises this event again (Mono raises it even for an equal
+        ' value), so a change of the read-only total column itself ends here.
+        If e.ColumnIndex = 6 Then Exit Sub
         Try
             purDG.CurrentRow.Cells(6).Value = purDG.CurrentRow.Cells(3).Value * purDG.CurrentRow.Cells(5).Value
             toto.Text = getTotal()
@@ -593,8 +603,6 @@ Public Class importBill
             ' Parts are joined without zero padding, so different moments can give the same
             ' number. For example, month 1 day 12 and month 11 day 2 both produce "112".
             transNum.Text = CStr(Today.Year) & CStr(Today.Month) & CStr(Today.Day) & CStr(Now.Hour) & CStr(Now.Minute) & CStr(Now.Second)
-            ' Rows.Clear throws while purDG is bound to UpdatedDT, and the catch then empties
-            ' UpdatedDT instead.
             purDG.Rows.Clear()
         Catch ex As Exception
             UpdatedDT.Clear()
