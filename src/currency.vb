@@ -12,7 +12,7 @@ Module currency
             cmd2.CommandText = "select inPounds from currency where currencyName=@curr"
             cmd2.Parameters.AddWithValue("@curr", If(currTo, ""))
             Open_Con()
-            If IsNumeric(cmd.ExecuteScalar) And IsNumeric(cmd2.ExecuteScalar) Then
+            If Not IsDBNull(cmd.ExecuteScalar) And Not IsDBNull(cmd2.ExecuteScalar) Then
                 Dim rate1 As Double = cmd.ExecuteScalar
                 Dim rate2 As Double = cmd2.ExecuteScalar
                 MoneyAftrConv = Math.Round(money * rate1 / rate2, 3)
