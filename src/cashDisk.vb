@@ -12,7 +12,7 @@ Public Class cashDisk
     ''' <summary>
     ''' In, out for purchases, out for expenses and the balance between two days, both included.
     ''' </summary>
-    Public Function deskValues(ByVal d1 As Date, ByVal d2 As Date) As Double()
+    Public Shared Function deskValues(ByVal d1 As Date, ByVal d2 As Date) As Double()
         Dim v(3) As Double
         v(0) = FinalCalc.GetCashDeskValues("payedMoney", "salesBills", "sbillDate", d1, d2)
         v(1) = FinalCalc.GetCashDeskValues("payedMoney", "importBills", "ibillDate", d1, d2)
