@@ -1,14 +1,9 @@
 ' The program's own connection, helpers and transactions, through the SQL Server stand-in.
-Imports System.Reflection
 
 Public Class ConnectionTests
     Sub New()
         PrepareHere()
     End Sub
-
-    Private Shared Function Invoke(ByVal f As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
-        Return f.GetType.GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, args)
-    End Function
 
     <Fact>
     Sub OpenConOpensTheSharedConnection()

@@ -1,6 +1,5 @@
 ' Test helpers: the connection as the program prepares it, plain SQL to arrange and check rows,
 ' and message boxes recorded and answered, so that a job's MsgBox does not block a test.
-Imports System.Reflection
 
 Module Harness
     Public Messages As New List(Of String)
@@ -26,6 +25,11 @@ Module Harness
     Function Scalar(ByVal sql As String, ByVal ParamArray args() As Object) As Object
         Dim dt = Table(sql, args)
         Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0)(0))
+    End Function
+
+    ''' <summary>A private member of a form, called as its events call it.</summary>
+    Function Invoke(ByVal f As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
+        Return f.GetType.GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, args)
     End Function
 
     ''' <summary>

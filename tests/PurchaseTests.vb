@@ -1,5 +1,4 @@
 ' Purchases: bills, management, returns, pricing into stock, prices and the suppliers' accounts.
-Imports System.Reflection
 
 Public Class PurchaseTests
     Implements IDisposable
@@ -39,10 +38,6 @@ Public Class PurchaseTests
         dg.BeginEdit(True)
         dg.EditingControl.Text = text
         dg.EndEdit()
-    End Sub
-
-    Private Shared Sub Invoke(ByVal f As Object, ByVal name As String, ByVal ParamArray args() As Object)
-        f.GetType.GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, args)
     End Sub
 
     Private Shared Function Lines(ByVal dg As DataGridView, ByVal ParamArray cols() As Integer) As String()

@@ -1,5 +1,4 @@
 ' The staff screens and prepareSalary, each saving through its own code and reading back.
-Imports System.Reflection
 
 Public Class SalaryTests
     Sub New()
@@ -129,7 +128,7 @@ Public Class SalaryTests
                        Pick(f.DJob, job)
                        Pick(f.Drank, "أول")
                        f.dgrid2.CurrentCell = f.dgrid2.Rows(0).Cells(0)
-                       f.GetType().GetMethod("dgrid2_CellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {Nothing, New DataGridViewCellEventArgs(0, 0)})
+                       Invoke(f, "dgrid2_CellClick", Nothing, New DataGridViewCellEventArgs(0, 0))
                        For Each b In buttons
                            CType(M(f, b), ToolStripButton).PerformClick()
                        Next

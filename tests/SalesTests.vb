@@ -1,7 +1,6 @@
 ' Sales: bills, finding, management, returns, daily sales, stock transfer, client accounts, goods
 ' near expiry. Stock of 10 units of one item priced 10 in warehouse 1; bill B1 (arranged when needed)
 ' sells 3 of them to client 1.
-Imports System.Reflection
 
 Public Class SalesTests
     Sub New()
@@ -30,10 +29,6 @@ Public Class SalesTests
     Function Field(ByVal o As Object, ByVal name As String) As Object
         Return o.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
     End Function
-
-    Sub Invoke(ByVal o As Object, ByVal name As String)
-        o.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(o, {Nothing, Nothing})
-    End Sub
 
     <Fact>
     Sub BillSavesItsLinesTakesStockAndRemovingAUnitPutsItBack()
@@ -103,7 +98,7 @@ Public Class SalesTests
         Assert.Equal("B1", f.transNum.Text)
         Assert.Equal("30", f.toto.Text)
         Assert.Equal(1, Q("select clientNo from salesBills"))
-        Run(Sub() f.GetType().GetMethod("fillData", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing))
+        Run(Sub() Invoke(f, "fillData"))
         Assert.Equal("سعيد", CType(Field(f, "PrintDT"), DataTable).Rows(0)(0))
         Run(Sub() f.Close(), DialogResult.No)
         Assert.Equal(1, Q("select count(*) from salesBills"))
@@ -118,7 +113,7 @@ Public Class SalesTests
             Dim m = Run(Sub()
                             f.Show()
                             f.dgrid2.CurrentCell = f.dgrid2.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(0).Value = no).Cells(0)
-                            Invoke(f, "dgrid2_CellClick")
+                            Invoke(f, "dgrid2_CellClick", Nothing, Nothing)
                             Assert.Equal(no, f.transNum.Text)
                             f.delete.PerformClick()
                         End Sub, DialogResult.Yes)
@@ -174,7 +169,7 @@ Public Class SalesTests
                 f.Show()
                 f.sourceRepo.SelectedIndex = 0
                 f.targetRepo.SelectedIndex = 1
-                Invoke(f, "catCName_SelectedIndexChanged")
+                Invoke(f, "catCName_SelectedIndexChanged", Nothing, Nothing)
                 f.GenNumbers.PerformClick()
                 For i = 1 To 2
                     f.CDGV.CurrentCell = f.CDGV.Rows(0).Cells(0)
