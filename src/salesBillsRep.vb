@@ -1,7 +1,3 @@
-Imports CrystalDecisions.CrystalReports.Engine
-Imports CrystalDecisions.ReportSource
-Imports CrystalDecisions.Shared
-Imports System.ComponentModel
 
 ''' <summary>
 ''' Typed wrapper over the report salesBillsRep.rpt, which is loaded from the assembly resource named by

@@ -1,6 +1,5 @@
 ' Basic data screens: rows typed into a screen's grid are saved, read back, edited and deleted
 ' through the screen's own buttons.
-Imports System.Reflection
 Public Class BasicDataTests
     Sub New()
         PrepareHere()

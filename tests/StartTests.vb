@@ -1,5 +1,4 @@
 ' The start: every form is built with its resources, and My.Resources finds every name it looks up.
-Imports System.Reflection
 
 Public Class StartTests
     <Fact>

@@ -3,11 +3,6 @@
 ' otherwise, like the real engine); SetDataSource keeps the data; PrintToPrinter writes the
 ' report file name, the printer name and the rows of the data as plain text to standard output.
 ' ReportClass is the base of the generated typed reports; its definition has five sections.
-Imports System.Collections
-Imports System.ComponentModel
-Imports System.Data
-Imports System.IO
-Imports System.Text
 
 Namespace CrystalDecisions.CrystalReports.Engine
 

@@ -1,8 +1,6 @@
 ' Stand-in for the Crystal Reports runtime: CrystalDecisions.Windows.Forms.CrystalReportViewer.
 ' A UserControl; setting ReportSource to a ReportDocument shows the rows of the data that
 ' report was given (SetDataSource) in a read-only DataGridView filling the control.
-Imports System.Windows.Forms
-Imports CrystalDecisions.CrystalReports.Engine
 
 Namespace CrystalDecisions.Windows.Forms
     Public Class CrystalReportViewer

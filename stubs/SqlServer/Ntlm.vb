@@ -1,6 +1,5 @@
 ' Stands in for Windows sign-in (SSPI) on SQL Server's side: answers the client's SPNEGO/NTLM
 ' NEGOTIATE with an NTLM CHALLENGE. The AUTHENTICATE that follows is accepted unchecked (no domain controller).
-Imports System.Text
 
 Module Ntlm
     Function Challenge(m As Byte(), off As Integer, len As Integer) As Byte()

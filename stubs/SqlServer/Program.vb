@@ -1,8 +1,5 @@
 ' Stands in for the SQL Server Express service and its user instance: listens for TDS on TCP
 ' (127.0.0.1, port from the first argument) and on the user instance's Unix socket.
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Threading
 
 Module Program
     Public ReadOnly MySqlSocket As String = If(Environment.GetEnvironmentVariable("VELDAVIK_MYSQL_SOCK"), "/tmp/veldavik-mariadb/mysql.sock")

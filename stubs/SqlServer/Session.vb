@@ -1,9 +1,6 @@
 ' Stands in for one SQL Server client connection (MS-TDS 7.x): PRELOGIN, LOGIN7 with Windows (NTLM)
 ' sign-in, the user-instance hand-over, SQL batches and RPC sp_executesql. Every statement is run
 ' by MariaDB (after TSql.Rewrite) and its results are sent back as TDS tokens.
-Imports System.IO
-Imports System.Text
-Imports MySqlConnector
 
 Class Session
     ReadOnly io As Stream

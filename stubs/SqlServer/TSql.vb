@@ -1,9 +1,5 @@
 ' Stands in for SQL Server's T-SQL dialect: rewrites the program's statements for MariaDB
 ' (TOP, + between strings, LEN, REPLICATE, ISNULL, GETDATE, [names], parameters) and runs BACKUP DATABASE.
-Imports System.Globalization
-Imports System.Text
-Imports System.Text.RegularExpressions
-Imports MySqlConnector
 
 Module TSql
     Class SqlError : Inherits Exception
