@@ -51,9 +51,7 @@ Public Class cats
             Me.dgrid.CurrentCell = Me.dgrid.Rows(dgrid.Rows.Count - 1).Cells(0)
             Dim diff As New DataSet
             diff.Reset()
-            ' With no pending changes GetChanges returns Nothing, so the next line throws and the
-            ' catch shows that message.
-            diff = DS.GetChanges
+            diff = If(DS.GetChanges, DS.Clone)
             '****************************************
             Dim tbhel As DataTable = diff.Tables(0)
             ' This one row is refilled for each changed row and is never added to tbhel.
@@ -68,6 +66,7 @@ Public Class cats
             '///////////////////////////////////////
 
             For j = 0 To r - 1
+                If IsDBNull(diff.Tables(0).Rows(j)(0)) Then Continue For
                 For i = 0 To c - 1
 
                     newrow(i) = diff.Tables(0).Rows(j)(i)

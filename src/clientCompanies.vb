@@ -27,9 +27,7 @@ Public Class clientCompanies
         Try
             ds1 = New DataSet
             ds1.Reset()
-            ' With no pending edits GetChanges returns Nothing, so the next line throws and the
-            ' catch shows that message instead of the saved notice.
-            ds1 = DS.GetChanges
+            ds1 = If(DS.GetChanges, DS.Clone)
             tbl = ds1.Tables(0)
             ' One scratch row is reused for every changed row; each pass overwrites all its
             ' columns before saveIt reads it.
@@ -41,6 +39,7 @@ Public Class clientCompanies
             systemVariables.chkfiled(0) = "tcompanyNo"
             systemVariables.CondFileds(0) = "tcompanyNo"
             For i As Integer = 0 To rows - 1
+                If IsDBNull(ds1.Tables(0).Rows(i)(0)) Then Continue For
                 For c = 0 To cols - 1
                     row(c) = ds1.Tables(0).Rows(i)(c)
                     systemVariables.UpdateSet(c) = ds1.Tables(0).Columns(c).ColumnName

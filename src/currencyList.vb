@@ -53,9 +53,7 @@ Public Class currencyList
             Dim datarow As DataRow
             ds1.Reset()
 
-            ' When nothing has changed, GetChanges returns Nothing, the next line throws, and the
-            ' catch shows that exception's message.
-            ds1 = DS.GetChanges()
+            ds1 = If(DS.GetChanges(), DS.Clone)
             dt = ds1.Tables(0)
             ' One row object is reused for every changed row, and its values are overwritten on
             ' each pass.
@@ -68,6 +66,7 @@ Public Class currencyList
             systemVariables.CondFileds(0) = "currencyNo"
 
             For i = 0 To count - 1
+                If IsDBNull(ds1.Tables(0).Rows(i)(0)) Then Continue For
                 For k = 0 To j - 1
                     datarow(k) = ds1.Tables(0).Rows(i)(k)
                     systemVariables.UpdateSet(k) = ds1.Tables(0).Columns(k).ColumnName

@@ -14,6 +14,7 @@ Public Class importers
         Try
             Dim compNo As Integer = Val(findnum("icompanyNo", "importCompanies", "icompanyName", Me.icompanyName.Text, "", "", "", "", "", "", "", ""))
             For Each row As DataRow In DS.Tables(0).Select()
+                If IsDBNull(row(0)) Then Continue For
                 cmd1.Parameters.Clear()
                 cmd1.Parameters.AddWithValue("@importerNo", row(0))
                 cmd1.Parameters.AddWithValue("@importerName", Convert.ToString(row(1)))

@@ -14,6 +14,7 @@ Public Class incomeItems
         Try
             Dim compNo As Integer = Val(findnum("catNo", "category", "catName", Me.catName.Text, "", "", "", "", "", "", "", ""))
             For Each row As DataRow In DS.Tables(0).Select()
+                If IsDBNull(row(0)) Then Continue For
                 cmd1.Parameters.Clear()
                 cmd1.Parameters.AddWithValue("@purItemNo", row(0))
                 cmd1.Parameters.AddWithValue("@purItemName", Convert.ToString(row(1)))

@@ -40,7 +40,7 @@ Public Class items
             ' numeric.
             Dim TempNo1 As Integer = Val(findnum("catNo", "cats", "catName", Me.catName.Text, "", "", "", "", "", "", "", ""))
             For Each row As DataGridViewRow In dgrid.Rows
-                If row.IsNewRow Then
+                If row.IsNewRow OrElse Convert.ToString(row.Cells(0).Value) = "" Then
                     Continue For
                 End If
                 TempNo2 = Val(findnum("unNo", "purUnits", "unName", row.Cells(2).Value, "", "", "", "", "", "", "", ""))
@@ -113,6 +113,7 @@ Public Class items
                     dtab.Rows.Add(dr)
                     dr(3) = dr1(3)
                 Next
+                dgrid.DataSource = Nothing
                 dgrid.DataSource = dtab
             End If
         Catch ex As Exception

@@ -32,11 +32,12 @@ Public Class spent
         Try
             Me.dgrid.EndEdit()
             Me.dgrid.CurrentCell = Me.dgrid.Rows(dgrid.Rows.Count - 1).Cells(0)
-            Dim diff As DataSet = DS.GetChanges
+            Dim diff As DataSet = If(DS.GetChanges, DS.Clone)
             Dim newrow As DataRow = diff.Tables(0).NewRow()
             chkfiled(0) = "catNo"
             CondFileds(0) = "catNo"
             For Each dr As DataRow In diff.Tables(0).Rows
+                If IsDBNull(dr(0)) Then Continue For
                 For i = 0 To diff.Tables(0).Columns.Count - 1
                     newrow(i) = dr(i)
                     UpdateSet(i) = diff.Tables(0).Columns(i).ColumnName
