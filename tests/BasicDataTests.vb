@@ -24,16 +24,29 @@ Public Class BasicDataTests
         Return f.Controls.Find("dgrid", True)(0)
     End Function
 
-    ' The table the grid shows: a DataSet's first table or the DataTable itself.
-    Private Shared Function Bound(ByVal f As Form) As DataTable
-        Dim s = Grid(f).DataSource
-        Return If(TypeOf s Is DataSet, s.Tables(0), s)
+    ' Types each value into a cell of row r as a user does: the cell made current, edited, committed.
+    Private Shared Sub TypeRow(ByVal g As DataGridView, ByVal r As DataGridViewRow, ByVal ParamArray cells() As Object)
+        For i = 0 To cells.Length - 1
+            g.CurrentCell = r.Cells(i) : g.BeginEdit(True)
+            If TypeOf g.EditingControl Is ComboBox Then g.CurrentCell.Value = cells(i) Else g.EditingControl.Text = cells(i)
+            g.EndEdit()
+        Next
+    End Sub
+
+    ' Enters the grid's new row (Mono then adds a blank row bound to the table) and types into that row.
+    Private Shared Sub TypeNewRow(ByVal g As DataGridView, ByVal ParamArray cells() As Object)
+        g.CurrentCell = g.Rows(g.Rows.Count - 1).Cells(0)
+        TypeRow(g, g.CurrentRow, cells)
+    End Sub
+
+    Private Shared Function RowOf(ByVal g As DataGridView, ByVal key As Integer) As DataGridViewRow
+        Return g.Rows.Cast(Of DataGridViewRow).First(Function(r) Convert.ToString(r.Cells(0).Value) = CStr(key))
     End Function
 
     ' Selects the grid row whose first cell holds key, then deletes it with a Yes.
     Private Shared Sub DeleteRow(ByVal f As Form, ByVal key As Integer)
         Dim g = Grid(f)
-        g.CurrentCell = g.Rows.Cast(Of DataGridViewRow).First(Function(r) Not r.IsNewRow AndAlso r.Cells(0).Value = key).Cells(0)
+        g.CurrentCell = RowOf(g, key).Cells(0)
         Click(f, "delete", DialogResult.Yes)
     End Sub
 
@@ -49,15 +62,15 @@ Public Class BasicDataTests
     Sub OneTableScreenSavesEditsAndDeletes(ByVal form As String, ByVal table As String, ByVal key As String, ByVal name As String)
         Dim f = Open(form)
         Try
-            Dim t = Bound(f)
             For Each k In {50, 51}
-                Dim r = t.NewRow : r(key) = k : r(name) = "اسم " & k : t.Rows.Add(r)
+                TypeNewRow(Grid(f), k, "اسم " & k)
             Next
+            ' The blank rows Mono's grid added on the way are skipped.
             Assert.Equal({"تم حفظ البيانات"}, Click(f, "save"))
             Dim nameOf50 = Function() Scalar("select " & name & " from " & table & " where " & key & "=@p0", 50)
             Assert.Equal("اسم 50", nameOf50())
-            t.Select(key & "=50")(0)(name) = "اسم جديد"
-            Click(f, "save")
+            TypeRow(Grid(f), RowOf(Grid(f), 50), 50, "اسم جديد")
+            Assert.Equal({"تم حفظ البيانات"}, Click(f, "save"))
             Assert.Equal("اسم جديد", nameOf50())
             DeleteRow(f, 51)
             Assert.Equal(1, Scalar("select count(*) from " & table & " where " & key & " in (50, 51)"))
@@ -85,19 +98,17 @@ Public Class BasicDataTests
         Dim f = Open(form)
         Try
             CType(f.Controls.Find(combo, True)(0), ComboBox).SelectedIndex = 1
-            Dim t = Bound(f)
             For Each k In {60, 61}
-                Dim r = t.NewRow : r(key) = k : r(name) = "عنصر " & k
-                If t.Columns.Contains("unName") Then r("unName") = "قطعة"
-                t.Rows.Add(r)
+                TypeNewRow(Grid(f), If(form = "items", {k, "عنصر " & k, "قطعة"}, {k, "عنصر " & k}))
             Next
-            ' items' first save into a category shown empty ends in a DBNull message under Mono (blank
-            ' rows its grid adds to a DataTable bound while empty); the rows are saved all the same.
-            Click(f, "save")
+            Assert.Equal({"تم حفظ البيانات"}, Click(f, "save"))
             Dim names = Function() Table("select " & name & " from " & child & " where " & fk & "=8 order by " & key).Rows.Cast(Of DataRow).Select(Function(r) r(0))
             Assert.Equal({"عنصر 60", "عنصر 61"}, names())
-            t.Select(key & "=60")(0)(name) = "عنصر جديد"
-            Click(f, "save")
+            ' After the reload every stored row is shown.
+            Click(f, "refrech")
+            Assert.Equal({"60", "61"}, Grid(f).Rows.Cast(Of DataGridViewRow).Select(Function(r) Convert.ToString(r.Cells(0).Value)).Where(Function(v) v <> ""))
+            TypeRow(Grid(f), RowOf(Grid(f), 60), 60, "عنصر جديد")
+            Assert.Equal({"تم حفظ البيانات"}, Click(f, "save"))
             Assert.Equal({"عنصر جديد", "عنصر 61"}, names())
             DeleteRow(f, 61)
             Assert.Equal({"عنصر جديد"}, names())
@@ -108,11 +119,10 @@ Public Class BasicDataTests
 
     <Fact>
     Sub EmptyFieldsWriteNothing()
-        ' A row with no number: the generic save stops there with its message.
+        ' A row typed with no number is skipped as a blank row.
         Dim f = Open("repositories")
-        Dim t = Bound(f), r = t.NewRow
-        r(1) = "بلا رقم" : t.Rows.Add(r)
-        Assert.NotEqual({"تم حفظ البيانات"}, Click(f, "save"))
+        TypeNewRow(Grid(f), "", "بلا رقم")
+        Assert.Equal({"تم حفظ البيانات"}, Click(f, "save"))
         f.Close()
         Assert.Equal(0, Scalar("select count(*) from repositories"))
         ' No company chosen: importers shows no rows and its save writes none.
