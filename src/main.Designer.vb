@@ -376,12 +376,14 @@ Partial Class main
         '
         'SpClient
         '
+        Me.SpClient.Enabled = False
         Me.SpClient.Name = "SpClient"
         Me.SpClient.Size = New System.Drawing.Size(192, 24)
         Me.SpClient.Text = "حساب عميل معين"
         '
         'AllCliens
         '
+        Me.AllCliens.Enabled = False
         Me.AllCliens.Name = "AllCliens"
         Me.AllCliens.Size = New System.Drawing.Size(192, 24)
         Me.AllCliens.Text = "حساب كل العملاء"
@@ -662,6 +664,7 @@ Partial Class main
         '
         'spentItemMenu
         '
+        Me.spentItemMenu.Enabled = False
         Me.spentItemMenu.Image = Global.VeldaVik.My.Resources.Resources.khazina
         Me.spentItemMenu.Name = "spentItemMenu"
         Me.spentItemMenu.Size = New System.Drawing.Size(223, 26)

@@ -71,6 +71,7 @@ Public Class main
 
     End Sub
     Private Sub MainClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainClose.Click
+        security.mainClose()
         Me.Dispose()
     End Sub
     Private Sub proList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

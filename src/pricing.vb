@@ -31,8 +31,9 @@ Public Class pricing
             dt.Columns.Add("prevPrice", GetType(Double))
             dt.Columns.Add("singlePrice", GetType(Double))
             dt.Columns.Add("amount", GetType(Integer))
+            dt.Columns.Add("ExpireDate", GetType(Date))
             ' Fields of dr1 are read by position, in this SELECT's order (0 catNo, 1 itemNo, 2
-            ' unNo, 3 itemPrice, 4 amount, 5 barcode), so changing the column list shifts every
+            ' unNo, 3 itemPrice, 4 amount, 5 barcode, 6 ExpireDate), so changing the column list shifts every
             ' dr1 index below.
             Dim st As String = "select catNo,itemNo,unNo,itemPrice,amount,barcode,ExpireDate from ibillDetails where ibillNo=@ibNo"
             Dim da As New SqlDataAdapter(st, Con)
@@ -40,7 +41,7 @@ Public Class pricing
             da.Fill(dt1)
             For Each dr1 As DataRow In dt1.Rows
                 ' Values go in by position of dt's columns: 4 totalPrice and 7 singlePrice start
-                ' at 0, 5 gets the invoice price and 8 the quantity.
+                ' at 0, 5 gets the invoice price, 8 the quantity and 9 the expiry.
                 Dim dr As DataRow = dt.NewRow
                 dr(0) = findname("itemName", "items", "catNo", dr1(0), "itemNo", dr1(1), "", "", "", "", "", "")
                 dr(1) = findname("catName", "cats", "catNo", dr1(0), "", "", "", "", "", "", "", "")
@@ -52,6 +53,7 @@ Public Class pricing
                 dr(6) = PrevPrice(dr1(0), dr1(1))
                 dr(7) = 0
                 dr(8) = dr1(4)
+                dr(9) = dr1(6)
                 dt.Rows.Add(dr)
             Next
             purDG.DataSource = dt
@@ -141,9 +143,9 @@ Public Class pricing
                 dr(1) = Val(cNo)
 
                 dr(2) = Val(findnum("itemNo", "items", "catNo", cNo, "itemName", row.Cells(0).Value, "", "", "", "", "", ""))
-                ' Stock rows are keyed with today's date as ExpireDate, so the same item stocked
-                ' on another day gets its own stock row instead of adding to an existing one.
-                dr(3) = Today
+                ' Stock rows are keyed with the bill line's ExpireDate, so the same item with
+                ' another expiry gets its own stock row instead of adding to an existing one.
+                dr(3) = row.DataBoundItem("ExpireDate")
                 dr(4) = row.Cells("price").Value
 
                 dr(5) = row.Cells("Column1").Value

@@ -109,9 +109,9 @@ Public Class PurchaseTests
                             f.submit.PerformClick()
                         End Sub, DialogResult.Yes)
         Assert.Equal(1, shown.Count)
-        Dim st = Table("select repositoryNo, catNo, itemNo, purchasePrice, singleSalePrice, unNo, quantity, barcode, totalPrice from stock").Rows
+        Dim st = Table("select repositoryNo, catNo, itemNo, ExpireDate, purchasePrice, singleSalePrice, unNo, quantity, barcode, totalPrice from stock").Rows
         Assert.Equal(1, st.Count)
-        Assert.Equal(New Object() {1, 1, 1, 2.5, 5.0, 1, 4, "", 4.5}, st(0).ItemArray)
+        Assert.Equal(New Object() {1, 1, 1, #6/30/2027#, 2.5, 5.0, 1, 4, "", 4.5}, st(0).ItemArray)
         Assert.Equal(True, Scalar("select isblocked from importBills"))
         f.disBill.PerformClick()
         Assert.False(f.saveBill.Enabled Or f.addIt.Enabled Or f.delete.Enabled)

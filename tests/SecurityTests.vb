@@ -26,6 +26,17 @@ Public Class SecurityTests
     End Sub
 
     <Fact>
+    Sub TheFirstLoginEnablesOnlyTheUsersItemsAndClosingLogsOut()
+        VeldaVik.My.MyProject.Forms.main = Nothing
+        AddUser("t9", "p9", "BasicDataEntering")
+        Assert.Empty(Run(Sub() secur("t9", "p9")))
+        Dim m = VeldaVik.My.MyProject.Forms.main
+        Assert.False(m.SpClient.Enabled Or m.AllCliens.Enabled Or m.spentItemMenu.Enabled)
+        m.MainClose.PerformClick()
+        Assert.Equal(1, Scalar("select count(*) from Log where LogEvent = N'تسجيل الخروج' and Accountant = @p0", "t9"))
+    End Sub
+
+    <Fact>
     Sub WrongPasswordEnablesNothing()
         Assert.Equal({"تأكد من كلمة المرور"}, Run(Sub() secur("admin", "wrong")))
         EnabledAre()
