@@ -57,6 +57,7 @@ Public Class pricing
                 dt.Rows.Add(dr)
             Next
             purDG.DataSource = dt
+            purDG.Columns("ExpireDate").Visible = False
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
