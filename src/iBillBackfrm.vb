@@ -191,8 +191,10 @@ Public Class iBillBackfrm
                 jjki = 0
             End If
             showAll()
-            ibillDG.CurrentCell = ibillDG.Rows.Item(jk).Cells(0)
-            backGV.CurrentCell = backGV.Rows.Item(jjki).Cells(0)
+            ' A saved position that is now the grid's new row is not made current: under Mono that
+            ' adds a blank row to the bound table.
+            If jk < ibillDG.Rows.Count - 1 Then ibillDG.CurrentCell = ibillDG.Rows.Item(jk).Cells(0)
+            If jjki < backGV.Rows.Count - 1 Then backGV.CurrentCell = backGV.Rows.Item(jjki).Cells(0)
 
         Catch ex As Exception
             ' A null-reference message, such as when no row is current, is not shown; the grids
@@ -266,8 +268,8 @@ Public Class iBillBackfrm
                 vbbml = 0
             End If
             showAll()
-            ibillDG.CurrentCell = ibillDG.Rows.Item(kawl).Cells(0)
-            backGV.CurrentCell = backGV.Rows.Item(vbbml).Cells(0)
+            If kawl < ibillDG.Rows.Count - 1 Then ibillDG.CurrentCell = ibillDG.Rows.Item(kawl).Cells(0)
+            If vbbml < backGV.Rows.Count - 1 Then backGV.CurrentCell = backGV.Rows.Item(vbbml).Cells(0)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -282,14 +284,17 @@ Public Class iBillBackfrm
         Try
             Dim cmd As New SqlClient.SqlCommand
             cmd.Connection = Con
-            ' The columns are named, because ibillDetails has more columns than importBillsBack
-            ' (expiry and barcode stay empty). The amount is always 1, so the total equals the
-            ' unit price.
-            cmd.CommandText = "insert into " & tabl & "(ibillNo,catNo,itemNo,itemPrice,unNo,amount,totalPrice,stocked) values(@ibillNo," & cNo & _
+            ' The new line keeps the expiry, stocked flag and barcode of the line it comes from in
+            ' the other table, which the callers delete only after this insert. The amount is
+            ' always 1, so the total equals the unit price.
+            cmd.CommandText = "insert into " & tabl & "(ibillNo,catNo,itemNo,itemPrice,unNo,amount,totalPrice,stocked,ExpireDate,barcode) select @ibillNo," & cNo & _
                               "," & iNo & "," & itemPrice & _
                               "," & unNo & "," & amnt & _
-                              "," & totVal & ",0)"
+                              "," & totVal & ",stocked,ExpireDate,barcode from " & If(tabl = "ibillDetails", "importBillsBack", "ibillDetails") & _
+                              " where ibillNo=@ibillNo and catNo=@catNo and itemNo=@itemNo"
             cmd.Parameters.AddWithValue("@ibillNo", transNum.Text)
+            cmd.Parameters.AddWithValue("@catNo", cNo)
+            cmd.Parameters.AddWithValue("@itemNo", iNo)
             Open_Con()
             cmd.ExecuteNonQuery()
 

@@ -10,7 +10,7 @@ create table currency (currencyNo int not null primary key, currencyName nvarcha
 create table Depet (jobNo int, rankNo int, staffNo int, Syear int, Smonth int, DepetNo int, salary float(53));
 create table ibillDetails (ibillNo nvarchar(50), catNo int, itemNo int, itemPrice float(53), unNo int, ExpireDate datetime, amount int, totalPrice float(53), stocked int, barcode nvarchar(50));
 create table importBills (ibillNo nvarchar(50) not null primary key, icompanyNo int, importerNo int, totalPrice float(53), payedMoney float(53), remainedMoney float(53), ibillDate datetime, icurrency nvarchar(50), icomments nvarchar(500), repositoryNo int, isblocked bit);
-create table importBillsBack (ibillNo nvarchar(50), catNo int, itemNo int, itemPrice float(53), unNo int, amount int, totalPrice float(53), stocked int);
+create table importBillsBack (ibillNo nvarchar(50), catNo int, itemNo int, itemPrice float(53), unNo int, amount int, totalPrice float(53), stocked int, ExpireDate datetime, barcode nvarchar(50));
 create table importCompanies (icompanyNo int not null primary key, icompanyName nvarchar(100));
 create table importers (importerNo int not null primary key, importerName nvarchar(100), icompanyNo int);
 create table insurance (insuranceNo int not null primary key, insuranceName nvarchar(100), insuranceLoad float(53));

@@ -144,24 +144,28 @@ Public Class PurchaseTests
 
     <Fact>
     Sub AReturnMovesTheUnitsAndBack()
-        Bill("P5", 1, 5, 5, {1, 2.5, 2})
+        Bill("P5", 1, 11, 11, {1, 2.5, 2}, {2, 3, 2})
+        Scalar("update ibillDetails set barcode='111' where itemNo=1")
         Dim f = VeldaVik.My.MyProject.Forms.iBillBackfrm
         f.Show()
         f.transNum.Text = "P5"
         f.GenNumbers.PerformClick()
-        Dim amounts = Function() Table("select 'd', amount, totalPrice from ibillDetails union all select 'b', amount, totalPrice from importBillsBack").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)).ToArray()
         Dim shown = Run(Sub()
-                            For i = 1 To 2
-                                f.ibillDG.CurrentCell = f.ibillDG.Rows(0).Cells(0)
+                            For Each r In {0, 0, 0}
+                                f.ibillDG.CurrentCell = f.ibillDG.Rows(r).Cells(0)
                                 f.addButton.PerformClick()
                             Next
+                            For Each r In {1, 0}
+                                f.backGV.CurrentCell = f.backGV.Rows(r).Cells(0)
+                                f.remButton.PerformClick()
+                            Next
                         End Sub)
-        Assert.Equal({"b 2 5"}, amounts())
-        f.backGV.CurrentCell = f.backGV.Rows(0).Cells(0)
-        shown.AddRange(Run(Sub() f.remButton.PerformClick()))
         Assert.Empty(shown)
-        Assert.Equal({"d 1 2.5", "b 1 2.5"}, amounts())
-        Assert.Equal({"2.5", "2.5", "0"}, {f.toto1.Text, f.BTotal.Text, f.NetVal.Text})
+        Assert.Equal({"b 1 1 2.5", "d 1 1 2.5", "d 2 2 6"}, Table("select 'd', itemNo, amount, totalPrice from ibillDetails union all select 'b', itemNo, amount, totalPrice from importBillsBack order by 1, 2").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+        Assert.Equal({#6/30/2027#, "111"}, Table("select ExpireDate, barcode from ibillDetails where itemNo=1").Rows(0).ItemArray)
+        Assert.Equal({"فيفادول 2", "بنادول 1"}, Lines(f.ibillDG, 0, 2))
+        Assert.Equal({"بنادول 1"}, Lines(f.backGV, 0, 2))
+        Assert.Equal({"8.5", "2.5", "6"}, {f.toto1.Text, f.BTotal.Text, f.NetVal.Text})
         f.Close()
     End Sub
 
@@ -205,7 +209,7 @@ Public Class PurchaseTests
         Bill("P6", 1, 10, 4, {1, 2.5, 4})
         Bill("P7", 1, 6, 6, {2, 3, 2})
         Bill("P8", 2, 9, 0, {3, 3, 3})
-        Scalar("insert into importBillsBack values ('P6', 1, 1, 2.5, 1, 1, 2.5, 0)")
+        Scalar("insert into importBillsBack values ('P6', 1, 1, 2.5, 1, 1, 2.5, 0, null, null)")
         Dim one = VeldaVik.My.MyProject.Forms.SPimporter
         one.Show()
         one.impos.Text = "علي"
