@@ -132,6 +132,7 @@ Public Class ibillManagement
                 Close_Con()
                 UpdatedDT.Clear()
                 transNum.Text = ""
+                showBills()
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -139,6 +139,7 @@ Public Class PurchaseTests
         Assert.Equal(0, Scalar("select count(*) from ibillDetails where ibillNo='P4'"))
         Assert.Equal("P3", Scalar("select ibillNo from importBills"))
         Assert.Empty(Lines(f.ibillDG, 0))
+        Assert.Equal({"P3"}, Lines(f.dgrid2, 0))
         f.Close()
     End Sub
 
