@@ -92,6 +92,8 @@ Public Class dailySales
     ''' </summary>
     Private Sub selectRadio()
         sbillDT.Clear()
+        ' Unbound while refilled, so Mono's grid shows the new rows; it drops or keeps rows otherwise.
+        purDG.DataSource = Nothing
         If todaySys.Checked = True Then
             showSales(Today.Date, dawam.Text)
         ElseIf SpecDate.Checked = True Then
@@ -375,8 +377,8 @@ Public Class dailySales
         dailySalesDT.Rows.Clear()
         Dim hedr As String = ""
         For Each RT As DataGridViewRow In purDG.Rows
-            ' Skips the grid's placeholder row for new entries.
-            If RT.IsNewRow Then
+            ' Skips the grid's placeholder row for new entries and the blank rows Mono's grid leaves.
+            If RT.IsNewRow OrElse IsDBNull(RT.Cells(0).Value) OrElse RT.Cells(0).Value Is Nothing Then
                 Continue For
             End If
             row = dailySalesDT.NewRow

@@ -152,13 +152,23 @@ Public Class SalesTests
     <Fact>
     Sub DailySalesSumTodaysBillsPerItem()
         BillB1()
+        Table("insert into items values (1,2,N'فيفادول',1,'222')")
+        Table("insert into sbillDetails values ('B1',1,2,2,1,'2027-01-01',10,20,1)")
         Dim f = VeldaVik.My.MyProject.Forms.dailySales
+        Dim printer As New Timer With {.Interval = 50}
+        AddHandler printer.Tick, Sub() Application.OpenForms.OfType(Of showPrinters).FirstOrDefault()?.OK_Button.PerformClick()
         Run(Sub()
                 f.Show()
                 f.todaySys.Checked = True
+                f.purDG.CurrentCell = f.purDG.Rows(2).Cells(0)
+                f.refrech.PerformClick()
+                printer.Start()
+                f.PrCard.PerformClick()
+                printer.Stop()
             End Sub)
-        Dim rows = CType(Field(f, "sbillDT"), DataTable).Rows
-        Assert.Equal({"بنادول", "أدوية", "3", "30"}, rows.Cast(Of DataRow).Single().ItemArray.Select(Function(v) CStr(v)))
+        Assert.Equal("50", f.toto.Text)
+        Dim rows = CType(Field(f, "dailySalesDT"), DataTable).Rows
+        Assert.Equal({"أدوية بنادول 3 30", "أدوية فيفادول 2 20"}, rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray.Skip(1))))
         f.Close()
     End Sub
 
