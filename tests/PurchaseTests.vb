@@ -140,6 +140,9 @@ Public Class PurchaseTests
         Assert.Equal("P3", Scalar("select ibillNo from importBills"))
         Assert.Empty(Lines(f.ibillDG, 0))
         Assert.Equal({"P3"}, Lines(f.dgrid2, 0))
+        f.dgrid2.CurrentCell = f.dgrid2.Rows(1).Cells(0)
+        Invoke(f, "dgrid2_CellClick", Nothing, Nothing)
+        Assert.Equal("", f.transNum.Text)
         f.Close()
     End Sub
 
