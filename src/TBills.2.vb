@@ -163,11 +163,9 @@ Partial Public Class tBills
                 CDGV.DataSource = tableIy
                 CHStyles()
             End If
-            If CDGV.Rows.Count > 1 Then
-                CDGV.CurrentCell = CDGV.Rows(DRowListIndex).Cells(0)
-            Else
-                CDGV.CurrentCell = CDGV.Rows(0).Cells(0)
-            End If
+            ' A remembered row that is now the grid's new row is not made current: under Mono that
+            ' adds a blank row to the list.
+            If DRowListIndex < CDGV.Rows.Count - 1 Then CDGV.CurrentCell = CDGV.Rows(DRowListIndex).Cells(0)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -195,6 +193,8 @@ Partial Public Class tBills
             ' The bill's lines are reloaded from the database on each call, so the grid shows only
             ' what is stored.
             UpdatedDT.Clear()
+            ' Unbound while refilled, so Mono's grid shows the new rows; it keeps stale rows otherwise.
+            purDG.DataSource = Nothing
             Dim tbl2, tblBill As New DataTable
             Dim query = "select itemNo,amount,unNo,ExpireDate,sprice,totalPrice,catNo,repositoryNo from sbillDetails where sbillNo=@sbillNo"
             Dim adp1 As New SqlDataAdapter(query, Con)
@@ -232,11 +232,7 @@ Partial Public Class tBills
             remain.Text = tblBill.Rows(0)(3)
             commen.Text = tblBill.Rows(0)(5)
 
-            If purDG.Rows.Count > 1 Then
-                purDG.CurrentCell = purDG.Rows(DRowListIndex).Cells(0)
-            Else
-                purDG.CurrentCell = purDG.Rows(0).Cells(0)
-            End If
+            If DRowListIndex < purDG.Rows.Count - 1 Then purDG.CurrentCell = purDG.Rows(DRowListIndex).Cells(0)
 
         Catch ex As Exception
             MsgBox(ex.Message)

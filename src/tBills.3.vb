@@ -223,18 +223,18 @@ Partial Public Class tBills
                 If (com.ExecuteScalar >= amnt) Then
                     currentAmounty = com.ExecuteScalar - amnt
                     stockFlag = True
+                    comy.CommandText = "update stock set quantity=" + currentAmounty.ToString + " where repositoryNo=" + repoNo.ToString + _
+                        " and catNo=" + cNo.ToString + _
+                        " and itemNo=" + iNo.ToString + " and ExpireDate=@XPDate1"
+                    comy.Parameters.AddWithValue("@XPDate1", pxDate)
+                    Open_Con()
+                    comy.ExecuteNonQuery()
                 Else
                     MsgBox("هذا الصنف غير متوفر بالمخزن")
                     stockFlag = False
                     currentAmounty = 0
                 End If
             End If
-            comy.CommandText = "update stock set quantity=" + currentAmounty.ToString + " where repositoryNo=" + repoNo.ToString + _
-                " and catNo=" + cNo.ToString + _
-                " and itemNo=" + iNo.ToString + " and ExpireDate=@XPDate1"
-            comy.Parameters.AddWithValue("@XPDate1", pxDate)
-            Open_Con()
-            comy.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -462,7 +462,7 @@ Partial Public Class tBills
             ' Parts are joined without zero padding, so the length of the number varies; hour 9,
             ' minute 5, second 7 add "957".
             transNum.Text = Today.Year & Today.Month & Today.Day & Now.Hour & Now.Minute & Now.Second
-            purDG.Rows.Clear()
+            UpdatedDT.Clear()
 
         Catch ex As Exception
             UpdatedDT.Clear()
