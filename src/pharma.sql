@@ -25,7 +25,7 @@ create table purUnits (unNo int not null primary key, unName nvarchar(50));
 create table ranks (rankNo int, rankName nvarchar(100), jobNo int);
 create table repositories (repositoryNo int not null primary key, repositoryName nvarchar(100));
 create table salesBills (sbillNo nvarchar(50) not null primary key, billType nvarchar(10), totalPrice float(53), payedMoney float(53), remainedMoney float(53), sbillDate datetime, comments nvarchar(500), scurrency nvarchar(50), customerName nvarchar(100), disscount float(53), clientNo int, dawam nvarchar(20));
-create table salesBillsBack (sbillNo nvarchar(50), catNo int, itemNo int, defectFlag int, amount int, unNo int, sprice float(53), totalPrice float(53), toRep int, repositoryNo int, newDefCounter int);
+create table salesBillsBack (sbillNo nvarchar(50), catNo int, itemNo int, defectFlag int, amount int, unNo int, sprice float(53), totalPrice float(53), toRep int, repositoryNo int, newDefCounter int, ExpireDate datetime);
 create table sbillDetails (sbillNo nvarchar(50), catNo int, itemNo int, amount int, unNo int, ExpireDate datetime, sprice float(53), totalPrice float(53), repositoryNo int);
 create table sbillInsData (sbillNo nvarchar(50) not null primary key, insuranceNo int, cardNo nvarchar(50), insuredPerson nvarchar(100), patientName nvarchar(100), payedMoney float(53), insLoadMoney float(53));
 create table settings (GFinancialYear int);

@@ -86,6 +86,8 @@ Public Class tbillBack
             Dim reslt As String
             UpDT.Clear()
             orDT.Clear()
+            ' Unbound while refilled, so Mono's grid shows the new rows; it keeps stale rows otherwise.
+            DGV.DataSource = Nothing
             ' tabl is joined into the SQL text, so only the fixed table names from this class are
             ' passed in.
             Dim sql = "select catNo,itemNo,amount,unNo,sprice,totalPrice from " + tabl + " where sbillNo=@billNo"
@@ -125,6 +127,8 @@ Public Class tbillBack
             Dim reslt As String
             UpDT.Clear()
             orDT.Clear()
+            ' Unbound while refilled, so Mono's grid shows the new rows; it keeps stale rows otherwise.
+            DGV.DataSource = Nothing
             Dim sql = "select catNo,itemNo,amount,unNo,sprice,totalPrice,defectFlag,newDefCounter from " + tabl + " where sbillNo=@billNo"
             Dim da As New SqlDataAdapter(sql, Con)
             da.SelectCommand.Parameters.AddWithValue("@billNo", ibillNum)
@@ -250,8 +254,10 @@ Public Class tbillBack
                 iBilcurVal = 0
             End If
             showAll()
-            sbillDGV.CurrentCell = sbillDGV.Rows(cBilcurVal).Cells(0)
-            backGV.CurrentCell = backGV.Rows(iBilcurVal).Cells(0)
+            ' A saved position that is now the grid's new row is not made current: under Mono that
+            ' adds a blank row to the bound table.
+            If cBilcurVal < sbillDGV.Rows.Count - 1 Then sbillDGV.CurrentCell = sbillDGV.Rows(cBilcurVal).Cells(0)
+            If iBilcurVal < backGV.Rows.Count - 1 Then backGV.CurrentCell = backGV.Rows(iBilcurVal).Cells(0)
         Catch ex As Exception
             ' A null-reference error, matched by its message text, is not shown; the grids are
             ' reloaded instead.
@@ -300,10 +306,13 @@ Public Class tbillBack
         Try
             Dim com As New SqlCommand
             com.Connection = Con
-            ' Values are positional, so they must follow the column order of the table. This
-            ' differs from insertDefect only in the fourth value (0 here, 1 there).
-            com.CommandText = "insert into " & tabl & " values(@billNo," & cNo & "," & iNo & ",0," & num & "," & unNo & "," & itemPrice & "," & totVal & ",0,0,1)"
+            ' Values follow the column order of the table; the warehouse and expiry date are those of
+            ' the bill line, which the callers delete only after this insert. This differs from
+            ' insertDefect only in the fourth value (0 here, 1 there).
+            com.CommandText = "insert into " & tabl & " select top 1 @billNo," & cNo & "," & iNo & ",0," & num & "," & unNo & "," & itemPrice & "," & totVal & ",0,repositoryNo,1,ExpireDate from sbillDetails where sbillNo=@billNo and catNo=@catNo and itemNo=@itemNo"
             com.Parameters.AddWithValue("@billNo", transNum.Text)
+            com.Parameters.AddWithValue("@catNo", cNo)
+            com.Parameters.AddWithValue("@itemNo", iNo)
             Open_Con()
             com.ExecuteNonQuery()
         Catch ex As Exception
@@ -393,8 +402,8 @@ Public Class tbillBack
                 iBilcurVal = 0
             End If
             showAll()
-            sbillDGV.CurrentCell = sbillDGV.Rows(cBilcurVal).Cells(0)
-            backGV.CurrentCell = backGV.Rows(iBilcurVal).Cells(0)
+            If cBilcurVal < sbillDGV.Rows.Count - 1 Then sbillDGV.CurrentCell = sbillDGV.Rows(cBilcurVal).Cells(0)
+            If iBilcurVal < backGV.Rows.Count - 1 Then backGV.CurrentCell = backGV.Rows(iBilcurVal).Cells(0)
         Catch ex As Exception
             If Not ex.Message.Contains("instance of an object") Then
                 MsgBox(ex.Message)
@@ -413,8 +422,10 @@ Public Class tbillBack
         Try
             Dim com As New SqlCommand
             com.Connection = Con
-            com.CommandText = "insert into " & tabl & " values(@billNo," & cNo & "," & iNo & ",1," & num & "," & unNo & "," & itemPrice & "," & totVal & ",0,0,1)"
+            com.CommandText = "insert into " & tabl & " select top 1 @billNo," & cNo & "," & iNo & ",1," & num & "," & unNo & "," & itemPrice & "," & totVal & ",0,repositoryNo,1,ExpireDate from sbillDetails where sbillNo=@billNo and catNo=@catNo and itemNo=@itemNo"
             com.Parameters.AddWithValue("@billNo", transNum.Text)
+            com.Parameters.AddWithValue("@catNo", cNo)
+            com.Parameters.AddWithValue("@itemNo", iNo)
             Open_Con()
             com.ExecuteNonQuery()
         Catch ex As Exception
@@ -466,9 +477,12 @@ Public Class tbillBack
         Try
             Dim com As New SqlCommand
             com.Connection = Con
-            ' Eight named sbillDetails columns (no ExpireDate); the new invoice line starts with amount 1.
-            com.CommandText = "insert into " & tabl & " (sbillNo,catNo,itemNo,amount,unNo,sprice,totalPrice,repositoryNo) values(@billNo," & cNo & "," & iNo & "," & num & "," & unNo & "," & itemPrice & "," & totVal & ",0)"
+            ' The new invoice line starts with amount 1 and keeps the warehouse and expiry date of the
+            ' return row it comes from, which the callers delete only after this insert.
+            com.CommandText = "insert into " & tabl & " (sbillNo,catNo,itemNo,amount,unNo,sprice,totalPrice,repositoryNo,ExpireDate) select top 1 @billNo," & cNo & "," & iNo & "," & num & "," & unNo & "," & itemPrice & "," & totVal & ",repositoryNo,ExpireDate from salesBillsBack where sbillNo=@billNo and catNo=@catNo and itemNo=@itemNo"
             com.Parameters.AddWithValue("@billNo", transNum.Text)
+            com.Parameters.AddWithValue("@catNo", cNo)
+            com.Parameters.AddWithValue("@itemNo", iNo)
             Open_Con()
             com.ExecuteNonQuery()
         Catch ex As Exception
@@ -548,8 +562,8 @@ Public Class tbillBack
                 iBilcurVal = 0
             End If
             showAll()
-            sbillDGV.CurrentCell = sbillDGV.Rows(cBilcurVal).Cells(0)
-            backGV.CurrentCell = backGV.Rows(iBilcurVal).Cells(0)
+            If cBilcurVal < sbillDGV.Rows.Count - 1 Then sbillDGV.CurrentCell = sbillDGV.Rows(cBilcurVal).Cells(0)
+            If iBilcurVal < backGV.Rows.Count - 1 Then backGV.CurrentCell = backGV.Rows(iBilcurVal).Cells(0)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -636,7 +650,7 @@ Public Class tbillBack
     Private Sub commToRep_Click(sender As System.Object, e As System.EventArgs) Handles commToRep.Click
         Try
             For Each r As DataGridViewRow In backGV.Rows
-                If r.Cells(6).Value = 1 Then
+                If r.IsNewRow OrElse r.Cells(6).Value = 1 Then
                     Continue For
                 End If
                 Dim Cat As Integer = Val(cotrolsfill.findnum("catNo", "cats", "catName", r.Cells(1).Value, "", "", "", "", "", "", "", ""))
@@ -689,23 +703,27 @@ Public Class tbillBack
         Return nitem
     End Function
     ''' <summary>
-    ''' Adds quan to the current quantity. Example: a stock of 7 and a quan of 2 write 9. When the
-    ''' warehouse has no stock row for the item, the update changes no row and none is inserted.
+    ''' Adds quan to the current quantity of the stock row with the returned line's expiry date.
+    ''' Example: a stock of 7 and a quan of 2 write 9. When the warehouse has no such stock row,
+    ''' the update changes no row and none is inserted.
     ''' </summary>
     Private Sub updateStock(ByVal quan As Integer, ByVal cNo As Integer, ByVal iNo As Integer, ByVal rNo As Integer)
         Dim stockAmount As Integer = 0
+        Dim ownRow As String = "(select ExpireDate from salesBillsBack k where k.sbillNo=@billNo and k.catNo=stock.catNo and k.itemNo=stock.itemNo and k.defectFlag=0)"
 
         Try
             Dim comd As New SqlCommand
             Dim com As New SqlCommand
             com.Connection = Con
-            com.CommandText = "select quantity from stock  where catNo=" + CStr(cNo) + " and itemNo=" + CStr(iNo) + " and repositoryNo=" + CStr(rNo) + ""
+            com.CommandText = "select quantity from stock  where catNo=" + CStr(cNo) + " and itemNo=" + CStr(iNo) + " and repositoryNo=" + CStr(rNo) + " and ExpireDate=" + ownRow
+            com.Parameters.AddWithValue("@billNo", transNum.Text)
             Open_Con()
             If Not IsDBNull(com.ExecuteScalar) Then
                 stockAmount = com.ExecuteScalar
             End If
             comd.Connection = Con
-            comd.CommandText = "update stock set quantity=" & (stockAmount + quan) & " where catNo=" & cNo & " and itemNo=" & iNo & " and repositoryNo=" & rNo
+            comd.CommandText = "update stock set quantity=" & (stockAmount + quan) & " where catNo=" & cNo & " and itemNo=" & iNo & " and repositoryNo=" & rNo & " and ExpireDate=" & ownRow
+            comd.Parameters.AddWithValue("@billNo", transNum.Text)
             ' Runs on Con, which the Open_Con above has opened.
             comd.ExecuteNonQuery()
         Catch ex As Exception
@@ -718,7 +736,7 @@ Public Class tbillBack
     Private Sub zeroize()
         If backGV.Rows.Count <> 0 Then
             For Each r As DataGridViewRow In backGV.Rows
-                r.Cells(7).Value = 0
+                If Not r.IsNewRow Then r.Cells(7).Value = 0
             Next
         End If
 

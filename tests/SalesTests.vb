@@ -190,7 +190,7 @@ Public Class SalesTests
         Table("update salesBills set payedMoney=20 where sbillNo='B1'")
         Table("insert into salesBills values ('B2','Agil',10,10,0,@p0,'',N'الجنيه السوداني',N'سعيد',0,1,N'صباحي')", Today)
         Table("insert into sbillDetails values ('B2',1,1,1,1,'2027-01-01',10,10,1)")
-        Table("insert into salesBillsBack values ('B1',1,1,0,1,1,10,10,0,0,1)")
+        Table("insert into salesBillsBack values ('B1',1,1,0,1,1,10,10,0,0,1,null)")
         Dim all = VeldaVik.My.MyProject.Forms.AllClients
         Run(Sub() all.Show())
         Dim row = CType(all.dgrid.DataSource, DataTable).Select("clientName='سعيد'").Single()
