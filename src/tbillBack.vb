@@ -84,10 +84,11 @@ Public Class tbillBack
         Try
             Dim row As DataRow
             Dim reslt As String
+            ' Unbound while refilled, so Mono's grid shows the new rows; it keeps stale rows, or adds a
+            ' blank one, otherwise.
+            DGV.DataSource = Nothing
             UpDT.Clear()
             orDT.Clear()
-            ' Unbound while refilled, so Mono's grid shows the new rows; it keeps stale rows otherwise.
-            DGV.DataSource = Nothing
             ' tabl is joined into the SQL text, so only the fixed table names from this class are
             ' passed in.
             Dim sql = "select catNo,itemNo,amount,unNo,sprice,totalPrice from " + tabl + " where sbillNo=@billNo"
@@ -125,10 +126,11 @@ Public Class tbillBack
         Try
             Dim row As DataRow
             Dim reslt As String
+            ' Unbound while refilled, so Mono's grid shows the new rows; it keeps stale rows, or adds a
+            ' blank one, otherwise.
+            DGV.DataSource = Nothing
             UpDT.Clear()
             orDT.Clear()
-            ' Unbound while refilled, so Mono's grid shows the new rows; it keeps stale rows otherwise.
-            DGV.DataSource = Nothing
             Dim sql = "select catNo,itemNo,amount,unNo,sprice,totalPrice,defectFlag,newDefCounter from " + tabl + " where sbillNo=@billNo"
             Dim da As New SqlDataAdapter(sql, Con)
             da.SelectCommand.Parameters.AddWithValue("@billNo", ibillNum)
@@ -243,12 +245,12 @@ Public Class tbillBack
             End If
             ' Row indices are saved before showAll because rebinding the grids resets the current
             ' cell.
-            If sbillDGV.Rows.Count >= 1 Then
+            If sbillDGV.CurrentRow IsNot Nothing Then
                 cBilcurVal = sbillDGV.CurrentRow.Index
             Else
                 cBilcurVal = 0
             End If
-            If backGV.Rows.Count >= 1 Then
+            If backGV.CurrentRow IsNot Nothing Then
                 iBilcurVal = backGV.CurrentRow.Index
             Else
                 iBilcurVal = 0
@@ -391,12 +393,12 @@ Public Class tbillBack
                     remItem(transNum.Text, "sbillDetails", Vcat, Vitem, 2)
                 End If
             End If
-            If sbillDGV.Rows.Count >= 1 Then
+            If sbillDGV.CurrentRow IsNot Nothing Then
                 cBilcurVal = sbillDGV.CurrentRow.Index
             Else
                 cBilcurVal = 0
             End If
-            If backGV.Rows.Count >= 1 Then
+            If backGV.CurrentRow IsNot Nothing Then
                 iBilcurVal = backGV.CurrentRow.Index
             Else
                 iBilcurVal = 0
@@ -551,12 +553,12 @@ Public Class tbillBack
                     remItem(transNum.Text, "salesBillsBack", Vcat, Vitem, defectItem)
                 End If
             End If
-            If sbillDGV.Rows.Count >= 1 Then
+            If sbillDGV.CurrentRow IsNot Nothing Then
                 cBilcurVal = sbillDGV.CurrentRow.Index
             Else
                 cBilcurVal = 0
             End If
-            If backGV.Rows.Count >= 1 Then
+            If backGV.CurrentRow IsNot Nothing Then
                 iBilcurVal = backGV.CurrentRow.Index
             Else
                 iBilcurVal = 0

@@ -30,33 +30,71 @@ Public Class SalesTests
         Return o.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
     End Function
 
+    Sub Item2()
+        Table("insert into items values (1,2,N'فيفادول',1,'222')")
+        Table("insert into stock values (1,1,2,'2027-03-01',3,5,1,4,10,'222',100)")
+    End Sub
+
+    ''' <summary>The grid's rows as "item amount", blank rows included.</summary>
+    Function Lines(ByVal g As DataGridView, ByVal amountCol As Integer) As String()
+        Return g.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) String.Concat(r.Cells(0).Value, " ", r.Cells(amountCol).Value)).ToArray()
+    End Function
+
     <Fact>
     Sub BillSavesItsLinesTakesStockAndRemovingAUnitPutsItBack()
+        Item2()
         Dim f = VeldaVik.My.MyProject.Forms.tBills
-        Run(Sub()
-                f.Show()
-                f.refitems.PerformClick()
-                For i = 1 To 3
-                    f.CDGV.CurrentCell = f.CDGV.Rows(0).Cells(0)
-                    f.insItems.PerformClick()
-                Next
-            End Sub)
+        Dim shown = Run(Sub()
+                            f.Show()
+                            f.refitems.PerformClick()
+                            For Each r In {0, 0, 1, 0}
+                                f.CDGV.CurrentCell = f.CDGV.Rows(r).Cells(0)
+                                f.insItems.PerformClick()
+                            Next
+                        End Sub)
         Dim no = f.transNum.Text
-        Assert.Equal(3, Q("select amount from sbillDetails where sbillNo=@p0", no))
-        Assert.Equal(7, Q("select quantity from stock"))
-        Run(Sub()
-                f.purDG.CurrentCell = f.purDG.Rows(0).Cells(0)
-                f.remItems.PerformClick()
-                f.commen.Text = "نقدا"
-            End Sub)
-        Assert.Equal({2.0, 20.0}, Table("select amount,totalPrice from sbillDetails where sbillNo=@p0", no).Rows(0).ItemArray.Select(Function(v) CDbl(v)))
-        Assert.Equal(8, Q("select quantity from stock"))
-        Assert.Equal({20.0, 0.0}, Table("select totalPrice,clientNo from salesBills where sbillNo=@p0", no).Rows(0).ItemArray.Select(Function(v) CDbl(v)))
+        Assert.Equal({"بنادول 3", "فيفادول 1"}, Lines(f.purDG, 1))
+        Assert.Equal({7, 3}, Table("select quantity from stock order by itemNo").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
+        shown.AddRange(Run(Sub()
+                               f.purDG.CurrentCell = f.purDG.Rows(0).Cells(0)
+                               f.remItems.PerformClick()
+                               f.commen.Text = "نقدا"
+                           End Sub))
+        Assert.Equal({"بنادول 2", "فيفادول 1"}, Lines(f.purDG, 1))
+        Assert.Equal({2.0, 20.0}, Table("select amount,totalPrice from sbillDetails where sbillNo=@p0 and itemNo=1", no).Rows(0).ItemArray.Select(Function(v) CDbl(v)))
+        Assert.Equal(8, Q("select quantity from stock where itemNo=1"))
+        Assert.Equal({25.0, 0.0}, Table("select totalPrice,clientNo from salesBills where sbillNo=@p0", no).Rows(0).ItemArray.Select(Function(v) CDbl(v)))
+        Assert.Empty(shown)
         ' Bill numbers are made from the time to the second; the next number must differ.
         Threading.Thread.Sleep(1100)
         Run(Sub() f.confirmIt.PerformClick())
         Run(Sub() f.Close())
-        Assert.Equal(2, Q("select amount from sbillDetails where sbillNo=@p0", no))
+        Assert.Equal(2, Q("select amount from sbillDetails where sbillNo=@p0 and itemNo=1", no))
+    End Sub
+
+    <Fact>
+    Sub AnAmountAboveTheStockRowIsRefusedAndLeavesTheRow()
+        Dim f = VeldaVik.My.MyProject.Forms.tBills
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               ' The amount box is a plain Form holding one TextBox.
+                               Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType Is GetType(Form) AndAlso x.Visible)
+                               If d IsNot Nothing Then
+                                   t.Stop()
+                                   d.Controls.OfType(Of TextBox).Single().Text = "11"
+                                   d.DialogResult = DialogResult.OK
+                               End If
+                           End Sub
+        Dim shown = Run(Sub()
+                            f.Show()
+                            f.refitems.PerformClick()
+                            f.CDGV.CurrentCell = f.CDGV.Rows(0).Cells(0)
+                            t.Start()
+                            Invoke(f, "CDGV_CellDoubleClick", Nothing, Nothing)
+                        End Sub)
+        Assert.Equal({"هذا الصنف غير متوفر بالمخزن"}, shown)
+        Assert.Equal(10, Q("select quantity from stock"))
+        Run(Sub() f.Close(), DialogResult.Yes)
     End Sub
 
     <Fact>
@@ -126,26 +164,70 @@ Public Class SalesTests
     <Fact>
     Sub ReturnMovesUnitsBackAndCommitRestocksThem()
         BillB1(2)
+        Item2()
+        Table("insert into sbillDetails values ('B1',1,2,1,1,'2027-03-01',5,5,1)")
+        Dim f = VeldaVik.My.MyProject.Forms.tbillBack
+        Dim shown = Run(Sub()
+                            f.Show()
+                            f.transNum.Text = "B1"
+                            f.GenNumbers.PerformClick()
+                            For i = 1 To 2
+                                f.sbillDGV.CurrentCell = f.sbillDGV.Rows(0).Cells(0)
+                                f.toBack.PerformClick()
+                            Next
+                            f.sbillDGV.CurrentCell = f.sbillDGV.Rows(0).Cells(0)
+                            f.defectBTN.PerformClick()
+                            f.backGV.CurrentCell = f.backGV.Rows(0).Cells(0)
+                            f.toBill.PerformClick()
+                        End Sub)
+        Assert.Equal("سعيد", f.clientName.Text)
+        Assert.Equal({"بنادول 1"}, Lines(f.sbillDGV, 2))
+        Assert.Equal({"بنادول 1", "فيفادول 1"}, Lines(f.backGV, 2))
+        Assert.Equal({"10", "15"}, {f.toto1.Text, f.toto2.Text})
+        Assert.Equal({1, 1}, Table("select amount,newDefCounter from salesBillsBack where itemNo=1").Rows(0).ItemArray.Select(Function(v) CInt(v)))
+        shown.AddRange(Run(Sub()
+                               f.repos.SelectedIndex = 0
+                               f.commToRep.PerformClick()
+                               f.GenNumbers.PerformClick()
+                           End Sub))
+        Assert.Empty(shown)
+        Assert.Equal({11, 4}, Table("select quantity from stock order by itemNo").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
+        Assert.Equal({"بنادول 1", "فيفادول 1"}, Lines(f.backGV, 2))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Sub ReturningToTheWarehouseAddsToTheLinesOwnExpiryRowOnly()
+        BillB1(1)
+        Table("insert into stock values (1,1,1,'2027-06-01',5,10,1,2,10,'111',100)")
         Dim f = VeldaVik.My.MyProject.Forms.tbillBack
         Run(Sub()
                 f.Show()
                 f.transNum.Text = "B1"
                 f.GenNumbers.PerformClick()
-                For i = 1 To 2
-                    f.sbillDGV.CurrentCell = f.sbillDGV.Rows(0).Cells(0)
-                    f.toBack.PerformClick()
-                Next
-                f.backGV.CurrentCell = f.backGV.Rows(0).Cells(0)
-                f.toBill.PerformClick()
-            End Sub)
-        Assert.Equal("سعيد", f.clientName.Text)
-        Assert.Equal(1, Q("select amount from sbillDetails"))
-        Assert.Equal({1, 1}, Table("select amount,newDefCounter from salesBillsBack").Rows(0).ItemArray.Select(Function(v) CInt(v)))
-        Run(Sub()
+                f.sbillDGV.CurrentCell = f.sbillDGV.Rows(0).Cells(0)
+                f.toBack.PerformClick()
                 f.repos.SelectedIndex = 0
                 f.commToRep.PerformClick()
             End Sub)
-        Assert.Equal(11, Q("select quantity from stock"))
+        Assert.Equal({11, 2}, Table("select quantity from stock order by ExpireDate").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Sub ALineMovedBackFromTheReturnKeepsItsExpiryAndWarehouse()
+        BillB1(1)
+        Dim f = VeldaVik.My.MyProject.Forms.tbillBack
+        Run(Sub()
+                f.Show()
+                f.transNum.Text = "B1"
+                f.GenNumbers.PerformClick()
+                f.sbillDGV.CurrentCell = f.sbillDGV.Rows(0).Cells(0)
+                f.toBack.PerformClick()
+                f.backGV.CurrentCell = f.backGV.Rows(0).Cells(0)
+                f.toBill.PerformClick()
+            End Sub)
+        Assert.Equal({#1/1/2027#, 1}, Table("select ExpireDate,repositoryNo from sbillDetails").Rows(0).ItemArray)
         f.Close()
     End Sub
 
