@@ -10,7 +10,7 @@ create table currency (currencyNo int not null primary key, currencyName nvarcha
 create table Depet (jobNo int, rankNo int, staffNo int, Syear int, Smonth int, DepetNo int, salary float(53));
 create table ibillDetails (ibillNo nvarchar(50), catNo int, itemNo int, itemPrice float(53), unNo int, ExpireDate datetime, amount int, totalPrice float(53), stocked int, barcode nvarchar(50));
 create table importBills (ibillNo nvarchar(50) not null primary key, icompanyNo int, importerNo int, totalPrice float(53), payedMoney float(53), remainedMoney float(53), ibillDate datetime, icurrency nvarchar(50), icomments nvarchar(500), repositoryNo int, isblocked bit);
-create table importBillsBack (ibillNo nvarchar(50), catNo int, itemNo int, itemPrice float(53), unNo int, amount int, totalPrice float(53), stocked int);
+create table importBillsBack (ibillNo nvarchar(50), catNo int, itemNo int, itemPrice float(53), unNo int, amount int, totalPrice float(53), stocked int, ExpireDate datetime, barcode nvarchar(50));
 create table importCompanies (icompanyNo int not null primary key, icompanyName nvarchar(100));
 create table importers (importerNo int not null primary key, importerName nvarchar(100), icompanyNo int);
 create table insurance (insuranceNo int not null primary key, insuranceName nvarchar(100), insuranceLoad float(53));
@@ -25,7 +25,7 @@ create table purUnits (unNo int not null primary key, unName nvarchar(50));
 create table ranks (rankNo int, rankName nvarchar(100), jobNo int);
 create table repositories (repositoryNo int not null primary key, repositoryName nvarchar(100));
 create table salesBills (sbillNo nvarchar(50) not null primary key, billType nvarchar(10), totalPrice float(53), payedMoney float(53), remainedMoney float(53), sbillDate datetime, comments nvarchar(500), scurrency nvarchar(50), customerName nvarchar(100), disscount float(53), clientNo int, dawam nvarchar(20));
-create table salesBillsBack (sbillNo nvarchar(50), catNo int, itemNo int, defectFlag int, amount int, unNo int, sprice float(53), totalPrice float(53), toRep int, repositoryNo int, newDefCounter int);
+create table salesBillsBack (sbillNo nvarchar(50), catNo int, itemNo int, defectFlag int, amount int, unNo int, sprice float(53), totalPrice float(53), toRep int, repositoryNo int, newDefCounter int, ExpireDate datetime);
 create table sbillDetails (sbillNo nvarchar(50), catNo int, itemNo int, amount int, unNo int, ExpireDate datetime, sprice float(53), totalPrice float(53), repositoryNo int);
 create table sbillInsData (sbillNo nvarchar(50) not null primary key, insuranceNo int, cardNo nvarchar(50), insuredPerson nvarchar(100), patientName nvarchar(100), payedMoney float(53), insLoadMoney float(53));
 create table settings (GFinancialYear int);
