@@ -51,7 +51,9 @@ Public Class cats
             Me.dgrid.CurrentCell = Me.dgrid.Rows(dgrid.Rows.Count - 1).Cells(0)
             Dim diff As New DataSet
             diff.Reset()
-            diff = If(DS.GetChanges, DS.Clone)
+            ' With no pending changes GetChanges returns Nothing, so the next line throws and the
+            ' catch shows that message.
+            diff = DS.GetChanges
             '****************************************
             Dim tbhel As DataTable = diff.Tables(0)
             ' This one row is refilled for each changed row and is never added to tbhel.

@@ -27,7 +27,9 @@ Public Class clientCompanies
         Try
             ds1 = New DataSet
             ds1.Reset()
-            ds1 = If(DS.GetChanges, DS.Clone)
+            ' With no pending edits GetChanges returns Nothing, so the next line throws and the
+            ' catch shows that message instead of the saved notice.
+            ds1 = DS.GetChanges
             tbl = ds1.Tables(0)
             ' One scratch row is reused for every changed row; each pass overwrites all its
             ' columns before saveIt reads it.

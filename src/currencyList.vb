@@ -53,7 +53,9 @@ Public Class currencyList
             Dim datarow As DataRow
             ds1.Reset()
 
-            ds1 = If(DS.GetChanges(), DS.Clone)
+            ' When nothing has changed, GetChanges returns Nothing, the next line throws, and the
+            ' catch shows that exception's message.
+            ds1 = DS.GetChanges()
             dt = ds1.Tables(0)
             ' One row object is reused for every changed row, and its values are overwritten on
             ' each pass.
