@@ -10,12 +10,9 @@ Public Class cats
         Try
             '///////Disp/////
             DS = Display("cats", "", "", "", "", "", "", "", "")
-            ' Mono's grid turns its lone new row into a stray unbound row unless it is off while binding.
-            Me.dgrid.AllowUserToAddRows = False
             Me.dgrid.DataSource = DS
             ' The member name must match the table name that Display gives back.
             Me.dgrid.DataMember = "cats"
-            Me.dgrid.AllowUserToAddRows = True
         Catch ex As Exception
 
         End Try
@@ -143,9 +140,5 @@ Public Class cats
     Private Sub tBillLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles tBillLink.LinkClicked
         tBills.MdiParent = main
         tBills.Show()
-    End Sub
-    ' Mono's grid loses a row typed into its new row unless each cell edit reaches the table at once.
-    Private Sub dgrid_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgrid.CellEndEdit
-        Me.BindingContext(dgrid.DataSource, dgrid.DataMember).EndCurrentEdit()
     End Sub
 End Class

@@ -62,11 +62,8 @@ Public Class clientCompanies
             ' DS is replaced on every load, so a later save only sends edits made since this
             ' refresh. Load errors are ignored and the grid keeps its previous data.
             DS = Display("clientCompanies", "", "", "", "", "", "", "", "")
-            ' Mono's grid turns its lone new row into a stray unbound row unless it is off while binding.
-            dgrid.AllowUserToAddRows = False
             dgrid.DataSource = DS
             dgrid.DataMember = "clientCompanies"
-            dgrid.AllowUserToAddRows = True
         Catch ex As Exception
         End Try
     End Sub
@@ -149,9 +146,5 @@ Public Class clientCompanies
     Private Sub LinkLabel6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles pricez.LinkClicked
         Prices.MdiParent = main
         Prices.Show()
-    End Sub
-    ' Mono's grid loses a row typed into its new row unless each cell edit reaches the table at once.
-    Private Sub dgrid_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgrid.CellEndEdit
-        Me.BindingContext(dgrid.DataSource, dgrid.DataMember).EndCurrentEdit()
     End Sub
 End Class

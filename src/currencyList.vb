@@ -20,11 +20,8 @@ Public Class currencyList
     Private Sub Disp()
         Try
             DS = transactions.Display("currency", "", "", "", "", "", "", "", "")
-            ' Mono's grid turns its lone new row into a stray unbound row unless it is off while binding.
-            dgrid.AllowUserToAddRows = False
             dgrid.DataSource = DS
             dgrid.DataMember = "currency"
-            dgrid.AllowUserToAddRows = True
         Catch ex As Exception
 
         End Try
@@ -212,8 +209,4 @@ Public Class currencyList
         RP.PrintToPrinter(1, False, 0, 0)
     End Sub
 
-    ' Mono's grid loses a row typed into its new row unless each cell edit reaches the table at once.
-    Private Sub dgrid_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgrid.CellEndEdit
-        Me.BindingContext(dgrid.DataSource, dgrid.DataMember).EndCurrentEdit()
-    End Sub
 End Class

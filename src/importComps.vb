@@ -4,11 +4,8 @@ Public Class importComps
     Private Sub Disp()
         Try
             DS = Display("importCompanies", "", "", "", "", "", "", "", "")
-            ' Mono's grid turns its lone new row into a stray unbound row unless it is off while binding.
-            Me.dgrid.AllowUserToAddRows = False
             Me.dgrid.DataSource = DS
             Me.dgrid.DataMember = "importCompanies"
-            Me.dgrid.AllowUserToAddRows = True
         Catch ex As Exception
 
         End Try
@@ -97,9 +94,5 @@ Public Class importComps
     Private Sub billBack_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles billBack.LinkClicked
         iBillBackfrm.MdiParent = main
         iBillBackfrm.Show()
-    End Sub
-    ' Mono's grid loses a row typed into its new row unless each cell edit reaches the table at once.
-    Private Sub dgrid_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgrid.CellEndEdit
-        Me.BindingContext(dgrid.DataSource, dgrid.DataMember).EndCurrentEdit()
     End Sub
 End Class

@@ -46,11 +46,8 @@ Public Class importers
                 Dim da As New SqlClient.SqlDataAdapter("select importerNo, importerName from importers where icompanyNo=@icompanyNo", Con)
                 da.SelectCommand.Parameters.AddWithValue("@icompanyNo", Val(findnum("icompanyNo", "importCompanies", "icompanyName", Me.icompanyName.Text, "", "", "", "", "", "", "", "")))
                 da.Fill(DS, "importers")
-                ' Mono's grid turns its lone new row into a stray unbound row unless it is off while binding.
-                dgrid.AllowUserToAddRows = False
                 dgrid.DataSource = DS
                 dgrid.DataMember = "importers"
-                dgrid.AllowUserToAddRows = True
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -109,9 +106,5 @@ Public Class importers
     Private Sub billBack_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles billBack.LinkClicked
         iBillBackfrm.MdiParent = main
         iBillBackfrm.Show()
-    End Sub
-    ' Mono's grid loses a row typed into its new row unless each cell edit reaches the table at once.
-    Private Sub dgrid_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgrid.CellEndEdit
-        Me.BindingContext(dgrid.DataSource, dgrid.DataMember).EndCurrentEdit()
     End Sub
 End Class

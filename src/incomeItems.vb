@@ -46,11 +46,8 @@ Public Class incomeItems
                 Dim da As New SqlClient.SqlDataAdapter("select purItemNo, purItemName from spentItems where catNo=@catNo", Con)
                 da.SelectCommand.Parameters.AddWithValue("@catNo", Val(findnum("catNo", "category", "catName", Me.catName.Text, "", "", "", "", "", "", "", "")))
                 da.Fill(DS, "spentItems")
-                ' Mono's grid turns its lone new row into a stray unbound row unless it is off while binding.
-                dgrid.AllowUserToAddRows = False
                 dgrid.DataSource = DS
                 dgrid.DataMember = "spentItems"
-                dgrid.AllowUserToAddRows = True
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -108,9 +105,5 @@ Public Class incomeItems
     Private Sub salaryLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles salaryLink.LinkClicked
         prepareSalary.MdiParent = main
         prepareSalary.Show()
-    End Sub
-    ' Mono's grid loses a row typed into its new row unless each cell edit reaches the table at once.
-    Private Sub dgrid_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgrid.CellEndEdit
-        Me.BindingContext(dgrid.DataSource, dgrid.DataMember).EndCurrentEdit()
     End Sub
 End Class

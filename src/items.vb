@@ -113,11 +113,8 @@ Public Class items
                     dtab.Rows.Add(dr)
                     dr(3) = dr1(3)
                 Next
-                ' Mono's grid turns its lone new row into a stray unbound row unless it is off while binding.
-                dgrid.AllowUserToAddRows = False
                 dgrid.DataSource = Nothing
                 dgrid.DataSource = dtab
-                dgrid.AllowUserToAddRows = True
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -199,8 +196,4 @@ Public Class items
         cotrolsfill.fillcombo("catName", "cats", Me.catName, "", "", "", "", "", "", "", "", "", "")
     End Sub
 
-    ' Mono's grid loses a row typed into its new row unless each cell edit reaches the table at once.
-    Private Sub dgrid_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgrid.CellEndEdit
-        Me.BindingContext(dgrid.DataSource, dgrid.DataMember).EndCurrentEdit()
-    End Sub
 End Class
