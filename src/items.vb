@@ -94,6 +94,8 @@ Public Class items
     ''' </summary>
     Private Sub Disp()
         Try
+            ' Unbound while refilled, so Mono's grid shows every row and takes a typed new row.
+            dgrid.DataSource = Nothing
             dtab.Clear()
             Dim dt As DataTable
             Dim dr As DataRow
@@ -113,7 +115,6 @@ Public Class items
                     dtab.Rows.Add(dr)
                     dr(3) = dr1(3)
                 Next
-                dgrid.DataSource = Nothing
                 dgrid.DataSource = dtab
             End If
         Catch ex As Exception
@@ -196,4 +197,11 @@ Public Class items
         cotrolsfill.fillcombo("catName", "cats", Me.catName, "", "", "", "", "", "", "", "", "", "")
     End Sub
 
+    ''' <summary>
+    ''' Each cell edit goes to the table at once: under Mono the grid otherwise cancels the row
+    ''' typed into its new row when it ends the edit (one new row is typed at a time there).
+    ''' </summary>
+    Private Sub dgrid_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgrid.CellEndEdit
+        Me.BindingContext(dgrid.DataSource, dgrid.DataMember).EndCurrentEdit()
+    End Sub
 End Class

@@ -95,4 +95,11 @@ Public Class repositories
         tBills.MdiParent = main
         tBills.Show()
     End Sub
+    ''' <summary>
+    ''' Each cell edit goes to the table at once: under Mono the grid otherwise cancels the row
+    ''' typed into its new row when it ends the edit (one new row is typed at a time there).
+    ''' </summary>
+    Private Sub dgrid_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgrid.CellEndEdit
+        Me.BindingContext(dgrid.DataSource, dgrid.DataMember).EndCurrentEdit()
+    End Sub
 End Class

@@ -60,13 +60,15 @@ Public Class BasicDataTests
     <InlineData("clients", "clients", "clientNo", "clientName")>
     <InlineData("currencyList", "currency", "currencyNo", "currencyName")>
     Sub OneTableScreenSavesEditsAndDeletes(ByVal form As String, ByVal table As String, ByVal key As String, ByVal name As String)
+        ' Mono's grid takes one typed row each time the screen opens (README); its blank rows are skipped.
+        For Each k In {50, 51}
+            Dim n = Open(form)
+            TypeNewRow(Grid(n), k, "اسم " & k)
+            Assert.Equal({"تم حفظ البيانات"}, Click(n, "save"))
+            n.Close()
+        Next
         Dim f = Open(form)
         Try
-            For Each k In {50, 51}
-                TypeNewRow(Grid(f), k, "اسم " & k)
-            Next
-            ' The blank rows Mono's grid added on the way are skipped.
-            Assert.Equal({"تم حفظ البيانات"}, Click(f, "save"))
             Dim nameOf50 = Function() Scalar("select " & name & " from " & table & " where " & key & "=@p0", 50)
             Assert.Equal("اسم 50", nameOf50())
             TypeRow(Grid(f), RowOf(Grid(f), 50), 50, "اسم جديد")
@@ -95,13 +97,16 @@ Public Class BasicDataTests
     <InlineData("incomeItems", "category", "catName", "spentItems", "purItemNo", "purItemName", "catNo")>
     Sub ParentComboScreenSavesEditsAndDeletes(ByVal form As String, ByVal parent As String, ByVal combo As String, ByVal child As String, ByVal key As String, ByVal name As String, ByVal fk As String)
         Table("insert into " & parent & " values (7, 'P7'), (8, 'P8')")
+        For Each k In {60, 61}
+            Dim n = Open(form)
+            CType(n.Controls.Find(combo, True)(0), ComboBox).SelectedIndex = 1
+            TypeNewRow(Grid(n), If(form = "items", {k, "عنصر " & k, "قطعة"}, {k, "عنصر " & k}))
+            Assert.Equal({"تم حفظ البيانات"}, Click(n, "save"))
+            n.Close()
+        Next
         Dim f = Open(form)
         Try
             CType(f.Controls.Find(combo, True)(0), ComboBox).SelectedIndex = 1
-            For Each k In {60, 61}
-                TypeNewRow(Grid(f), If(form = "items", {k, "عنصر " & k, "قطعة"}, {k, "عنصر " & k}))
-            Next
-            Assert.Equal({"تم حفظ البيانات"}, Click(f, "save"))
             Dim names = Function() Table("select " & name & " from " & child & " where " & fk & "=8 order by " & key).Rows.Cast(Of DataRow).Select(Function(r) r(0))
             Assert.Equal({"عنصر 60", "عنصر 61"}, names())
             ' After the reload every stored row is shown.
