@@ -116,6 +116,7 @@ Public Class cats
     End Sub
 
     Private Sub cats_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddHandler dgrid.CellEndEdit, AddressOf commitCellEdit
         Disp()
     End Sub
 
@@ -140,12 +141,5 @@ Public Class cats
     Private Sub tBillLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles tBillLink.LinkClicked
         tBills.MdiParent = main
         tBills.Show()
-    End Sub
-    ''' <summary>
-    ''' Each cell edit goes to the table at once: under Mono the grid otherwise cancels the row
-    ''' typed into its new row when it ends the edit (one new row is typed at a time there).
-    ''' </summary>
-    Private Sub dgrid_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgrid.CellEndEdit
-        Me.BindingContext(dgrid.DataSource, dgrid.DataMember).EndCurrentEdit()
     End Sub
 End Class

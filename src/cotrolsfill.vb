@@ -379,4 +379,13 @@ Optional ByVal s6 As String = "", Optional ByVal s7 As String = "", Optional ByV
             MessageBox.Show(ex.Message)
         End Try
     End Sub
+    ''' <summary>
+    ''' A list screen's grid hands each cell edit to its table at once: under Mono the grid
+    ''' otherwise cancels the row typed into its new row when it ends the edit (one new row is
+    ''' typed at a time there).
+    ''' </summary>
+    Public Sub commitCellEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+        Dim dg As DataGridView = sender
+        dg.BindingContext(dg.DataSource, dg.DataMember).EndCurrentEdit()
+    End Sub
 End Module

@@ -8,6 +8,7 @@ Public Class currencyList
     Dim CListDT As New DataTable
     'sub list
     Private Sub currencyList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddHandler dgrid.CellEndEdit, AddressOf commitCellEdit
         ' Runs once per load; adding the same column names again would throw
         ' DuplicateNameException.
         Call Disp()
@@ -209,11 +210,4 @@ Public Class currencyList
         RP.PrintToPrinter(1, False, 0, 0)
     End Sub
 
-    ''' <summary>
-    ''' Each cell edit goes to the table at once: under Mono the grid otherwise cancels the row
-    ''' typed into its new row when it ends the edit (one new row is typed at a time there).
-    ''' </summary>
-    Private Sub dgrid_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgrid.CellEndEdit
-        Me.BindingContext(dgrid.DataSource, dgrid.DataMember).EndCurrentEdit()
-    End Sub
 End Class

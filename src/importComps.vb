@@ -73,6 +73,7 @@ Public Class importComps
     End Sub
 
     Private Sub importComps_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddHandler dgrid.CellEndEdit, AddressOf commitCellEdit
         Disp()
     End Sub
 
@@ -94,12 +95,5 @@ Public Class importComps
     Private Sub billBack_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles billBack.LinkClicked
         iBillBackfrm.MdiParent = main
         iBillBackfrm.Show()
-    End Sub
-    ''' <summary>
-    ''' Each cell edit goes to the table at once: under Mono the grid otherwise cancels the row
-    ''' typed into its new row when it ends the edit (one new row is typed at a time there).
-    ''' </summary>
-    Private Sub dgrid_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgrid.CellEndEdit
-        Me.BindingContext(dgrid.DataSource, dgrid.DataMember).EndCurrentEdit()
     End Sub
 End Class

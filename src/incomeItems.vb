@@ -3,6 +3,7 @@ Public Class incomeItems
     ' directly while it is empty.
     Dim DS As New DataSet
     Private Sub incomeItems_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddHandler dgrid.CellEndEdit, AddressOf commitCellEdit
         cotrolsfill.fillcombo("catName", "category", Me.catName, "", "", "", "", "", "", "", "", "", "")
         Disp()
     End Sub
@@ -105,12 +106,5 @@ Public Class incomeItems
     Private Sub salaryLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles salaryLink.LinkClicked
         prepareSalary.MdiParent = main
         prepareSalary.Show()
-    End Sub
-    ''' <summary>
-    ''' Each cell edit goes to the table at once: under Mono the grid otherwise cancels the row
-    ''' typed into its new row when it ends the edit (one new row is typed at a time there).
-    ''' </summary>
-    Private Sub dgrid_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgrid.CellEndEdit
-        Me.BindingContext(dgrid.DataSource, dgrid.DataMember).EndCurrentEdit()
     End Sub
 End Class

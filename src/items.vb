@@ -16,6 +16,7 @@ Public Class items
         dtab.Columns.Add("barcode", GetType(System.String))
     End Sub
     Private Sub items_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddHandler dgrid.CellEndEdit, AddressOf commitCellEdit
         ' The table must have its columns before Disp fills it. The unit combo column gets its
         ' list before the grid is bound, so the loaded unit names show.
         Me.createDT()
@@ -197,11 +198,4 @@ Public Class items
         cotrolsfill.fillcombo("catName", "cats", Me.catName, "", "", "", "", "", "", "", "", "", "")
     End Sub
 
-    ''' <summary>
-    ''' Each cell edit goes to the table at once: under Mono the grid otherwise cancels the row
-    ''' typed into its new row when it ends the edit (one new row is typed at a time there).
-    ''' </summary>
-    Private Sub dgrid_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgrid.CellEndEdit
-        Me.BindingContext(dgrid.DataSource, dgrid.DataMember).EndCurrentEdit()
-    End Sub
 End Class
