@@ -116,7 +116,7 @@ Public Class cats
     End Sub
 
     Private Sub cats_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        AddHandler dgrid.CellEndEdit, AddressOf commitCellEdit
+        hookNewRow(dgrid)
         Disp()
     End Sub
 

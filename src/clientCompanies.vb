@@ -115,7 +115,7 @@ Public Class clientCompanies
     End Sub
 
     Private Sub clientCompanies_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        AddHandler dgrid.CellEndEdit, AddressOf commitCellEdit
+        hookNewRow(dgrid)
         Disp()
     End Sub
 

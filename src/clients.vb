@@ -77,7 +77,7 @@ Public Class clients
     End Sub
 
     Private Sub clients_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        AddHandler dgrid.CellEndEdit, AddressOf commitCellEdit
+        hookNewRow(dgrid)
         Disp()
     End Sub
 

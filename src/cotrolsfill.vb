@@ -380,12 +380,71 @@ Optional ByVal s6 As String = "", Optional ByVal s7 As String = "", Optional ByV
         End Try
     End Sub
     ''' <summary>
-    ''' A list screen's grid hands each cell edit to its table at once: under Mono the grid
-    ''' otherwise cancels the row typed into its new row when it ends the edit (one new row is
-    ''' typed at a time there).
+    ''' Mono's grid keeps its typing of the new row in the private field new_row_editing; .NET has
+    ''' no such field, and the handlers below then leave the grid to itself.
+    ''' </summary>
+    Private newRowEditing As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+    ''' <summary>
+    ''' A list screen's grid hands each cell edit to its table at once, and under Mono takes any
+    ''' number of rows typed into its new row, one after another and after each rebinding.
+    ''' </summary>
+    Public Sub hookNewRow(ByVal dg As DataGridView)
+        AddHandler dg.CellEndEdit, AddressOf commitCellEdit
+        If IsNothing(newRowEditing) Then Exit Sub
+        AddHandler dg.RowEnter, AddressOf newRowEnter
+        AddHandler dg.CellBeginEdit, AddressOf newRowBeginEdit
+        AddHandler dg.DataBindingComplete, AddressOf newRowBound
+    End Sub
+    ''' <summary>
+    ''' Commits the edit to the table. Mono adds a second grid row for a committed new row, with no
+    ''' table row behind it: the grid rows beyond the table's rows and the new row are removed.
     ''' </summary>
     Public Sub commitCellEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
         Dim dg As DataGridView = sender
-        dg.BindingContext(dg.DataSource, dg.DataMember).EndCurrentEdit()
+        If IsNothing(dg.DataSource) Then Exit Sub
+        Dim cm As CurrencyManager = dg.BindingContext(dg.DataSource, dg.DataMember)
+        cm.EndCurrentEdit()
+        If IsNothing(newRowEditing) Then Exit Sub
+        For i As Integer = dg.Rows.Count - 1 To cm.Count + 1 Step -1
+            dg.Rows.RemoveAt(i - 1)
+        Next
+    End Sub
+    ''' <summary>
+    ''' Entering the new row: Mono would add a table row at once; the flag holds that off until a
+    ''' cell of it is edited. The binding's position cannot reach the new row and pulls the current
+    ''' cell back to the last table row, so it is put on the new row again.
+    ''' </summary>
+    Private Sub newRowEnter(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+        Dim dg As DataGridView = sender
+        If IsNothing(dg.DataSource) OrElse e.RowIndex >= dg.Rows.Count OrElse Not IsNothing(dg.Rows(e.RowIndex).DataBoundItem) Then Exit Sub
+        newRowEditing.SetValue(dg, True)
+        If dg.CurrentCell.RowIndex <> e.RowIndex Then dg.CurrentCell = dg.Rows(e.RowIndex).Cells(e.ColumnIndex)
+    End Sub
+    ''' <summary>
+    ''' Editing a cell of the new row adds its table row, and the edit goes on in that row.
+    ''' </summary>
+    Private Sub newRowBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs)
+        Dim dg As DataGridView = sender
+        If IsNothing(dg.DataSource) OrElse Not IsNothing(dg.Rows(e.RowIndex).DataBoundItem) Then Exit Sub
+        e.Cancel = True
+        newRowEditing.SetValue(dg, False)
+        dg.BindingContext(dg.DataSource, dg.DataMember).AddNew()
+        dg.BeginEdit(True)
+    End Sub
+    ''' <summary>
+    ''' After binding, no new row is being typed, and the grid holds the table's rows and the new row
+    ''' only. A grid that is its form's active control gets the keyboard back, which Mono leaves
+    ''' nowhere after a message box and a rebinding.
+    ''' </summary>
+    Private Sub newRowBound(ByVal sender As Object, ByVal e As DataGridViewBindingCompleteEventArgs)
+        Dim dg As DataGridView = sender
+        newRowEditing.SetValue(dg, False)
+        Dim n As Integer = dg.BindingContext(dg.DataSource, dg.DataMember).Count
+        dg.AllowUserToAddRows = False
+        While dg.Rows.Count > n
+            dg.Rows.RemoveAt(dg.Rows.Count - 1)
+        End While
+        dg.AllowUserToAddRows = True
+        If dg.FindForm.ActiveControl Is dg Then dg.Focus()
     End Sub
 End Module

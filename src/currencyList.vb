@@ -8,7 +8,7 @@ Public Class currencyList
     Dim CListDT As New DataTable
     'sub list
     Private Sub currencyList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        AddHandler dgrid.CellEndEdit, AddressOf commitCellEdit
+        hookNewRow(dgrid)
         ' Runs once per load; adding the same column names again would throw
         ' DuplicateNameException.
         Call Disp()

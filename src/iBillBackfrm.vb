@@ -443,6 +443,8 @@ Public Class iBillBackfrm
 
         ' The tables must have their columns before any load binds them to a grid.
         constructDT()
+        hookNewRow(ibillDG)
+        hookNewRow(backGV)
         ' Column 3 of each grid is the unit combo column, bound to unName.
         DgridCombo("unName", "purUnits", ibillDG.Columns(3), Nothing, Nothing, "")
         DgridCombo("unName", "purUnits", backGV.Columns(3), Nothing, Nothing, "")

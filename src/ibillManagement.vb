@@ -20,6 +20,7 @@ Public Class ibillManagement
     End Sub
     Private Sub ibillManagement_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         iniDT()
+        hookNewRow(dgrid2)
         ' Index 2 is the unit column (unName). Moving the grid columns breaks this binding.
         DgridCombo("unName", "purUnits", ibillDG.Columns(2), Nothing, Nothing, "")
         showBills()

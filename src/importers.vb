@@ -3,7 +3,7 @@ Public Class importers
     ' directly while it is empty.
     Dim DS As New DataSet
     Private Sub importers_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        AddHandler dgrid.CellEndEdit, AddressOf commitCellEdit
+        hookNewRow(dgrid)
         cotrolsfill.fillcombo("icompanyName", "importCompanies", Me.icompanyName, "", "", "", "", "", "", "", "", "", "")
         Disp()
     End Sub

@@ -3,7 +3,7 @@ Public Class incomeItems
     ' directly while it is empty.
     Dim DS As New DataSet
     Private Sub incomeItems_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        AddHandler dgrid.CellEndEdit, AddressOf commitCellEdit
+        hookNewRow(dgrid)
         cotrolsfill.fillcombo("catName", "category", Me.catName, "", "", "", "", "", "", "", "", "", "")
         Disp()
     End Sub

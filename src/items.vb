@@ -16,7 +16,7 @@ Public Class items
         dtab.Columns.Add("barcode", GetType(System.String))
     End Sub
     Private Sub items_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        AddHandler dgrid.CellEndEdit, AddressOf commitCellEdit
+        hookNewRow(dgrid)
         ' The table must have its columns before Disp fills it. The unit combo column gets its
         ' list before the grid is bound, so the loaded unit names show.
         Me.createDT()

@@ -73,7 +73,7 @@ Public Class parUnits
     End Sub
 
     Private Sub parUnits_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        AddHandler dgrid.CellEndEdit, AddressOf commitCellEdit
+        hookNewRow(dgrid)
         Disp()
     End Sub
 

@@ -73,7 +73,7 @@ Public Class spent
     End Sub
 
     Private Sub spent_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        AddHandler dgrid.CellEndEdit, AddressOf commitCellEdit
+        hookNewRow(dgrid)
         Disp()
     End Sub
 

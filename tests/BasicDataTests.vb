@@ -24,16 +24,17 @@ Public Class BasicDataTests
         Return f.Controls.Find("dgrid", True)(0)
     End Function
 
-    ' Types each value into a cell of row r as a user does: the cell made current, edited, committed.
+    ' Types each value into a cell of row r as a user does: the cell made current, edited, committed,
+    ' then Tab to the next cell of the row that is current.
     Private Shared Sub TypeRow(ByVal g As DataGridView, ByVal r As DataGridViewRow, ByVal ParamArray cells() As Object)
         For i = 0 To cells.Length - 1
-            g.CurrentCell = r.Cells(i) : g.BeginEdit(True)
+            g.CurrentCell = If(i = 0, r, g.CurrentRow).Cells(i) : g.BeginEdit(True)
             If TypeOf g.EditingControl Is ComboBox Then g.CurrentCell.Value = cells(i) Else g.EditingControl.Text = cells(i)
             g.EndEdit()
         Next
     End Sub
 
-    ' Enters the grid's new row (Mono then adds a blank row bound to the table) and types into that row.
+    ' Enters the grid's new row and types into it.
     Private Shared Sub TypeNewRow(ByVal g As DataGridView, ByVal ParamArray cells() As Object)
         g.CurrentCell = g.Rows(g.Rows.Count - 1).Cells(0)
         TypeRow(g, g.CurrentRow, cells)
@@ -60,22 +61,25 @@ Public Class BasicDataTests
     <InlineData("clients", "clients", "clientNo", "clientName")>
     <InlineData("currencyList", "currency", "currencyNo", "currencyName")>
     Sub OneTableScreenSavesEditsAndDeletes(ByVal form As String, ByVal table As String, ByVal key As String, ByVal name As String)
-        ' Mono's grid takes one typed row each time the screen opens (README); its blank rows are skipped.
-        For Each k In {50, 51}
-            Dim n = Open(form)
-            TypeNewRow(Grid(n), k, "اسم " & k)
-            Assert.Equal({"تم حفظ البيانات"}, Click(n, "save"))
-            n.Close()
-        Next
+        ' Two rows typed one after another, then one more after a save and a refresh.
         Dim f = Open(form)
         Try
+            ' No blank row stands above the new row.
+            Assert.Equal(CType(Grid(f).BindingContext(Grid(f).DataSource, Grid(f).DataMember), CurrencyManager).Count + 1, Grid(f).Rows.Count)
+            TypeNewRow(Grid(f), 50, "اسم 50")
+            TypeNewRow(Grid(f), 51, "اسم 51")
+            Assert.Equal({"تم حفظ البيانات"}, Click(f, "save"))
+            Click(f, "refrech")
+            TypeNewRow(Grid(f), 52, "اسم 52")
+            Assert.Equal({"تم حفظ البيانات"}, Click(f, "save"))
+            Assert.Equal(3, Scalar("select count(*) from " & table & " where " & key & " in (50, 51, 52)"))
             Dim nameOf50 = Function() Scalar("select " & name & " from " & table & " where " & key & "=@p0", 50)
             Assert.Equal("اسم 50", nameOf50())
             TypeRow(Grid(f), RowOf(Grid(f), 50), 50, "اسم جديد")
             Assert.Equal({"تم حفظ البيانات"}, Click(f, "save"))
             Assert.Equal("اسم جديد", nameOf50())
             DeleteRow(f, 51)
-            Assert.Equal(1, Scalar("select count(*) from " & table & " where " & key & " in (50, 51)"))
+            Assert.Equal(2, Scalar("select count(*) from " & table & " where " & key & " in (50, 51, 52)"))
         Finally
             f.Close()
         End Try
@@ -97,13 +101,13 @@ Public Class BasicDataTests
     <InlineData("incomeItems", "category", "catName", "spentItems", "purItemNo", "purItemName", "catNo")>
     Sub ParentComboScreenSavesEditsAndDeletes(ByVal form As String, ByVal parent As String, ByVal combo As String, ByVal child As String, ByVal key As String, ByVal name As String, ByVal fk As String)
         Table("insert into " & parent & " values (7, 'P7'), (8, 'P8')")
+        Dim n = Open(form)
+        CType(n.Controls.Find(combo, True)(0), ComboBox).SelectedIndex = 1
         For Each k In {60, 61}
-            Dim n = Open(form)
-            CType(n.Controls.Find(combo, True)(0), ComboBox).SelectedIndex = 1
             TypeNewRow(Grid(n), If(form = "items", {k, "عنصر " & k, "قطعة"}, {k, "عنصر " & k}))
-            Assert.Equal({"تم حفظ البيانات"}, Click(n, "save"))
-            n.Close()
         Next
+        Assert.Equal({"تم حفظ البيانات"}, Click(n, "save"))
+        n.Close()
         Dim f = Open(form)
         Try
             CType(f.Controls.Find(combo, True)(0), ComboBox).SelectedIndex = 1
