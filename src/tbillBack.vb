@@ -9,7 +9,8 @@ Public Class tbillBack
     ''' <summary>
     ''' Column order matches the grid columns, and the code reads cells by index: 0 item, 1
     ''' category, 2 amount, 3 unit, 4 unit price, 5 total, 6 defectFlag, 7 newCounter. Reordering
-    ''' these breaks every Cells(n) lookup in the class.
+    ''' these breaks every Cells(n) lookup in the class. ExpireDate comes last in both, in a hidden
+    ''' column: a bill line and a return row are the item at its expiry date.
     ''' </summary>
     Private Sub constructDT()
         'create the datatable according to the names of the dgv columns in the design
@@ -19,6 +20,7 @@ Public Class tbillBack
         UpdatedDT1.Columns.Add("unName", GetType(String))
         UpdatedDT1.Columns.Add("itemPrice", GetType(Double))
         UpdatedDT1.Columns.Add("totalPrice", GetType(Double))
+        UpdatedDT1.Columns.Add("ExpireDate", GetType(Date))
         UpdatedDT2.Columns.Add("itemName", GetType(String))
         UpdatedDT2.Columns.Add("catName", GetType(String))
         UpdatedDT2.Columns.Add("amount", GetType(Integer))
@@ -27,6 +29,7 @@ Public Class tbillBack
         UpdatedDT2.Columns.Add("totalPrice", GetType(Double))
         UpdatedDT2.Columns.Add("defectFlag", GetType(Double))
         UpdatedDT2.Columns.Add("newCounter", GetType(Integer))
+        UpdatedDT2.Columns.Add("ExpireDate", GetType(Date))
 
     End Sub
     Private Sub tbillBack_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
@@ -68,6 +71,8 @@ Public Class tbillBack
     End Sub
     Private Sub GenNumbers_Click(sender As System.Object, e As System.EventArgs) Handles GenNumbers.Click
         showAll()
+        getiBillTotal()
+        getBiBillTotal()
         CHStyles()
     End Sub
     ''' <summary>
@@ -91,7 +96,7 @@ Public Class tbillBack
             orDT.Clear()
             ' tabl is joined into the SQL text, so only the fixed table names from this class are
             ' passed in.
-            Dim sql = "select catNo,itemNo,amount,unNo,sprice,totalPrice from " + tabl + " where sbillNo=@billNo"
+            Dim sql = "select catNo,itemNo,amount,unNo,sprice,totalPrice,ExpireDate from " + tabl + " where sbillNo=@billNo"
             Dim da As New SqlDataAdapter(sql, Con)
             da.SelectCommand.Parameters.AddWithValue("@billNo", ibillNum)
             da.Fill(orDT)
@@ -106,9 +111,11 @@ Public Class tbillBack
                     row(3) = cotrolsfill.findname("unName", "purUnits", "unNo", r(3), "", "", "", "", "", "", "", "")
                     row(4) = r(4)
                     row(5) = r(5)
+                    row(6) = r(6)
                     UpDT.Rows.Add(row)
                 Next
                 DGV.DataSource = UpDT
+                DGV.Columns("ExpireDate").Visible = False
                 showmain(ibillNum)
             Else
                 If tabl = "ibillDetails" Then
@@ -131,7 +138,7 @@ Public Class tbillBack
             DGV.DataSource = Nothing
             UpDT.Clear()
             orDT.Clear()
-            Dim sql = "select catNo,itemNo,amount,unNo,sprice,totalPrice,defectFlag,newDefCounter from " + tabl + " where sbillNo=@billNo"
+            Dim sql = "select catNo,itemNo,amount,unNo,sprice,totalPrice,defectFlag,newDefCounter,ExpireDate from " + tabl + " where sbillNo=@billNo"
             Dim da As New SqlDataAdapter(sql, Con)
             da.SelectCommand.Parameters.AddWithValue("@billNo", ibillNum)
             da.Fill(orDT)
@@ -146,9 +153,11 @@ Public Class tbillBack
                     row(5) = r(5)
                     row(6) = r(6)
                     row(7) = r(7)
+                    row(8) = r(8)
                     UpDT.Rows.Add(row)
                 Next
                 DGV.DataSource = UpDT
+                DGV.Columns("ExpireDate").Visible = False
                 showmain(ibillNum)
             Else
                 If tabl = "ibillDetails" Then
@@ -210,9 +219,10 @@ Public Class tbillBack
             Vcat = Val(cotrolsfill.findnum("catNo", "cats", "catName", sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells(1).Value, "", "", "", "", "", "", "", ""))
             Vitem = Val(cotrolsfill.findnum("itemNo", "items", "catNo", Vcat, "itemName", sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells(0).Value, "", "", "", "", "", ""))
             itemName = sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells(0).Value
-            ' Only a sound row (defectFlag 0) counts as the same item here. If the item has only a
-            ' defective return row, a separate sound row is inserted instead.
-            If findDuple(itemName, backGV, 0) Then ' we have same item in the back invoice
+            Dim xDate As Date = sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells("ExpireDate").Value
+            ' Only a sound row (defectFlag 0) of the line's expiry counts as the same item here. If
+            ' it has only a defective return row, a separate sound row is inserted instead.
+            If findDuple(itemName, backGV, 0, xDate) Then ' we have same item in the back invoice
                 If sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells(2).Value > 0 Then
                     ' Moves one unit. Example: an invoice line of 3 at price 10 becomes 2 with
                     ' total 20, and a return row holding 1 at 10 becomes 2 with total 20.
@@ -221,26 +231,26 @@ Public Class tbillBack
                     ' Must come before the price read below, which takes the unit price from
                     ' backGV's current row.
                     backGV.CurrentCell = backGV.Rows(indox).Cells(0)
-                    updateData(transNum.Text, "sbillDetails", newamount, newTotal, Vcat, Vitem)
+                    updateData(transNum.Text, "sbillDetails", newamount, newTotal, Vcat, Vitem, xDate)
                     Becuramnt = backGV.Rows(indox).Cells(2).Value + 1
                     BeTotal = Becuramnt * backGV.Rows(backGV.CurrentRow.Index).Cells(4).Value
-                    updateData(transNum.Text, "salesBillsBack", Becuramnt, BeTotal, Vcat, Vitem, 0)
+                    updateData(transNum.Text, "salesBillsBack", Becuramnt, BeTotal, Vcat, Vitem, 0, xDate)
                     If newamount <= 0 Then
-                        ' With ret 2 the delete ignores the defect flag, so the item's invoice
-                        ' line is removed once its amount reaches 0.
-                        remItem(transNum.Text, "sbillDetails", Vcat, Vitem, 2)
+                        ' With ret 2 the delete ignores the defect flag, so the invoice line of
+                        ' this expiry is removed once its amount reaches 0.
+                        remItem(transNum.Text, "sbillDetails", Vcat, Vitem, 2, xDate)
                     End If
                 End If
             Else
                 newamount = sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells(2).Value - 1
                 newTotal = newamount * sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells(4).Value
-                updateData(transNum.Text, "sbillDetails", newamount, newTotal, Vcat, Vitem)
+                updateData(transNum.Text, "sbillDetails", newamount, newTotal, Vcat, Vitem, xDate)
                 uNo = Val(cotrolsfill.findnum("unNo", "purUnits", "unName", sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells(3).Value, "", "", "", "", "", "", "", ""))
                 ' A new return row always starts with amount 1 and a total equal to the unit
                 ' price.
-                insertData(transNum.Text, "salesBillsBack", uNo, sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells(4).Value, Vcat, Vitem)
+                insertData(transNum.Text, "salesBillsBack", uNo, sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells(4).Value, Vcat, Vitem, xDate)
                 If newamount <= 0 Then
-                    remItem(transNum.Text, "sbillDetails", Vcat, Vitem, 2)
+                    remItem(transNum.Text, "sbillDetails", Vcat, Vitem, 2, xDate)
                 End If
             End If
             ' Row indices are saved before showAll because rebinding the grids resets the current
@@ -271,12 +281,12 @@ Public Class tbillBack
         End Try
     End Sub
     ''' <summary>
-    ''' Sets the field indox to the index of the last matching row as a side effect, and callers
-    ''' read indox right after the call. A defCheker of 0 or 1 also requires column 6 (defectFlag)
-    ''' to equal it. A value of 2 ignores the flag and is the only value usable on sbillDGV, which
-    ''' has just six columns.
+    ''' Sets the field indox to the index of the last row of the item at expiry xDate as a side
+    ''' effect, and callers read indox right after the call. A defCheker of 0 or 1 also requires
+    ''' column 6 (defectFlag) to equal it. A value of 2 ignores the flag and is the only value
+    ''' usable on sbillDGV, which has no defectFlag column.
     ''' </summary>
-    Private Function findDuple(ByVal theKey As String, ByVal dgv As DataGridView, ByVal defCheker As Integer)
+    Private Function findDuple(ByVal theKey As String, ByVal dgv As DataGridView, ByVal defCheker As Integer, ByVal xDate As Date)
         Dim theBool As Boolean = False
         Dim lastRowIndex As Integer
         Try
@@ -284,12 +294,12 @@ Public Class tbillBack
             ' Stops at Rows.Count - 2 to skip the grid's trailing new-row placeholder.
             For n As Integer = 0 To lastRowIndex - 2 Step 1
                 If defCheker = 0 Or defCheker = 1 Then
-                    If theKey = dgv.Rows(n).Cells(0).Value.ToString And dgv.Rows(n).Cells(6).Value = defCheker Then
+                    If theKey = dgv.Rows(n).Cells(0).Value.ToString And dgv.Rows(n).Cells(6).Value = defCheker And dgv.Rows(n).Cells("ExpireDate").Value = xDate Then
                         theBool = True
                         indox = dgv.Rows(n).Index
                     End If
                 Else
-                    If theKey = dgv.Rows(n).Cells(0).Value.ToString Then
+                    If theKey = dgv.Rows(n).Cells(0).Value.ToString And dgv.Rows(n).Cells("ExpireDate").Value = xDate Then
                         theBool = True
                         indox = dgv.Rows(n).Index
                     End If
@@ -302,7 +312,7 @@ Public Class tbillBack
         Return theBool
 
     End Function
-    Private Sub insertData(ByVal billNo As String, ByVal tabl As String, ByVal unNo As Integer, ByVal itemPrice As Double, ByVal cNo As Integer, ByVal iNo As Integer)
+    Private Sub insertData(ByVal billNo As String, ByVal tabl As String, ByVal unNo As Integer, ByVal itemPrice As Double, ByVal cNo As Integer, ByVal iNo As Integer, ByVal xDate As Date)
         Dim num As Integer = 1
         Dim totVal As Double = num * itemPrice
         Try
@@ -311,26 +321,28 @@ Public Class tbillBack
             ' Values follow the column order of the table; the warehouse and expiry date are those of
             ' the bill line, which the callers delete only after this insert. This differs from
             ' insertDefect only in the fourth value (0 here, 1 there).
-            com.CommandText = "insert into " & tabl & " select top 1 @billNo," & cNo & "," & iNo & ",0," & num & "," & unNo & "," & itemPrice & "," & totVal & ",0,repositoryNo,1,ExpireDate from sbillDetails where sbillNo=@billNo and catNo=@catNo and itemNo=@itemNo"
+            com.CommandText = "insert into " & tabl & " select top 1 @billNo," & cNo & "," & iNo & ",0," & num & "," & unNo & "," & itemPrice & "," & totVal & ",0,repositoryNo,1,ExpireDate from sbillDetails where sbillNo=@billNo and catNo=@catNo and itemNo=@itemNo and ExpireDate=@xDate"
             com.Parameters.AddWithValue("@billNo", transNum.Text)
             com.Parameters.AddWithValue("@catNo", cNo)
             com.Parameters.AddWithValue("@itemNo", iNo)
+            com.Parameters.AddWithValue("@xDate", xDate)
             Open_Con()
             com.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
     End Sub
-    Sub updateData(ByVal billNo As String, ByVal tabl As String, ByVal Amnt As Integer, ByVal totVal As Double, ByVal cNo As Integer, ByVal iNo As Integer, ByVal def As Int16)
+    Sub updateData(ByVal billNo As String, ByVal tabl As String, ByVal Amnt As Integer, ByVal totVal As Double, ByVal cNo As Integer, ByVal iNo As Integer, ByVal def As Int16, ByVal xDate As Date)
         Try
             ' Besides amount and total, this overload rewrites newDefCounter and matches only the
             ' row with the given defectFlag. Sound and defective return rows of one item therefore
             ' stay separate.
-            Dim countr As Integer = countNewItems(cNo, iNo, def, "down")
+            Dim countr As Integer = countNewItems(cNo, iNo, def, "down", xDate)
             Dim com As New SqlCommand
             com.Connection = Con
-            com.CommandText = "update " & tabl & " set amount=" & Amnt & ",newDefCounter=" & countr & ", totalPrice=" & totVal & " where sbillNo=@billNo and catNo=" & cNo & " and itemNo=" & iNo & " and defectFlag=" & def
+            com.CommandText = "update " & tabl & " set amount=" & Amnt & ",newDefCounter=" & countr & ", totalPrice=" & totVal & " where sbillNo=@billNo and catNo=" & cNo & " and itemNo=" & iNo & " and defectFlag=" & def & " and ExpireDate=@xDate"
             com.Parameters.AddWithValue("@billNo", billNo)
+            com.Parameters.AddWithValue("@xDate", xDate)
             Open_Con()
             com.ExecuteNonQuery()
         Catch ex As Exception
@@ -369,28 +381,30 @@ Public Class tbillBack
             Vcat = Val(cotrolsfill.findnum("catNo", "cats", "catName", sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells(1).Value, "", "", "", "", "", "", "", ""))
             Vitem = Val(cotrolsfill.findnum("itemNo", "items", "catNo", Vcat, "itemName", sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells(0).Value, "", "", "", "", "", ""))
             itemName = sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells(0).Value
-            ' Only a defective row (defectFlag 1) of the item counts as the same item here.
-            If findDuple(itemName, backGV, 1) Then 'we found the item in the back invoic
+            Dim xDate As Date = sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells("ExpireDate").Value
+            ' Only a defective row (defectFlag 1) of the item at this expiry counts as the same
+            ' item here.
+            If findDuple(itemName, backGV, 1, xDate) Then 'we found the item in the back invoic
                 If sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells(2).Value > 0 Then
                     newamount = sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells(2).Value - 1
                     newTotal = newamount * sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells(4).Value
                     backGV.CurrentCell = backGV.Rows(indox).Cells(0)
-                    updateData(transNum.Text, "sbillDetails", newamount, newTotal, Vcat, Vitem)
+                    updateData(transNum.Text, "sbillDetails", newamount, newTotal, Vcat, Vitem, xDate)
                     Becuramnt = backGV.Rows(indox).Cells(2).Value + 1
                     BeTotal = Becuramnt * backGV.Rows(backGV.CurrentRow.Index).Cells(4).Value
-                    updateData(transNum.Text, "salesBillsBack", Becuramnt, BeTotal, Vcat, Vitem, 1)
+                    updateData(transNum.Text, "salesBillsBack", Becuramnt, BeTotal, Vcat, Vitem, 1, xDate)
                     If newamount <= 0 Then
-                        remItem(transNum.Text, "sbillDetails", Vcat, Vitem, 2)
+                        remItem(transNum.Text, "sbillDetails", Vcat, Vitem, 2, xDate)
                     End If
                 End If
             Else 'we have to add a new row in the back invoice
                 newamount = sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells(2).Value - 1
                 newTotal = newamount * sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells(4).Value
-                updateData(transNum.Text, "sbillDetails", newamount, newTotal, Vcat, Vitem)
+                updateData(transNum.Text, "sbillDetails", newamount, newTotal, Vcat, Vitem, xDate)
                 uNo = Val(cotrolsfill.findnum("unNo", "purUnits", "unName", sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells(3).Value, "", "", "", "", "", "", "", ""))
-                insertDefect(transNum.Text, "salesBillsBack", uNo, sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells(4).Value, Vcat, Vitem)
+                insertDefect(transNum.Text, "salesBillsBack", uNo, sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells(4).Value, Vcat, Vitem, xDate)
                 If newamount <= 0 Then
-                    remItem(transNum.Text, "sbillDetails", Vcat, Vitem, 2)
+                    remItem(transNum.Text, "sbillDetails", Vcat, Vitem, 2, xDate)
                 End If
             End If
             If sbillDGV.CurrentRow IsNot Nothing Then
@@ -418,34 +432,36 @@ Public Class tbillBack
     ''' <summary>
     ''' Same as insertData, but the fourth value is 1, so the new return row is stored as defective.
     ''' </summary>
-    Private Sub insertDefect(ByVal billNo As String, ByVal tabl As String, ByVal unNo As Integer, ByVal itemPrice As Double, ByVal cNo As Integer, ByVal iNo As Integer)
+    Private Sub insertDefect(ByVal billNo As String, ByVal tabl As String, ByVal unNo As Integer, ByVal itemPrice As Double, ByVal cNo As Integer, ByVal iNo As Integer, ByVal xDate As Date)
         Dim num As Integer = 1
         Dim totVal As Double = num * itemPrice
         Try
             Dim com As New SqlCommand
             com.Connection = Con
-            com.CommandText = "insert into " & tabl & " select top 1 @billNo," & cNo & "," & iNo & ",1," & num & "," & unNo & "," & itemPrice & "," & totVal & ",0,repositoryNo,1,ExpireDate from sbillDetails where sbillNo=@billNo and catNo=@catNo and itemNo=@itemNo"
+            com.CommandText = "insert into " & tabl & " select top 1 @billNo," & cNo & "," & iNo & ",1," & num & "," & unNo & "," & itemPrice & "," & totVal & ",0,repositoryNo,1,ExpireDate from sbillDetails where sbillNo=@billNo and catNo=@catNo and itemNo=@itemNo and ExpireDate=@xDate"
             com.Parameters.AddWithValue("@billNo", transNum.Text)
             com.Parameters.AddWithValue("@catNo", cNo)
             com.Parameters.AddWithValue("@itemNo", iNo)
+            com.Parameters.AddWithValue("@xDate", xDate)
             Open_Con()
             com.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub remItem(ByVal billNo As String, ByVal tabl As String, ByVal cNo As Integer, ByVal iNo As Integer, ByVal ret As Int16)
+    Private Sub remItem(ByVal billNo As String, ByVal tabl As String, ByVal cNo As Integer, ByVal iNo As Integer, ByVal ret As Int16, ByVal xDate As Date)
         'ret =2 if the item is defect or not, retn=1 if the item is defect, retn=0 if the item is not defect
-        'this function is for removing the item from BILL or BACK invoice
+        'this function is for removing the item at expiry xDate from BILL or BACK invoice
         Try
             Dim com As New SqlCommand
             com.Connection = Con
             If ret = 0 Or ret = 1 Then
-                com.CommandText = "delete from " & tabl & " where sbillNo=@billNo and catNo=" & cNo & " and itemNo=" & iNo & " and defectFlag=" & ret
+                com.CommandText = "delete from " & tabl & " where sbillNo=@billNo and catNo=" & cNo & " and itemNo=" & iNo & " and defectFlag=" & ret & " and ExpireDate=@xDate"
             Else
-                com.CommandText = "delete from " & tabl & " where sbillNo=@billNo and catNo=" & cNo & " and itemNo=" & iNo & ""
+                com.CommandText = "delete from " & tabl & " where sbillNo=@billNo and catNo=" & cNo & " and itemNo=" & iNo & " and ExpireDate=@xDate"
             End If
             com.Parameters.AddWithValue("@billNo", billNo)
+            com.Parameters.AddWithValue("@xDate", xDate)
             Open_Con()
             com.ExecuteNonQuery()
         Catch ex As Exception
@@ -456,14 +472,15 @@ Public Class tbillBack
     ''' This overload ignores defectFlag and leaves newDefCounter untouched; it is used for
     ''' sbillDetails.
     ''' </summary>
-    Sub updateData(ByVal billNo As String, ByVal tabl As String, ByVal Amnt As Integer, ByVal totVal As Double, ByVal cNo As Integer, ByVal iNo As Integer)
+    Sub updateData(ByVal billNo As String, ByVal tabl As String, ByVal Amnt As Integer, ByVal totVal As Double, ByVal cNo As Integer, ByVal iNo As Integer, ByVal xDate As Date)
         'to update the new amount
         Try
 
             Dim com As New SqlCommand
             com.Connection = Con
-            com.CommandText = "update " & tabl & " set amount=" & Amnt & ", totalPrice=" & totVal & " where sbillNo=@billNo and catNo=" & cNo & " and itemNo=" & iNo & ""
+            com.CommandText = "update " & tabl & " set amount=" & Amnt & ", totalPrice=" & totVal & " where sbillNo=@billNo and catNo=" & cNo & " and itemNo=" & iNo & " and ExpireDate=@xDate"
             com.Parameters.AddWithValue("@billNo", billNo)
+            com.Parameters.AddWithValue("@xDate", xDate)
             Open_Con()
             com.ExecuteNonQuery()
         Catch ex As Exception
@@ -473,7 +490,7 @@ Public Class tbillBack
 #End Region
 
 #Region "move to the invoice"
-    Private Sub insertDataBack(ByVal billNo As String, ByVal tabl As String, ByVal unNo As Integer, ByVal itemPrice As Double, ByVal cNo As Integer, ByVal iNo As Integer)
+    Private Sub insertDataBack(ByVal billNo As String, ByVal tabl As String, ByVal unNo As Integer, ByVal itemPrice As Double, ByVal cNo As Integer, ByVal iNo As Integer, ByVal xDate As Date)
         Dim num As Integer = 1
         Dim totVal As Double = num * itemPrice
         Try
@@ -481,10 +498,11 @@ Public Class tbillBack
             com.Connection = Con
             ' The new invoice line starts with amount 1 and keeps the warehouse and expiry date of the
             ' return row it comes from, which the callers delete only after this insert.
-            com.CommandText = "insert into " & tabl & " (sbillNo,catNo,itemNo,amount,unNo,sprice,totalPrice,repositoryNo,ExpireDate) select top 1 @billNo," & cNo & "," & iNo & "," & num & "," & unNo & "," & itemPrice & "," & totVal & ",repositoryNo,ExpireDate from salesBillsBack where sbillNo=@billNo and catNo=@catNo and itemNo=@itemNo"
+            com.CommandText = "insert into " & tabl & " (sbillNo,catNo,itemNo,amount,unNo,sprice,totalPrice,repositoryNo,ExpireDate) select top 1 @billNo," & cNo & "," & iNo & "," & num & "," & unNo & "," & itemPrice & "," & totVal & ",repositoryNo,ExpireDate from salesBillsBack where sbillNo=@billNo and catNo=@catNo and itemNo=@itemNo and ExpireDate=@xDate"
             com.Parameters.AddWithValue("@billNo", transNum.Text)
             com.Parameters.AddWithValue("@catNo", cNo)
             com.Parameters.AddWithValue("@itemNo", iNo)
+            com.Parameters.AddWithValue("@xDate", xDate)
             Open_Con()
             com.ExecuteNonQuery()
         Catch ex As Exception
@@ -518,9 +536,10 @@ Public Class tbillBack
             Vcat = Val(cotrolsfill.findnum("catNo", "cats", "catName", backGV.Rows(backGV.CurrentRow.Index).Cells(1).Value, "", "", "", "", "", "", "", ""))
             Vitem = Val(cotrolsfill.findnum("itemNo", "items", "catNo", Vcat, "itemName", backGV.Rows(backGV.CurrentRow.Index).Cells(0).Value, "", "", "", "", "", ""))
             itemName = backGV.Rows(backGV.CurrentRow.Index).Cells(0).Value
-            ' The sales invoice has no defect flag, so any line of the same item receives the
-            ' unit.
-            If findDuple(itemName, sbillDGV, 2) Then 'we found the item in the sales invoice
+            Dim xDate As Date = backGV.Rows(backGV.CurrentRow.Index).Cells("ExpireDate").Value
+            ' The sales invoice has no defect flag, so the line of the same item and expiry
+            ' receives the unit.
+            If findDuple(itemName, sbillDGV, 2, xDate) Then 'we found the item in the sales invoice
                 If backGV.Rows(backGV.CurrentRow.Index).Cells(2).Value > 0 Then
                     newamount = backGV.Rows(backGV.CurrentRow.Index).Cells(2).Value - 1
                     ' Example: a return row of 2 at price 10 becomes 1 with total 10, and an
@@ -528,29 +547,29 @@ Public Class tbillBack
                     newTotal = newamount * backGV.Rows(backGV.CurrentRow.Index).Cells(4).Value
                     sbillDGV.CurrentCell = sbillDGV.Rows(indox).Cells(0)
                     ' The counter is read before updateData, which counts one more unit "down".
-                    Dim newamm As Integer = countNewItems(Vcat, Vitem, defectItem, "up")
-                    updateData(transNum.Text, "salesBillsBack", newamount, newTotal, Vcat, Vitem, defectItem)
+                    Dim newamm As Integer = countNewItems(Vcat, Vitem, defectItem, "up", xDate)
+                    updateData(transNum.Text, "salesBillsBack", newamount, newTotal, Vcat, Vitem, defectItem, xDate)
                     cBackCurVal = sbillDGV.Rows(indox).Cells(2).Value + 1
                     BillTotal = cBackCurVal * sbillDGV.Rows(sbillDGV.CurrentRow.Index).Cells(4).Value
-                    updateData(transNum.Text, "sbillDetails", cBackCurVal, BillTotal, Vcat, Vitem)
+                    updateData(transNum.Text, "sbillDetails", cBackCurVal, BillTotal, Vcat, Vitem, xDate)
 
-                    updateNewItemCounter(newamm, Vcat, Vitem, defectItem)
+                    updateNewItemCounter(newamm, Vcat, Vitem, defectItem, xDate)
                     If newamount <= 0 Then
-                        ' Deletes only the return row with this defect flag, leaving the item's
-                        ' other return row in place.
-                        remItem(transNum.Text, "salesBillsBack", Vcat, Vitem, defectItem)
+                        ' Deletes only the return row with this defect flag and expiry, leaving
+                        ' the item's other return rows in place.
+                        remItem(transNum.Text, "salesBillsBack", Vcat, Vitem, defectItem, xDate)
                     End If
                 End If
             Else 'we have to add a new row in the sales invoice
                 newamount = backGV.Rows(backGV.CurrentRow.Index).Cells(2).Value - 1
                 newTotal = newamount * backGV.Rows(backGV.CurrentRow.Index).Cells(4).Value
-                Dim newamm As Integer = countNewItems(Vcat, Vitem, defectItem, "up")
-                updateData(transNum.Text, "salesBillsBack", newamount, newTotal, Vcat, Vitem, defectItem)
+                Dim newamm As Integer = countNewItems(Vcat, Vitem, defectItem, "up", xDate)
+                updateData(transNum.Text, "salesBillsBack", newamount, newTotal, Vcat, Vitem, defectItem, xDate)
                 uNo = Val(cotrolsfill.findnum("unNo", "purUnits", "unName", backGV.Rows(backGV.CurrentRow.Index).Cells(3).Value, "", "", "", "", "", "", "", ""))
-                insertDataBack(transNum.Text, "sbillDetails", uNo, backGV.Rows(backGV.CurrentRow.Index).Cells(4).Value, Vcat, Vitem)
-                updateNewItemCounter(newamm, Vcat, Vitem, defectItem)
+                insertDataBack(transNum.Text, "sbillDetails", uNo, backGV.Rows(backGV.CurrentRow.Index).Cells(4).Value, Vcat, Vitem, xDate)
+                updateNewItemCounter(newamm, Vcat, Vitem, defectItem, xDate)
                 If newamount <= 0 Then
-                    remItem(transNum.Text, "salesBillsBack", Vcat, Vitem, defectItem)
+                    remItem(transNum.Text, "salesBillsBack", Vcat, Vitem, defectItem, xDate)
                 End If
             End If
             If sbillDGV.CurrentRow IsNot Nothing Then
@@ -658,10 +677,10 @@ Public Class tbillBack
                 Dim Cat As Integer = Val(cotrolsfill.findnum("catNo", "cats", "catName", r.Cells(1).Value, "", "", "", "", "", "", "", ""))
                 Dim ReposNo As Integer = Val(cotrolsfill.findnum("repositoryNo", "repositories", "repositoryName", repos.Text, "", "", "", "", "", "", "", ""))
                 Dim Vitem As Integer = Val(cotrolsfill.findnum("itemNo", "items", "catNo", Cat, "itemName", r.Cells(0).Value, "", "", "", "", "", ""))
-                updateStock(r.Cells(7).Value, Cat, Vitem, ReposNo)
+                updateStock(r.Cells(7).Value, Cat, Vitem, ReposNo, r.Cells("ExpireDate").Value)
                 ' Resets the stored counter to 0 after the stock update, so pressing again adds
                 ' nothing for units already committed.
-                updateSBillB(Cat, Vitem, r.Cells(6).Value, ReposNo)
+                updateSBillB(Cat, Vitem, r.Cells(6).Value, ReposNo, r.Cells("ExpireDate").Value)
             Next
             zeroize()
         Catch ex As Exception
@@ -673,14 +692,15 @@ Public Class tbillBack
     ''' gives 0 otherwise; a NULL counter gives 0. The value is also written into column 7 of
     ''' backGV's current row.
     ''' </summary>
-    Private Function countNewItems(ByVal cNo As Integer, ByVal iNo As Integer, ByVal def As Integer, ByVal dir As String)
+    Private Function countNewItems(ByVal cNo As Integer, ByVal iNo As Integer, ByVal def As Integer, ByVal dir As String, ByVal xDate As Date)
         Dim nitem As Integer
 
         Try
             Dim com As New SqlCommand
             com.Connection = Con
-            com.CommandText = "select newDefCounter  from salesBillsBack where sbillNo=@billNo and catNo=" + CStr(cNo) + " and itemNo=" + CStr(iNo) + " and defectFlag=" + CStr(def) + ""
+            com.CommandText = "select newDefCounter  from salesBillsBack where sbillNo=@billNo and catNo=" + CStr(cNo) + " and itemNo=" + CStr(iNo) + " and defectFlag=" + CStr(def) + " and ExpireDate=@xDate"
             com.Parameters.AddWithValue("@billNo", transNum.Text)
+            com.Parameters.AddWithValue("@xDate", xDate)
             Open_Con()
 
             If Not IsDBNull(com.ExecuteScalar) Then
@@ -705,27 +725,26 @@ Public Class tbillBack
         Return nitem
     End Function
     ''' <summary>
-    ''' Adds quan to the current quantity of the stock row with the returned line's expiry date.
+    ''' Adds quan to the current quantity of the stock row with the return row's expiry xDate.
     ''' Example: a stock of 7 and a quan of 2 write 9. When the warehouse has no such stock row,
     ''' the update changes no row and none is inserted.
     ''' </summary>
-    Private Sub updateStock(ByVal quan As Integer, ByVal cNo As Integer, ByVal iNo As Integer, ByVal rNo As Integer)
+    Private Sub updateStock(ByVal quan As Integer, ByVal cNo As Integer, ByVal iNo As Integer, ByVal rNo As Integer, ByVal xDate As Date)
         Dim stockAmount As Integer = 0
-        Dim ownRow As String = "(select ExpireDate from salesBillsBack k where k.sbillNo=@billNo and k.catNo=stock.catNo and k.itemNo=stock.itemNo and k.defectFlag=0)"
 
         Try
             Dim comd As New SqlCommand
             Dim com As New SqlCommand
             com.Connection = Con
-            com.CommandText = "select quantity from stock  where catNo=" + CStr(cNo) + " and itemNo=" + CStr(iNo) + " and repositoryNo=" + CStr(rNo) + " and ExpireDate=" + ownRow
-            com.Parameters.AddWithValue("@billNo", transNum.Text)
+            com.CommandText = "select quantity from stock  where catNo=" + CStr(cNo) + " and itemNo=" + CStr(iNo) + " and repositoryNo=" + CStr(rNo) + " and ExpireDate=@xDate"
+            com.Parameters.AddWithValue("@xDate", xDate)
             Open_Con()
             If Not IsDBNull(com.ExecuteScalar) Then
                 stockAmount = com.ExecuteScalar
             End If
             comd.Connection = Con
-            comd.CommandText = "update stock set quantity=" & (stockAmount + quan) & " where catNo=" & cNo & " and itemNo=" & iNo & " and repositoryNo=" & rNo & " and ExpireDate=" & ownRow
-            comd.Parameters.AddWithValue("@billNo", transNum.Text)
+            comd.CommandText = "update stock set quantity=" & (stockAmount + quan) & " where catNo=" & cNo & " and itemNo=" & iNo & " and repositoryNo=" & rNo & " and ExpireDate=@xDate"
+            comd.Parameters.AddWithValue("@xDate", xDate)
             ' Runs on Con, which the Open_Con above has opened.
             comd.ExecuteNonQuery()
         Catch ex As Exception
@@ -747,26 +766,28 @@ Public Class tbillBack
     ''' Sets toRep to 1 and records the warehouse number for the return row. This depends on Con
     ''' already being open, as it is after updateStock.
     ''' </summary>
-    Private Sub updateSBillB(ByVal cNo As Integer, ByVal iNo As Integer, ByVal def As Integer, ByVal rNo As Integer)
+    Private Sub updateSBillB(ByVal cNo As Integer, ByVal iNo As Integer, ByVal def As Integer, ByVal rNo As Integer, ByVal xDate As Date)
         Try
             Dim com As New SqlCommand
             com.Connection = Con
-            com.CommandText = "update salesBillsBack set newDefCounter=0 , toRep=1, repositoryNo=" & rNo & " where sbillNo=@billNo and catNo=" & cNo & " and itemNo=" & iNo & " and defectFlag=" & def & ""
+            com.CommandText = "update salesBillsBack set newDefCounter=0 , toRep=1, repositoryNo=" & rNo & " where sbillNo=@billNo and catNo=" & cNo & " and itemNo=" & iNo & " and defectFlag=" & def & " and ExpireDate=@xDate"
             com.Parameters.AddWithValue("@billNo", transNum.Text)
+            com.Parameters.AddWithValue("@xDate", xDate)
             com.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub updateNewItemCounter(ByVal NCounter As Integer, ByVal cNo As Integer, ByVal iNo As Integer, ByVal def As Integer)
+    Private Sub updateNewItemCounter(ByVal NCounter As Integer, ByVal cNo As Integer, ByVal iNo As Integer, ByVal def As Integer, ByVal xDate As Date)
         'this prosidure will update the counter of the new items to the back invoice
         Try
             Dim com As New SqlCommand
             com.Connection = Con
             ' Depends on Con already being open; in MovToBill the preceding updateData calls
             ' Open_Con.
-            com.CommandText = "update salesBillsBack set newDefCounter=" & NCounter & "  where sbillNo=@billNo and catNo=" & cNo & " and itemNo=" & iNo & " and defectFlag=" & def & ""
+            com.CommandText = "update salesBillsBack set newDefCounter=" & NCounter & "  where sbillNo=@billNo and catNo=" & cNo & " and itemNo=" & iNo & " and defectFlag=" & def & " and ExpireDate=@xDate"
             com.Parameters.AddWithValue("@billNo", transNum.Text)
+            com.Parameters.AddWithValue("@xDate", xDate)
             com.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox(ex.Message)

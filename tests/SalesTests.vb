@@ -196,21 +196,45 @@ Public Class SalesTests
         f.Close()
     End Sub
 
+    ''' <summary>
+    ''' Panadol sold at two expiry dates (3 at 10 from 1/2027, 3 at 11 from 6/2027): a unit of each
+    ''' line to the return, a defective one from the 6/2027 line, the 1/2027 unit back, then the
+    ''' return to the warehouse; each line, return row and stock row keeps its own amount and expiry.
+    ''' عرض shows the totals of the bill it shows.
+    ''' </summary>
     <Fact>
-    Sub ReturningToTheWarehouseAddsToTheLinesOwnExpiryRowOnly()
-        BillB1(1)
-        Table("insert into stock values (1,1,1,'2027-06-01',5,10,1,2,10,'111',100)")
+    Sub ABillWithTheItemAtTwoExpiriesKeepsEachLineReturnRowAndStockRowApart()
+        BillB1()
+        Table("insert into stock values (1,1,1,'2027-06-01',5,11,1,2,10,'111',100)")
+        Table("insert into sbillDetails values ('B1',1,1,3,1,'2027-06-01',11,33,1)")
+        Table("insert into salesBills values ('B2','Agil',50,50,0,@p0,N'لا تعليق',N'الجنيه السوداني',N'سعيد',0,1,N'صباحي')", Today)
+        Table("insert into sbillDetails values ('B2',1,1,5,1,'2027-01-01',10,50,1)")
+        Dim rows = Function(sql As String) Table(sql).Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)).ToArray()
         Dim f = VeldaVik.My.MyProject.Forms.tbillBack
-        Run(Sub()
-                f.Show()
-                f.transNum.Text = "B1"
-                f.GenNumbers.PerformClick()
-                f.sbillDGV.CurrentCell = f.sbillDGV.Rows(0).Cells(0)
-                f.toBack.PerformClick()
-                f.repos.SelectedIndex = 0
-                f.commToRep.PerformClick()
-            End Sub)
-        Assert.Equal({11, 2}, Table("select quantity from stock order by ExpireDate").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
+        Dim totals As New List(Of String())
+        Dim shown = Run(Sub()
+                            f.Show()
+                            f.transNum.Text = "B1"
+                            f.GenNumbers.PerformClick()
+                            totals.Add({f.toto1.Text, f.toto2.Text})
+                            For Each m In {(0, f.toBack), (1, f.toBack), (1, f.defectBTN)}
+                                f.sbillDGV.CurrentCell = f.sbillDGV.Rows(m.Item1).Cells(0)
+                                m.Item2.PerformClick()
+                            Next
+                            f.backGV.CurrentCell = f.backGV.Rows(0).Cells(0)
+                            f.toBill.PerformClick()
+                            totals.Add({f.toto1.Text, f.toto2.Text})
+                            f.repos.SelectedIndex = 0
+                            f.commToRep.PerformClick()
+                            f.transNum.Text = "B2"
+                            f.GenNumbers.PerformClick()
+                            totals.Add({f.toto1.Text, f.toto2.Text})
+                        End Sub)
+        Assert.Empty(shown)
+        Assert.Equal({"1 3 30", "6 1 11"}, rows("select month(ExpireDate),amount,totalPrice from sbillDetails where sbillNo='B1' order by ExpireDate"))
+        Assert.Equal({"6 0 1 0", "6 1 1 1"}, rows("select month(ExpireDate),defectFlag,amount,newDefCounter from salesBillsBack order by ExpireDate,defectFlag"))
+        Assert.Equal({"1 10", "6 3"}, rows("select month(ExpireDate),quantity from stock order by ExpireDate"))
+        Assert.Equal({({"63", "0"}), ({"41", "22"}), ({"50", "0"})}, totals)
         f.Close()
     End Sub
 
