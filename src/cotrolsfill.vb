@@ -396,18 +396,29 @@ Optional ByVal s6 As String = "", Optional ByVal s7 As String = "", Optional ByV
         AddHandler dg.DataBindingComplete, AddressOf newRowBound
     End Sub
     ''' <summary>
-    ''' Commits the edit to the table. Mono adds a second grid row for a committed new row, with no
-    ''' table row behind it: the grid rows beyond the table's rows and the new row are removed.
+    ''' Commits the edit to the table; under Mono a new row left with nothing typed is dropped, as
+    ''' .NET's grid drops it. Mono adds a second grid row for a committed new row, with no table row
+    ''' behind it: the grid rows beyond the table's rows and the new row are removed.
     ''' </summary>
     Public Sub commitCellEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
         Dim dg As DataGridView = sender
         If IsNothing(dg.DataSource) Then Exit Sub
         Dim cm As CurrencyManager = dg.BindingContext(dg.DataSource, dg.DataMember)
-        cm.EndCurrentEdit()
+        Dim v As DataRowView = TryCast(cm.Current, DataRowView)
+        If Not IsNothing(newRowEditing) AndAlso Not IsNothing(v) AndAlso v.IsNew AndAlso v.Row.ItemArray.All(Function(x) x.ToString = "") Then
+            cm.CancelCurrentEdit()
+            ' With no row left the new row is made current, as Mono's end of the edit needs a current
+            ' cell. Mono's grid then keeps its new row as a blank row and adds another; once the end
+            ' of the edit is over, the blank one is removed.
+            If IsNothing(dg.CurrentCell) Then dg.CurrentCell = dg.Rows(dg.Rows.Count - 1).Cells(e.ColumnIndex)
+            dg.BeginInvoke(New MethodInvoker(Sub() If dg.Rows.Count > cm.Count + 1 AndAlso IsNothing(dg.Rows(cm.Count).DataBoundItem) Then dg.Rows.RemoveAt(cm.Count)))
+        Else
+            cm.EndCurrentEdit()
+        End If
         If IsNothing(newRowEditing) Then Exit Sub
-        For i As Integer = dg.Rows.Count - 1 To cm.Count + 1 Step -1
-            dg.Rows.RemoveAt(i - 1)
-        Next
+        While dg.Rows.Count > cm.Count + 1
+            dg.Rows.RemoveAt(cm.Count)
+        End While
     End Sub
     ''' <summary>
     ''' Entering the new row: Mono would add a table row at once; the flag holds that off until a

@@ -134,6 +134,15 @@ Public Class BasicDataTests
         Assert.Equal({"تم حفظ البيانات"}, Click(f, "save"))
         f.Close()
         Assert.Equal(0, Scalar("select count(*) from repositories"))
+        ' A new row opened for typing and left with nothing typed adds no row, in the table or the grid.
+        Dim b = Open("ibillManagement")
+        Dim bills As DataGridView = b.Controls.Find("dgrid2", True)(0)
+        Dim n = bills.Rows.Count
+        bills.CurrentCell = bills.Rows(n - 1).Cells(0) : bills.BeginEdit(True) : bills.EndEdit()
+        Application.DoEvents()
+        Assert.Equal(n - 1, CType(bills.DataSource, DataTable).Rows.Count)
+        Assert.Equal(n, bills.Rows.Count)
+        b.Close()
         ' No company chosen: importers shows no rows and its save writes none.
         Dim g = Open("importers")
         Dim c As ComboBox = g.Controls.Find("icompanyName", True)(0)
