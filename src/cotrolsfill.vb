@@ -411,12 +411,18 @@ Optional ByVal s6 As String = "", Optional ByVal s7 As String = "", Optional ByV
             ' cell. Mono's grid then keeps its new row as a blank row and adds another; once the end
             ' of the edit is over, the blank one is removed.
             If IsNothing(dg.CurrentCell) Then dg.CurrentCell = dg.Rows(dg.Rows.Count - 1).Cells(e.ColumnIndex)
-            dg.BeginInvoke(New MethodInvoker(Sub() If dg.Rows.Count > cm.Count + 1 AndAlso IsNothing(dg.Rows(cm.Count).DataBoundItem) Then dg.Rows.RemoveAt(cm.Count)))
+            dg.BeginInvoke(New MethodInvoker(Sub() dropExtraRows(dg, cm)))
         Else
             cm.EndCurrentEdit()
         End If
-        If IsNothing(newRowEditing) Then Exit Sub
-        While dg.Rows.Count > cm.Count + 1
+        If Not IsNothing(newRowEditing) Then dropExtraRows(dg, cm)
+    End Sub
+    ''' <summary>
+    ''' Removes the grid rows with no table row behind them that stand between the table's rows
+    ''' and the new row.
+    ''' </summary>
+    Private Sub dropExtraRows(ByVal dg As DataGridView, ByVal cm As CurrencyManager)
+        While dg.Rows.Count > cm.Count + 1 AndAlso IsNothing(dg.Rows(cm.Count).DataBoundItem)
             dg.Rows.RemoveAt(cm.Count)
         End While
     End Sub
