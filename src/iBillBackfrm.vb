@@ -284,10 +284,10 @@ Public Class iBillBackfrm
         Try
             Dim cmd As New SqlClient.SqlCommand
             cmd.Connection = Con
-            ' The new line keeps the expiry, stocked flag and barcode of the line it comes from in
+            ' The one new line keeps the expiry, stocked flag and barcode of a line it comes from in
             ' the other table, which the callers delete only after this insert. The amount is
             ' always 1, so the total equals the unit price.
-            cmd.CommandText = "insert into " & tabl & "(ibillNo,catNo,itemNo,itemPrice,unNo,amount,totalPrice,stocked,ExpireDate,barcode) select @ibillNo," & cNo & _
+            cmd.CommandText = "insert into " & tabl & "(ibillNo,catNo,itemNo,itemPrice,unNo,amount,totalPrice,stocked,ExpireDate,barcode) select top 1 @ibillNo," & cNo & _
                               "," & iNo & "," & itemPrice & _
                               "," & unNo & "," & amnt & _
                               "," & totVal & ",stocked,ExpireDate,barcode from " & If(tabl = "ibillDetails", "importBillsBack", "ibillDetails") & _
