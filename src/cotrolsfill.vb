@@ -394,6 +394,8 @@ Optional ByVal s6 As String = "", Optional ByVal s7 As String = "", Optional ByV
         AddHandler dg.RowEnter, AddressOf newRowEnter
         AddHandler dg.CellBeginEdit, AddressOf newRowBeginEdit
         AddHandler dg.DataBindingComplete, AddressOf newRowBound
+        AddHandler dg.MouseDown, AddressOf newRowMouseDown
+        AddHandler dg.ControlRemoved, AddressOf newRowEditEnded
     End Sub
     ''' <summary>
     ''' Commits the edit to the table; under Mono a new row left with nothing typed is dropped, as
@@ -404,19 +406,25 @@ Optional ByVal s6 As String = "", Optional ByVal s7 As String = "", Optional ByV
         Dim dg As DataGridView = sender
         If IsNothing(dg.DataSource) Then Exit Sub
         Dim cm As CurrencyManager = dg.BindingContext(dg.DataSource, dg.DataMember)
-        Dim v As DataRowView = TryCast(cm.Current, DataRowView)
-        If Not IsNothing(newRowEditing) AndAlso Not IsNothing(v) AndAlso v.IsNew AndAlso v.Row.ItemArray.All(Function(x) x.ToString = "") Then
+        If blankNewRow(cm) Then
             cm.CancelCurrentEdit()
             ' With no row left the new row is made current, as Mono's end of the edit needs a current
             ' cell. Mono's grid then keeps its new row as a blank row and adds another; once the end
-            ' of the edit is over, the blank one is removed.
+            ' of the edit is over, the blank one is removed (newRowEditEnded).
             If IsNothing(dg.CurrentCell) Then dg.CurrentCell = dg.Rows(dg.Rows.Count - 1).Cells(e.ColumnIndex)
-            dg.BeginInvoke(New MethodInvoker(Sub() dropExtraRows(dg, cm)))
         Else
             cm.EndCurrentEdit()
         End If
         If Not IsNothing(newRowEditing) Then dropExtraRows(dg, cm)
     End Sub
+    ''' <summary>
+    ''' Under Mono, whether the current row is a new row with nothing typed in it.
+    ''' </summary>
+    Private Function blankNewRow(ByVal cm As CurrencyManager) As Boolean
+        If IsNothing(newRowEditing) OrElse cm.Position < 0 Then Return False
+        Dim v As DataRowView = TryCast(cm.Current, DataRowView)
+        Return Not IsNothing(v) AndAlso v.IsNew AndAlso v.Row.ItemArray.All(Function(x) x.ToString = "")
+    End Function
     ''' <summary>
     ''' Removes the grid rows with no table row behind them that stand between the table's rows
     ''' and the new row.
@@ -463,5 +471,33 @@ Optional ByVal s6 As String = "", Optional ByVal s7 As String = "", Optional ByV
         End While
         dg.AllowUserToAddRows = True
         If dg.FindForm.ActiveControl Is dg Then dg.Focus()
+    End Sub
+    ''' <summary>
+    ''' A click while a cell of a new row with nothing typed is open: Mono cannot end the edit of an
+    ''' empty number and would keep the click from its cell, so the edit and the row are dropped first.
+    ''' </summary>
+    Private Sub newRowMouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        Dim dg As DataGridView = sender
+        If IsNothing(dg.DataSource) OrElse Not dg.IsCurrentCellInEditMode OrElse dg.EditingControl.Text <> "" Then Exit Sub
+        Dim cm As CurrencyManager = dg.BindingContext(dg.DataSource, dg.DataMember)
+        If Not blankNewRow(cm) Then Exit Sub
+        dg.CancelEdit()
+        cm.CancelCurrentEdit()
+    End Sub
+    ''' <summary>
+    ''' The editor leaves the grid at the end of each edit, also on Escape, which under Mono raises no
+    ''' CellEndEdit. Once the edit is over, a new row left with nothing typed is dropped and the new
+    ''' row made current again, and the grid rows with no table row behind them are removed.
+    ''' </summary>
+    Private Sub newRowEditEnded(ByVal sender As Object, ByVal e As ControlEventArgs)
+        Dim dg As DataGridView = sender
+        dg.BeginInvoke(New MethodInvoker(Sub()
+                                             If IsNothing(dg.DataSource) OrElse dg.IsCurrentCellInEditMode Then Exit Sub
+                                             Dim cm As CurrencyManager = dg.BindingContext(dg.DataSource, dg.DataMember)
+                                             Dim blank As Boolean = blankNewRow(cm)
+                                             If blank Then cm.CancelCurrentEdit()
+                                             dropExtraRows(dg, cm)
+                                             If blank Then dg.CurrentCell = dg.Rows(dg.Rows.Count - 1).Cells(If(IsNothing(dg.CurrentCell), 0, dg.CurrentCell.ColumnIndex))
+                                         End Sub))
     End Sub
 End Module

@@ -27,6 +27,8 @@ Public Class iBillBackfrm
     Private Sub GenNumbers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GenNumbers.Click
 
         showAll()
+        getiBillTotal()
+        getBiBillTotal()
     End Sub
     Private Sub showAll()
         showInvoice(transNum.Text, "ibillDetails", ibillDG, origDT1, UpdatedDT1)

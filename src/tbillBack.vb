@@ -35,6 +35,8 @@ Public Class tbillBack
     Private Sub tbillBack_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         ' Must run before any invoice is shown, since the grid rows are built on these columns.
         constructDT()
+        hookNewRow(sbillDGV)
+        hookNewRow(backGV)
         cotrolsfill.DgridCombo("unName", "purUnits", sbillDGV.Columns(3), Nothing, Nothing, "")
         cotrolsfill.DgridCombo("unName", "purUnits", backGV.Columns(3), Nothing, Nothing, "")
         cotrolsfill.fillcombo("repositoryName", "repositories", repos, "", "", "", "", "", "", "", "", "", "")
