@@ -126,6 +126,38 @@ Public Class BasicDataTests
         End Try
     End Sub
 
+    ' Presses the mouse on a cell of the grid, as a click does.
+    Private Shared Sub Press(ByVal g As DataGridView, ByVal row As Integer, ByVal col As Integer)
+        Dim r = g.GetCellDisplayRectangle(col, row, False)
+        Invoke(g, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0))
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Sub EscapeOrASecondClickOnTheNewRowLeavesNoBlankRow()
+        Table("insert into cats values (1, 'A')")
+        Dim f = Open("cats")
+        Dim g = Grid(f)
+        Try
+            ' A number typed into the new row, then Escape: only the stored row and the new row stay,
+            ' and the next row typed into the new row is kept.
+            Press(g, 1, 0) : g.BeginEdit(True) : g.EditingControl.Text = "8"
+            Invoke(g, "ProcessDialogKey", Keys.Escape) : Application.DoEvents()
+            Assert.Equal(2, g.Rows.Count)
+            TypeRow(g, g.CurrentRow, 6, "F")
+            ' Two clicks on the new row open its number; a click on a stored name then makes that
+            ' name the current cell, and the typing goes into it.
+            Press(g, 2, 0) : Press(g, 2, 0)
+            Press(g, 0, 1)
+            Assert.Equal({3, 0, 1}, {g.Rows.Count, g.CurrentCell.RowIndex, g.CurrentCell.ColumnIndex})
+            TypeRow(g, g.CurrentRow, 1, "B")
+            Assert.Equal({"تم حفظ البيانات"}, Click(f, "save"))
+            Assert.Equal({"1 B", "6 F"}, Table("select catNo, catName from cats order by catNo").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1)))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
     <Fact>
     Sub EmptyFieldsWriteNothing()
         ' A row typed with no number is skipped as a blank row.

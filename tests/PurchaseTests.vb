@@ -154,6 +154,7 @@ Public Class PurchaseTests
         f.Show()
         f.transNum.Text = "P5"
         f.GenNumbers.PerformClick()
+        Assert.Equal("11", f.toto1.Text)
         Dim shown = Run(Sub()
                             For Each r In {0, 0, 0}
                                 f.ibillDG.CurrentCell = f.ibillDG.Rows(r).Cells(0)

@@ -246,12 +246,16 @@ Public Class SalesTests
                 f.Show()
                 f.transNum.Text = "B1"
                 f.GenNumbers.PerformClick()
+                ' A click on each grid's new row first: every later showing still holds all lines.
+                f.backGV.CurrentCell = f.backGV.Rows(0).Cells(0)
+                f.sbillDGV.CurrentCell = f.sbillDGV.Rows(1).Cells(0)
                 f.sbillDGV.CurrentCell = f.sbillDGV.Rows(0).Cells(0)
                 f.toBack.PerformClick()
                 f.backGV.CurrentCell = f.backGV.Rows(0).Cells(0)
                 f.toBill.PerformClick()
             End Sub)
         Assert.Equal({#1/1/2027#, 1}, Table("select ExpireDate,repositoryNo from sbillDetails").Rows(0).ItemArray)
+        Assert.Equal({2, 1}, {f.sbillDGV.Rows.Count, f.backGV.Rows.Count})
         f.Close()
     End Sub
 
