@@ -486,11 +486,13 @@ Optional ByVal s6 As String = "", Optional ByVal s7 As String = "", Optional ByV
     End Sub
     ''' <summary>
     ''' The editor leaves the grid at the end of each edit, also on Escape, which under Mono raises no
-    ''' CellEndEdit. Once the edit is over, a new row left with nothing typed is dropped and the new
-    ''' row made current again, and the grid rows with no table row behind them are removed.
+    ''' CellEndEdit and hands the keyboard to the form's next control. Once the edit is over, a new row
+    ''' left with nothing typed is dropped and the new row made current again, the grid rows with no
+    ''' table row behind them are removed, and the keyboard that the editor held goes back to the grid.
     ''' </summary>
     Private Sub newRowEditEnded(ByVal sender As Object, ByVal e As ControlEventArgs)
         Dim dg As DataGridView = sender
+        Dim typing As Boolean = e.Control.Focused
         dg.BeginInvoke(New MethodInvoker(Sub()
                                              If IsNothing(dg.DataSource) OrElse dg.IsCurrentCellInEditMode Then Exit Sub
                                              Dim cm As CurrencyManager = dg.BindingContext(dg.DataSource, dg.DataMember)
@@ -498,6 +500,7 @@ Optional ByVal s6 As String = "", Optional ByVal s7 As String = "", Optional ByV
                                              If blank Then cm.CancelCurrentEdit()
                                              dropExtraRows(dg, cm)
                                              If blank Then dg.CurrentCell = dg.Rows(dg.Rows.Count - 1).Cells(If(IsNothing(dg.CurrentCell), 0, dg.CurrentCell.ColumnIndex))
+                                             If typing Then dg.Focus()
                                          End Sub))
     End Sub
 End Module
