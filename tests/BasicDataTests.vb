@@ -140,10 +140,10 @@ Public Class BasicDataTests
         Dim g = Grid(f)
         Try
             ' A number typed into the new row, then Escape: only the stored row and the new row stay,
-            ' and the next row typed into the new row is kept.
+            ' the grid keeps the keyboard, and the next row typed into the new row is kept.
             Press(g, 1, 0) : g.BeginEdit(True) : g.EditingControl.Text = "8"
             Invoke(g, "ProcessDialogKey", Keys.Escape) : Application.DoEvents()
-            Assert.Equal(2, g.Rows.Count)
+            Assert.Equal({2, 1}, {g.Rows.Count, If(g.Focused, 1, 0)})
             TypeRow(g, g.CurrentRow, 6, "F")
             ' Two clicks on the new row open its number; a click on a stored name then makes that
             ' name the current cell, and the typing goes into it.
