@@ -33,7 +33,7 @@ Public Class ibillManagement
         imComp.LinkColor = Color.Purple
     End Sub
     Private Sub dgrid2_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgrid2.CellClick
-        ' The blank rows Mono's grid leaves (a click on the new row) hold no bill.
+        ' The grid's new row (*) holds no bill.
         If IsDBNull(dgrid2.CurrentRow.Cells(0).Value) OrElse dgrid2.CurrentRow.Cells(0).Value Is Nothing Then Exit Sub
         showInvoice(dgrid2.CurrentRow.Cells(0).Value)
     End Sub
