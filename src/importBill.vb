@@ -562,6 +562,8 @@ Public Class importBill
         systemVariables.PReposName = repos.Text
         systemVariables.Pcurrncy = currName.Text
         pricing.ShowDialog()
+        ' A closed dialog keeps its grid and rows; the next pricing opens a new one for its own bill.
+        pricing.Dispose()
         Call lockItems()
         theLock.BackgroundImage = Image.FromFile(System.IO.Directory.GetCurrentDirectory & "\66.png")
         theLock.BackgroundImageLayout = ImageLayout.Stretch

@@ -93,26 +93,31 @@ Public Class PurchaseTests
     <Fact>
     Sub PricingPutsQuantityAndPricesIntoStockAndLocksTheBill()
         Bill("P2", 1, 10, 10, {1, 2.5, 4})
+        Bill("P7", 1, 15, 15, {2, 3, 5})
         Dim f = VeldaVik.My.MyProject.Forms.importBill
         f.Show()
-        f.transNum.Text = "P2"
-        Dim shown = Run(Sub()
-                            f.disBill.PerformClick()
-                            f.blocking.Checked = True
-                            f.repos.Text = "المخزن"
-                            OnDialog(Of pricing)(Sub(d)
-                                                     Type(d.purDG, 0, "Column1", "5")
-                                                     Type(d.purDG, 0, "totalPrice", "4.5")
-                                                     d.saveBill.PerformClick()
-                                                     d.Close()
-                                                 End Sub)
-                            f.submit.PerformClick()
-                        End Sub, DialogResult.Yes)
-        Assert.Equal(1, shown.Count)
-        Dim st = Table("select repositoryNo, catNo, itemNo, ExpireDate, purchasePrice, singleSalePrice, unNo, quantity, barcode, totalPrice from stock").Rows
-        Assert.Equal(1, st.Count)
+        ' Two bills priced one after the other in one run: each pricing stocks its own bill's lines.
+        For Each no In {"P2", "P7"}
+            f.transNum.Text = no
+            Dim shown = Run(Sub()
+                                f.disBill.PerformClick()
+                                f.blocking.Checked = True
+                                f.repos.Text = "المخزن"
+                                OnDialog(Of pricing)(Sub(d)
+                                                         Type(d.purDG, 0, "Column1", "5")
+                                                         Type(d.purDG, 0, "totalPrice", "4.5")
+                                                         d.saveBill.PerformClick()
+                                                         d.Close()
+                                                     End Sub)
+                                f.submit.PerformClick()
+                            End Sub, DialogResult.Yes)
+            Assert.Equal(1, shown.Count)
+        Next
+        Dim st = Table("select repositoryNo, catNo, itemNo, ExpireDate, purchasePrice, singleSalePrice, unNo, quantity, barcode, totalPrice from stock order by itemNo").Rows
+        Assert.Equal(2, st.Count)
         Assert.Equal(New Object() {1, 1, 1, #6/30/2027#, 2.5, 5.0, 1, 4, "", 4.5}, st(0).ItemArray)
-        Assert.Equal(True, Scalar("select isblocked from importBills"))
+        Assert.Equal(New Object() {1, 1, 2, #6/30/2027#, 3.0, 5.0, 1, 5, "", 4.5}, st(1).ItemArray)
+        Assert.Equal({True, True}, Table("select isblocked from importBills").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
         f.disBill.PerformClick()
         Assert.False(f.saveBill.Enabled Or f.addIt.Enabled Or f.delete.Enabled)
         f.Close()
