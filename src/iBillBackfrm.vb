@@ -182,12 +182,12 @@ Public Class iBillBackfrm
             End If
             ' Current row positions are saved before showAll rebinds both grids, then restored
             ' after the reload.
-            If ibillDG.Rows.Count >= 1 Then
+            If ibillDG.CurrentRow IsNot Nothing Then
                 jk = ibillDG.CurrentRow.Index
             Else
                 jk = 0
             End If
-            If backGV.Rows.Count >= 1 Then
+            If backGV.CurrentRow IsNot Nothing Then
                 jjki = backGV.CurrentRow.Index
             Else
                 jjki = 0
@@ -259,12 +259,12 @@ Public Class iBillBackfrm
 
             Dim kawl As Integer
             Dim vbbml As Integer
-            If ibillDG.Rows.Count >= 1 Then
+            If ibillDG.CurrentRow IsNot Nothing Then
                 kawl = ibillDG.CurrentRow.Index
             Else
                 kawl = 0
             End If
-            If backGV.Rows.Count >= 1 Then
+            If backGV.CurrentRow IsNot Nothing Then
                 vbbml = backGV.CurrentRow.Index
             Else
                 vbbml = 0

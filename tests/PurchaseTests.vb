@@ -180,6 +180,42 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
+    Sub AReturnThatEmptiesTheBillMovesUnitsBackOneByOne()
+        Bill("P6", 1, 8.5, 8.5, {1, 2.5, 1}, {2, 3, 2})
+        Dim f = VeldaVik.My.MyProject.Forms.iBillBackfrm
+        f.Show()
+        f.transNum.Text = "P6"
+        f.GenNumbers.PerformClick()
+        Dim db = Function() Table("select 'd', itemNo, amount from ibillDetails union all select 'b', itemNo, amount from importBillsBack order by 1, 2").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))
+        Dim shown = Run(Sub()
+                            ' After the first move into the empty return the same line stays current.
+                            f.ibillDG.CurrentCell = f.ibillDG.Rows(1).Cells(0)
+                            f.addButton.PerformClick()
+                            f.addButton.PerformClick()
+                        End Sub)
+        Assert.Equal({"b 2 2", "d 1 1"}, db())
+        shown.AddRange(Run(Sub()
+                               f.ibillDG.CurrentCell = f.ibillDG.Rows(0).Cells(0)
+                               f.addButton.PerformClick()
+                           End Sub))
+        Assert.Equal({"b 1 1", "b 2 2"}, db())
+        Assert.Empty(Lines(f.ibillDG, 0))
+        ' Into the emptied bill one unit at a time.
+        shown.AddRange(Run(Sub()
+                               f.backGV.CurrentCell = f.backGV.Rows(0).Cells(0)
+                               f.remButton.PerformClick()
+                           End Sub))
+        Assert.Equal({"b 1 1", "b 2 1", "d 2 1"}, db())
+        Assert.Equal({"فيفادول 1"}, Lines(f.ibillDG, 0, 2))
+        shown.AddRange(Run(Sub() f.remButton.PerformClick()))
+        Assert.Empty(shown)
+        Assert.Equal({"b 1 1", "d 2 2"}, db())
+        Assert.Equal({"فيفادول 2"}, Lines(f.ibillDG, 0, 2))
+        Assert.Equal({"بنادول 1"}, Lines(f.backGV, 0, 2))
+        f.Close()
+    End Sub
+
+    <Fact>
     Sub PricesFiltersRePricesAndPrints()
         Scalar("insert into currency values (2, N'دولار', 500)")
         Scalar("insert into stock values (1, 1, 1, '2027-06-30', 2.5, 5, 1, 4, 10, '111', 4.5), (1, 1, 2, '2027-06-30', 2, 3, 1, 2, 10, '222', 2.8)")

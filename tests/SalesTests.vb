@@ -240,21 +240,26 @@ Public Class SalesTests
 
     <Fact>
     Sub ALineMovedBackFromTheReturnKeepsItsExpiryAndWarehouse()
-        BillB1(1)
+        BillB1(2)
         Dim f = VeldaVik.My.MyProject.Forms.tbillBack
-        Run(Sub()
-                f.Show()
-                f.transNum.Text = "B1"
-                f.GenNumbers.PerformClick()
-                ' A click on each grid's new row first: every later showing still holds all lines.
-                f.backGV.CurrentCell = f.backGV.Rows(0).Cells(0)
-                f.sbillDGV.CurrentCell = f.sbillDGV.Rows(1).Cells(0)
-                f.sbillDGV.CurrentCell = f.sbillDGV.Rows(0).Cells(0)
-                f.toBack.PerformClick()
-                f.backGV.CurrentCell = f.backGV.Rows(0).Cells(0)
-                f.toBill.PerformClick()
-            End Sub)
-        Assert.Equal({#1/1/2027#, 1}, Table("select ExpireDate,repositoryNo from sbillDetails").Rows(0).ItemArray)
+        Dim shown = Run(Sub()
+                            f.Show()
+                            f.transNum.Text = "B1"
+                            f.GenNumbers.PerformClick()
+                            ' A click on each grid's new row first: every later showing still holds all lines.
+                            f.backGV.CurrentCell = f.backGV.Rows(0).Cells(0)
+                            f.sbillDGV.CurrentCell = f.sbillDGV.Rows(1).Cells(0)
+                            f.sbillDGV.CurrentCell = f.sbillDGV.Rows(0).Cells(0)
+                            ' The bill emptied unit by unit, then the units back one by one.
+                            f.toBack.PerformClick()
+                            f.toBack.PerformClick()
+                            f.backGV.CurrentCell = f.backGV.Rows(0).Cells(0)
+                            f.toBill.PerformClick()
+                            f.toBill.PerformClick()
+                        End Sub)
+        Assert.Empty(shown)
+        Assert.Equal({2, #1/1/2027#, 1}, Table("select amount,ExpireDate,repositoryNo from sbillDetails").Rows(0).ItemArray)
+        Assert.Equal(0, Q("select count(*) from salesBillsBack"))
         Assert.Equal({2, 1}, {f.sbillDGV.Rows.Count, f.backGV.Rows.Count})
         f.Close()
     End Sub
