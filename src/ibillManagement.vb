@@ -21,6 +21,7 @@ Public Class ibillManagement
     Private Sub ibillManagement_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         iniDT()
         hookNewRow(dgrid2)
+        hookNewRow(ibillDG)
         ' Index 2 is the unit column (unName). Moving the grid columns breaks this binding.
         DgridCombo("unName", "purUnits", ibillDG.Columns(2), Nothing, Nothing, "")
         showBills()

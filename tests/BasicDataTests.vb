@@ -126,13 +126,6 @@ Public Class BasicDataTests
         End Try
     End Sub
 
-    ' Presses the mouse on a cell of the grid, as a click does.
-    Private Shared Sub Press(ByVal g As DataGridView, ByVal row As Integer, ByVal col As Integer)
-        Dim r = g.GetCellDisplayRectangle(col, row, False)
-        Invoke(g, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0))
-        Application.DoEvents()
-    End Sub
-
     <Fact>
     Sub EscapeOrASecondClickOnTheNewRowLeavesNoBlankRow()
         Table("insert into cats values (1, 'A')")

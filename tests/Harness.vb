@@ -32,6 +32,13 @@ Module Harness
         Return f.GetType.GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, args)
     End Function
 
+    ''' <summary>Presses the mouse on a cell of the grid, as a click does.</summary>
+    Sub Press(ByVal g As DataGridView, ByVal row As Integer, ByVal col As Integer)
+        Dim r = g.GetCellDisplayRectangle(col, row, False)
+        Invoke(g, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0))
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>
     ''' Runs a job and closes each message box it shows with the given answer; returns their texts.
     ''' </summary>

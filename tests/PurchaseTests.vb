@@ -136,6 +136,15 @@ Public Class PurchaseTests
             Invoke(f, "dgrid2_CellClick", Nothing, Nothing)
         Next
         Assert.Equal({"فيفادول 2 3 6"}, Lines(f.ibillDG, 0, 1, 3, 4))
+        ' One, two and three clicks on the lines grid's new row, then a bill: its lines, no blank one.
+        For Each clicks In {1, 2, 3}
+            For i = 1 To clicks
+                Press(f.ibillDG, 1, 0)
+            Next
+            Press(f.dgrid2, 1, 0)
+            Invoke(f, "dgrid2_CellClick", Nothing, Nothing)
+            Assert.Equal(2, f.ibillDG.Rows.Count)
+        Next
         Assert.Equal("علي", f.imprtr.Text)
         Run(Sub() f.unlockIt.PerformClick(), DialogResult.Yes)
         Assert.Equal(False, Scalar("select isblocked from importBills where ibillNo='P4'"))
