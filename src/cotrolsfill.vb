@@ -394,7 +394,8 @@ Optional ByVal s6 As String = "", Optional ByVal s7 As String = "", Optional ByV
         AddHandler dg.RowEnter, AddressOf newRowEnter
         AddHandler dg.CellBeginEdit, AddressOf newRowBeginEdit
         AddHandler dg.DataBindingComplete, AddressOf newRowBound
-        AddHandler dg.MouseDown, AddressOf newRowMouseDown
+        AddHandler dg.MouseDown, AddressOf newRowEmptyEdit
+        AddHandler dg.MouseUp, AddressOf newRowEmptyEdit
         AddHandler dg.ControlRemoved, AddressOf newRowEditEnded
     End Sub
     ''' <summary>
@@ -473,16 +474,20 @@ Optional ByVal s6 As String = "", Optional ByVal s7 As String = "", Optional ByV
         If dg.FindForm.ActiveControl Is dg Then dg.Focus()
     End Sub
     ''' <summary>
-    ''' A click while a cell of a new row with nothing typed is open: Mono cannot end the edit of an
-    ''' empty number and would keep the click from its cell, so the edit and the row are dropped first.
+    ''' A click and a cell of a new row with nothing typed open: its edit and the row are dropped. Mono
+    ''' cannot end the edit of an empty number: it would keep a click from its cell, and the key that
+    ''' ends it would keep a blank row. So before a click such a cell is closed, and after a click that
+    ''' opened one it is closed again, as .NET's grid leaves a new row until something is typed.
     ''' </summary>
-    Private Sub newRowMouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub newRowEmptyEdit(ByVal sender As Object, ByVal e As MouseEventArgs)
         Dim dg As DataGridView = sender
         If IsNothing(dg.DataSource) OrElse Not dg.IsCurrentCellInEditMode OrElse dg.EditingControl.Text <> "" Then Exit Sub
         Dim cm As CurrencyManager = dg.BindingContext(dg.DataSource, dg.DataMember)
         If Not blankNewRow(cm) Then Exit Sub
+        Dim c As Integer = dg.CurrentCell.ColumnIndex
         dg.CancelEdit()
         cm.CancelCurrentEdit()
+        dg.CurrentCell = dg.Rows(dg.Rows.Count - 1).Cells(c)
     End Sub
     ''' <summary>
     ''' The editor leaves the grid at the end of each edit, also on Escape, which under Mono raises no

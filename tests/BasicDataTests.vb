@@ -138,14 +138,21 @@ Public Class BasicDataTests
             Invoke(g, "ProcessDialogKey", Keys.Escape) : Application.DoEvents()
             Assert.Equal({2, 1}, {g.Rows.Count, If(g.Focused, 1, 0)})
             TypeRow(g, g.CurrentRow, 6, "F")
-            ' Two clicks on the new row open its number; a click on a stored name then makes that
-            ' name the current cell, and the typing goes into it.
+            ' Two clicks on the new row leave no open cell in it: Tab goes to its name, and the name
+            ' and then the number typed are the new row's.
             Press(g, 2, 0) : Press(g, 2, 0)
+            Invoke(g, "ProcessDialogKey", Keys.Tab)
+            g.BeginEdit(True) : g.EditingControl.Text = "N"
+            Invoke(g, "ProcessDialogKey", Keys.Enter) : Application.DoEvents()
+            TypeRow(g, g.Rows(2), 7)
+            ' After two clicks on the new row, a click on a stored name makes that name the current
+            ' cell, and the typing goes into it.
+            Press(g, 3, 0) : Press(g, 3, 0)
             Press(g, 0, 1)
-            Assert.Equal({3, 0, 1}, {g.Rows.Count, g.CurrentCell.RowIndex, g.CurrentCell.ColumnIndex})
+            Assert.Equal({4, 0, 1}, {g.Rows.Count, g.CurrentCell.RowIndex, g.CurrentCell.ColumnIndex})
             TypeRow(g, g.CurrentRow, 1, "B")
             Assert.Equal({"تم حفظ البيانات"}, Click(f, "save"))
-            Assert.Equal({"1 B", "6 F"}, Table("select catNo, catName from cats order by catNo").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1)))
+            Assert.Equal({"1 B", "6 F", "7 N"}, Table("select catNo, catName from cats order by catNo").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1)))
         Finally
             f.Close()
         End Try

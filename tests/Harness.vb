@@ -35,7 +35,9 @@ Module Harness
     ''' <summary>Presses the mouse on a cell of the grid, as a click does.</summary>
     Sub Press(ByVal g As DataGridView, ByVal row As Integer, ByVal col As Integer)
         Dim r = g.GetCellDisplayRectangle(col, row, False)
-        Invoke(g, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0))
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0)
+        Invoke(g, "OnMouseDown", e)
+        Invoke(g, "OnMouseUp", e)
         Application.DoEvents()
     End Sub
 
