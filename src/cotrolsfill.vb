@@ -474,10 +474,10 @@ Optional ByVal s6 As String = "", Optional ByVal s7 As String = "", Optional ByV
         If dg.FindForm.ActiveControl Is dg Then dg.Focus()
     End Sub
     ''' <summary>
-    ''' A click and a cell of a new row with nothing typed open: its edit and the row are dropped. Mono
-    ''' cannot end the edit of an empty number: it would keep a click from its cell, and the key that
-    ''' ends it would keep a blank row. So before a click such a cell is closed, and after a click that
-    ''' opened one it is closed again, as .NET's grid leaves a new row until something is typed.
+    ''' An open cell of a new row with nothing typed: its edit and the row are dropped, before a click
+    ''' and again after a click that opened one. Mono cannot end the edit of an empty number: it would
+    ''' keep the click from its cell, and a key that ends it would keep a blank row. .NET's grid adds no
+    ''' row until something is typed.
     ''' </summary>
     Private Sub newRowEmptyEdit(ByVal sender As Object, ByVal e As MouseEventArgs)
         Dim dg As DataGridView = sender
