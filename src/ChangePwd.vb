@@ -44,6 +44,7 @@ Public Class ChangePwd
                     End If
                     Close_Con()
                 Catch ex As Exception
+                    Close_Con()
                     MsgBox("حدث خطأ تأكد من بياناتك التي أدخلتها", MsgBoxStyle.Critical, userName)
                 End Try
 
