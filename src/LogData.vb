@@ -17,7 +17,7 @@ Public Class LogData
             ' DataPropertyName to LogEvent, Accountant and EventTime.
             dgrid.DataMember = "Log"
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
