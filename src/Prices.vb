@@ -6,6 +6,9 @@ Public Class Prices
 
     Private Sub Prices_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
+            ' This runs only once, since adding the same column names to pricesDT again would
+            ' throw.
+            prepareData()
             ' Column 3 is the unit price. With this format 1234.5 shows as "1,234.5" and zero
             ' shows as an empty cell. The wholesale column is not formatted.
             purDG.Columns(3).DefaultCellStyle.Format = "#,###.##"
@@ -14,11 +17,8 @@ Public Class Prices
             fillcombowithAll("catName", "cats", cName)
             fillcombo("currencyName", "currency", currName)
             showPrices()
-            ' This runs only once, since adding the same column names to pricesDT again would
-            ' throw.
-            prepareData()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
