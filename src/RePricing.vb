@@ -138,6 +138,8 @@ Public Class RePricing
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            Close_Con()
         End Try
     End Sub
 
