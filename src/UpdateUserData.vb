@@ -28,9 +28,11 @@ Public Class UpdateUserData
             Else
                 MsgBox("تأكد من أن كلمات المرور متطابقة")
             End If
-            Close_Con()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            Close_Con()
+            cm.Dispose()
         End Try
 
     End Sub
