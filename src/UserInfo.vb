@@ -24,6 +24,7 @@ Public Class UserInfo
             dgrid.DataSource = dt
 
         Catch ex As Exception
+            Close_Con()
             MsgBox(ex.Message)
 
         End Try
