@@ -15,7 +15,10 @@ Public Class backup
             ' for the file name.
             dbname = Replace(Date.Today.ToString, "/", "").Remove(9)
             SaveFileDialog1.FileName = "zakat" & dbname & ".bak"
-            SaveFileDialog1.ShowDialog()
+            If SaveFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then
+                connect.Con.Close()
+                Exit Sub
+            End If
             Dim path As String = SaveFileDialog1.FileName
             ' Doubling ] and ' escapes the path inside a bracketed name and inside a quoted T-SQL
             ' literal.
