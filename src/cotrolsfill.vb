@@ -50,6 +50,7 @@ Module cotrolsfill
             ComboName.DisplayMember = ComboField
             Close_Con()
         Catch ex As Exception
+            Close_Con()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -128,13 +129,15 @@ Module cotrolsfill
 
             comm.Connection = Con
             AddKeyParams(comm, s2, s4, s6, s8, s10)
-            Dim r As SqlDataReader = comm.ExecuteReader
-            If r.Read Then
-                number = r.GetValue(0)
-            End If
-            r.Close()
+            Using r As SqlDataReader = comm.ExecuteReader
+                If r.Read Then
+                    number = r.GetValue(0)
+                End If
+                r.Close()
+            End Using
             Close_Con()
         Catch ex As Exception
+            Close_Con()
             MsgBox(ex.Message)
         End Try
         Return number
@@ -313,6 +316,7 @@ Module cotrolsfill
             da.Fill(ds, table)
             Close_Con()
         Catch ex As Exception
+            Close_Con()
             MsgBox(ex.Message)
         End Try
         Return ds
