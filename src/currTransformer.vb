@@ -33,9 +33,16 @@ Public Class currTransformer
     '--------------------------------------------تحويلالعملة-------------------------------------------------
     Private Sub convertNow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles convertNow.Click
         ' CDbl reads the amount using the current culture and throws InvalidCastException on empty
-        ' or non-numeric text. This handler has no Try, so on such input neither curr2 nor res is
+        ' or non-numeric text. On such input a message is shown and neither curr2 nor res is
         ' updated.
-        curr2.Text = currency.CuConverter(CDbl(curr1.Text), curr11.Text, curr12.Text)
+        Dim amount As Double
+        Try
+            amount = CDbl(curr1.Text)
+        Catch ex As InvalidCastException
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
+        curr2.Text = currency.CuConverter(amount, curr11.Text, curr12.Text)
         Call resShow()
     End Sub
     '--------------------------------------------اغلاقالفورم-------------------------------------------------
