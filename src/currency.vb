@@ -44,6 +44,8 @@ Module currency
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            Close_Con()
         End Try
         Return res
     End Function
