@@ -56,7 +56,7 @@ Public Class currencyList
 
             ' When nothing has changed, GetChanges returns Nothing, the next line throws, and the
             ' catch shows that exception's message.
-            ds1 = DS.GetChanges()
+            ds1 = DS.GetChanges(DataRowState.Added Or DataRowState.Modified)
             dt = ds1.Tables(0)
             ' One row object is reused for every changed row, and its values are overwritten on
             ' each pass.
@@ -203,11 +203,18 @@ Public Class currencyList
         Dim RP As New ReportDocument
         ' The path is relative to the working directory, not to the executable's folder.
         RPGet = IO.Directory.GetCurrentDirectory & "\reps\crLists.rpt"
-        RP.Load(RPGet)
-        RP.SetDataSource(CListDT)
-        RP.PrintOptions.PrinterName = systemVariables.printerName
-        ' One copy, uncollated; pages 0 to 0 print the whole report.
-        RP.PrintToPrinter(1, False, 0, 0)
+        Try
+            RP.Load(RPGet)
+            RP.SetDataSource(CListDT)
+            RP.PrintOptions.PrinterName = systemVariables.printerName
+            ' One copy, uncollated; pages 0 to 0 print the whole report.
+            RP.PrintToPrinter(1, False, 0, 0)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            RP.Close()
+            RP.Dispose()
+        End Try
     End Sub
 
 End Class

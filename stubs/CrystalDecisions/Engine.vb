@@ -74,6 +74,11 @@ Namespace CrystalDecisions.CrystalReports.Engine
             _FileName = p
         End Sub
 
+        ''' <summary>Releases the loaded report: the stand-in forgets its data.</summary>
+        Public Sub Close()
+            data = Nothing
+        End Sub
+
         Public Sub SetDataSource(dataTable As DataTable)
             data = dataTable
         End Sub
