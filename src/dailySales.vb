@@ -45,9 +45,10 @@ Public Class dailySales
             cmd.CommandText = "select dawam from settingz"
             Open_Con()
             dawam = cmd.ExecuteScalar
-            Close_Con()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            Close_Con()
         End Try
         Return dawam
     End Function
@@ -261,13 +262,13 @@ Public Class dailySales
 
     ''' <summary>
     ''' Each call replaces the current view, so a category filter and an item filter never apply
-    ''' together. A value containing a single quote makes the filter expression invalid. The
+    ''' together. A single quote in the value is doubled so the filter expression stays valid. Any
     ''' exception is swallowed and the grid keeps its previous source.
     ''' </summary>
     Private Sub filterDT(ByVal Gfield As String, ByVal par As String)
         Try
             Dim dv As DataView
-            dv = New DataView(sbillDT, Gfield & "='" & par & "'", Gfield & " Desc", DataViewRowState.CurrentRows)
+            dv = New DataView(sbillDT, Gfield & "='" & par.Replace("'", "''") & "'", Gfield & " Desc", DataViewRowState.CurrentRows)
             purDG.DataSource = dv
         Catch ex As Exception
 
@@ -403,11 +404,16 @@ Public Class dailySales
         ' The path is relative to the process's current directory, not the executable's folder. If
         ' the current directory changes, loading the report fails.
         fname = System.IO.Directory.GetCurrentDirectory & "\reps\DSalesRep.rpt"
-        cnRep.Load(fname)
-        cnRep.SetDataSource(dailySalesDT)
-        cnRep.PrintOptions.PrinterName = printerName
-        ' One copy, not collated. Page numbers 0 and 0 print all pages.
-        cnRep.PrintToPrinter(1, False, 0, 0)
+        Try
+            cnRep.Load(fname)
+            cnRep.SetDataSource(dailySalesDT)
+            cnRep.PrintOptions.PrinterName = printerName
+            ' One copy, not collated. Page numbers 0 and 0 print all pages.
+            cnRep.PrintToPrinter(1, False, 0, 0)
+        Finally
+            cnRep.Close()
+            cnRep.Dispose()
+        End Try
     End Sub
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dawam.SelectedIndexChanged
         selectRadio()
