@@ -37,8 +37,13 @@ Public Class FindBill
             dg.DataSource = srchDT
             Msg.ResetText()
             ' When nothing matches, Rows(0) throws and the catch shows the no-records message.
-            theName.AutoCompleteCustomSource.Add(companyName.Rows(0)(0))
+            Dim compName As String = srchDT.Rows(0)(1).ToString()
+            If Not theName.AutoCompleteCustomSource.Contains(compName) Then theName.AutoCompleteCustomSource.Add(compName)
             theName.AutoCompleteSource = AutoCompleteSource.CustomSource
+        Catch ex As SqlException
+            srchDT.Clear()
+            Msg.ForeColor = Color.Red
+            Msg.Text = ex.Message
         Catch ex As Exception
             Msg.ForeColor = Color.Red
             Msg.Text = "لا توجد سجلات"
