@@ -34,6 +34,7 @@ Public Class Insurance
 
             systemVariables.CondFileds(0) = "insuranceNo"
             For R = 0 To count - 1
+                If chg.Tables(0).Rows(R).RowState = DataRowState.Deleted Then Continue For
                 ' UpdateSet holds three names, so the table must have at most three columns.
                 For C = 0 To colCount - 1
 
@@ -69,6 +70,7 @@ Public Class Insurance
             ' This must match the table name that Display puts in the returned DataSet.
             dgrid.DataMember = "insurance"
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
