@@ -45,9 +45,9 @@ Public Class invoices
         Dim neh As Integer = Now.Hour
         Dim nemi As Integer = Now.Minute
         Dim sece As Integer = Now.Second
-        ' The parts are joined without zero padding, so the length varies. For example, 24, 3, 5,
-        ' 9, 7, 2 gives 2435972, while 24, 11, 15, 13, 45, 30 gives 2411151345 (ten digits).
-        Dim trng As Long = CLng(Ne & nem & ned & neh & nemi & sece)
+        ' Each part is padded to two digits, so the length is always twelve. For example, 24, 3,
+        ' 5, 9, 7, 2 gives 240305090702, while 24, 11, 15, 13, 45, 30 gives 241115134530.
+        Dim trng As Long = CLng(Ne.ToString("00") & nem.ToString("00") & ned.ToString("00") & neh.ToString("00") & nemi.ToString("00") & sece.ToString("00"))
         Return trng
     End Function
 
@@ -65,6 +65,7 @@ Public Class invoices
     End Function
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If CDGV.CurrentRow Is Nothing Then Return
         Dim cNo As Integer = cotrolsfill.findnum("catNo", "category", "catName", clicName.Text, "", "", "", "", "", "", "", "")
         If transNum.Text <> "" Then
             If findDuple() Then
@@ -153,6 +154,7 @@ Public Class invoices
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If CDGV.CurrentRow Is Nothing Then Return
         Dim cNo As Integer = cotrolsfill.findnum("catNo", "category", "catName", clicName.Text, "", "", "", "", "", "", "", "")
 
         If transNum.Text <> "" Then
@@ -255,9 +257,10 @@ Public Class invoices
                     saveInvdet(ibNo)
                 End If
             End If
-            Close_Con()
         Catch ex As Exception
             MsgBox("لم يتم حفظ البيانات" & ex.Message)
+        Finally
+            Close_Con()
         End Try
     End Sub
     Private Sub saveInvdet(ByVal ibNo As String)
