@@ -228,11 +228,16 @@ Public Class salesTransaction
         Dim strPath As String
         ' The path depends on the current working directory, not the program's folder.
         strPath = Directory.GetCurrentDirectory & "\reps\SalesTotals1.rpt"
-        saveRep.Load(strPath)
-        saveRep.SetDataSource(salesDT)
-        saveRep.PrintOptions.PrinterName = printerName
-        ' Prints one uncollated copy; a start and end page of 0 print all pages.
-        saveRep.PrintToPrinter(1, False, 0, 0)
+        Try
+            saveRep.Load(strPath)
+            saveRep.SetDataSource(salesDT)
+            saveRep.PrintOptions.PrinterName = printerName
+            ' Prints one uncollated copy; a start and end page of 0 print all pages.
+            saveRep.PrintToPrinter(1, False, 0, 0)
+        Finally
+            saveRep.Close()
+            saveRep.Dispose()
+        End Try
     End Sub
 
     Private Sub exitFrom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles exitFrom.Click
