@@ -100,7 +100,7 @@ Module security
         initiaItems()
         Try
             For i As Integer = 0 To itemsToEnable.Length - 1
-                itemsToEnable(i).Enabled = True
+                If itemsToEnable(i) IsNot Nothing Then itemsToEnable(i).Enabled = True
             Next
         Catch ex As Exception
         End Try
@@ -196,7 +196,7 @@ Module security
         checkPrivilegeIc("priSecurity", PreSecToolStrItems)
         checkPrivilegeIc("dispQuery", DispQrToolStrItems)
         recLog("تسجيل الدخول", userName)
-        info(userName, level)
+        info(userName, type)
 
     End Sub
     Sub mainClose()
@@ -271,7 +271,7 @@ Module security
         main.StatusStrip.Items(0).ForeColor = Color.Blue
         main.StatusStrip.Items(1).Text = "زمن الدخول:" & Now.ToString
         main.StatusStrip.Items(1).ForeColor = Color.Brown
-        main.StatusStrip.Items(2).Text = "مستوى المستخدم:" & level
+        main.StatusStrip.Items(2).Text = "مستوى المستخدم:" & Lv
         main.StatusStrip.Items(2).ForeColor = Color.Red
 
     End Sub
@@ -318,7 +318,8 @@ Module security
             .Parameters.AddWithValue("@uid", If(userId, ""))
             Open_Con()
 
-            res = .ExecuteScalar
+            Dim v As Object = .ExecuteScalar
+            res = Not IsDBNull(v) AndAlso CBool(v)
             Close_Con()
             If res = True Then
                 ena(f)
@@ -335,7 +336,8 @@ Module security
             .CommandText = "select " & Privilege & " from users where userId=@uid"
             .Parameters.AddWithValue("@uid", If(userId, ""))
             Open_Con()
-            res = .ExecuteScalar
+            Dim v As Object = .ExecuteScalar
+            res = Not IsDBNull(v) AndAlso CBool(v)
             Close_Con()
             If res = True Then
                 EnabligItems(ItemList)
@@ -349,7 +351,8 @@ Module security
             .CommandText = "select " & Privilege & " from users where userId=@uid"
             .Parameters.AddWithValue("@uid", If(userId, ""))
             Open_Con()
-            res = .ExecuteScalar
+            Dim v As Object = .ExecuteScalar
+            res = Not IsDBNull(v) AndAlso CBool(v)
             Close_Con()
             If res = True Then
                 EnabligItems(IconList)

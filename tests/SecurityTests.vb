@@ -22,6 +22,7 @@ Public Class SecurityTests
         AddUser("t4", "p4", "BasicDataEntering", "dispReports")
         Assert.Empty(Run(Sub() secur("t4", "p4")))
         EnabledAre(BDEMenuItems, EDEToolStrItems, DispRepMenuItems)
+        Assert.Equal("مستوى المستخدم:ضيف", VeldaVik.My.MyProject.Forms.main.StatusStrip.Items(2).Text)
         Assert.Equal(1, Scalar("select count(*) from Log where LogEvent = N'تسجيل الدخول' and Accountant = @p0", "t4"))
     End Sub
 
