@@ -50,9 +50,13 @@ Public Class serverList
         ' line is replaced and the rest are written back, so the file must already exist with at
         ' least one line.
         Dim filePath As String = System.IO.Directory.GetCurrentDirectory & "\serverName.txt"
-        Dim strSourceData() As String = System.IO.File.ReadAllLines(filePath)
-        strSourceData(0) = cmbServers.Text
-        System.IO.File.WriteAllLines(System.IO.Directory.GetCurrentDirectory & "\serverName.txt", strSourceData)
+        Try
+            Dim strSourceData() As String = System.IO.File.ReadAllLines(filePath)
+            strSourceData(0) = cmbServers.Text
+            System.IO.File.WriteAllLines(System.IO.Directory.GetCurrentDirectory & "\serverName.txt", strSourceData)
+        Catch ex As Exception
+            MessageBox.Show("Cannot save the server name", "SMALLER", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        End Try
         systemVariables.prepareConnection()
 
     End Sub
