@@ -17,10 +17,10 @@ Public Class stors
 
     Private Sub GenNumbers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GenNumbers.Click
         Try
-            ' The date and time parts are not zero-padded, so month 3 gives "3" rather than "03",
-            ' and the length of the number varies. The grid is cleared so that the new voucher
+            ' The date and time parts are zero-padded, so month 3 gives "03" and the number
+            ' always has the same length. The grid is cleared so that the new voucher
             ' starts empty.
-            transNum.Text = Today.Year & Today.Month & Today.Day & Now.Hour & Now.Minute & Now.Second
+            transNum.Text = Now.ToString("yyyyMMddHHmmss")
             purDG.Rows.Clear()
         Catch ex As Exception
             UpdatedDT.Clear()
@@ -40,8 +40,8 @@ Public Class stors
             Dim rowindx As Integer
             ' Count includes the new-row placeholder, so a value above 1 means at least one item
             ' is shown. The remembered row is restored after rebinding.
-            If CDGV.Rows.Count() > 1 Then
-                rowindx = CDGV.CurrentRow.Index
+            If dgv.Rows.Count() > 1 Then
+                rowindx = dgv.CurrentRow.Index
             Else
                 rowindx = 0
             End If
@@ -72,10 +72,10 @@ Public Class stors
             End If
             ' If the rebound list is shorter than the remembered index, this assignment throws and
             ' the catch shows the message.
-            If CDGV.Rows.Count() > 1 Then
-                CDGV.CurrentCell = CDGV.Rows(rowindx).Cells(0)
+            If dgv.Rows.Count() > 1 Then
+                dgv.CurrentCell = dgv.Rows(rowindx).Cells(0)
             Else
-                CDGV.CurrentCell = CDGV.Rows(0).Cells(0)
+                dgv.CurrentCell = dgv.Rows(0).Cells(0)
             End If
 
         Catch ex As Exception
@@ -102,11 +102,13 @@ Public Class stors
             itemNum = Val(findnum("itemNo", "items", "itemName", CDGV.CurrentRow.Cells(1).Value, "catNo", catNum, "", "", "", "", "", ""))
             repoNum = Val(findnum("repositoryNo", "repositories", "repositoryName", sourceRepo.Text, "", "", "", "", "", "", "", ""))
             If transNum.Text <> "" Then
-                ' indox still holds the row found by the previous findDuple call, because
-                ' findDuple runs only after this check. The check compares that row's quantity
-                ' plus one against source stock.
-                If checkAvailability(purDG.Rows(indox).Cells(1).Value, repoNum, catNum, itemNum, "quantity") Then
-                    If findDuple() Then
+                ' findDuple runs first and sets indox to the matching row. The check compares
+                ' that row's quantity plus one, or one for a new item, against source stock.
+                Dim dupFound As Boolean = findDuple()
+                Dim inGrid As Integer = 0
+                If dupFound Then inGrid = purDG.Rows(indox).Cells(1).Value
+                If checkAvailability(inGrid, repoNum, catNum, itemNum, "quantity") Then
+                    If dupFound Then
                         ' Each click adds one unit to the existing row.
                         purDG.Rows(indox).Cells(1).Value = purDG.Rows(indox).Cells(1).Value + 1
                     Else
@@ -394,7 +396,7 @@ Public Class stors
                     tranRowdetails(7) = drr.Cells(1).Value
                     tranRowdetails(8) = 10
                     ' The target is credited first, then the source is debited, one voucher row at
-                    ' a time. An exception thrown directly in this loop ends it, and the rows
+                    ' a time. An exception in this loop ends it, and the rows
                     ' already handled stay moved.
                     commitItem(tranRowdetails)
                     DecreaseQuantity(tranRowdetails(7), repNum, catVal, tranRowdetails(2), "quantity")
@@ -426,7 +428,7 @@ Public Class stors
             End If
 
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         End Try
         Return stockVal
     End Function
@@ -451,7 +453,7 @@ Public Class stors
             Close_Con()
         Catch ex As Exception
 
-            MsgBox(ex.Message)
+            Throw
 
         End Try
     End Sub
@@ -477,7 +479,7 @@ Public Class stors
             End If
             Close_Con()
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         End Try
 
     End Sub

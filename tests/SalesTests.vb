@@ -289,6 +289,7 @@ Public Class SalesTests
 
     <Fact>
     Sub TransferMovesTheUnitsToTheTargetWarehouse()
+        Item2()
         Dim f = VeldaVik.My.MyProject.Forms.stors
         Run(Sub()
                 f.Show()
@@ -296,15 +297,16 @@ Public Class SalesTests
                 f.targetRepo.SelectedIndex = 1
                 Invoke(f, "catCName_SelectedIndexChanged", Nothing, Nothing)
                 f.GenNumbers.PerformClick()
-                For i = 1 To 2
-                    f.CDGV.CurrentCell = f.CDGV.Rows(0).Cells(0)
+                ' The fifth unit is the second item's first, checked against its own stock of 4.
+                For Each r In {0, 0, 0, 0, 1}
+                    f.CDGV.CurrentCell = f.CDGV.Rows(r).Cells(0)
                     f.insItems.PerformClick()
                 Next
                 f.savetransp.PerformClick()
             End Sub)
-        Assert.Equal(2, Q("select amount from TPermissionDetails"))
+        Assert.Equal({4, 1}, Table("select amount from TPermissionDetails order by itemNo").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
         Run(Sub() f.transNow.PerformClick(), DialogResult.Yes)
-        Assert.Equal({8, 2}, Table("select quantity from stock order by repositoryNo").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
+        Assert.Equal({6, 3, 4, 1}, Table("select quantity from stock order by repositoryNo, itemNo").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
         Assert.Equal(#1/1/2027#, Q("select ExpireDate from stock where repositoryNo=2 and barcode='111'"))
         f.Close()
     End Sub
