@@ -459,9 +459,9 @@ Partial Public Class tBills
 
     Private Sub genNewNumber()
         Try
-            ' Parts are joined without zero padding, so the length of the number varies; hour 9,
-            ' minute 5, second 7 add "957".
-            transNum.Text = Today.Year & Today.Month & Today.Day & Now.Hour & Now.Minute & Now.Second
+            ' Parts are joined with zero padding, so the number always has 14 digits; hour 9,
+            ' minute 5, second 7 add "090507".
+            transNum.Text = Now.ToString("yyyyMMddHHmmss", System.Globalization.CultureInfo.InvariantCulture)
             UpdatedDT.Clear()
 
         Catch ex As Exception
@@ -472,7 +472,6 @@ Partial Public Class tBills
 
     Private Sub bcode_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles bcode.KeyDown
         Try
-            Dim item As New itemShortList
             ' 13 is the Enter key, which ends a scan.
             If e.KeyCode = 13 Then
 
@@ -482,7 +481,9 @@ Partial Public Class tBills
 
                     Pbarcode = bcode.Text
                     PRepoNo = Val(findnum("repositoryNo", "repositories", "repositoryName", Me.repos.Text, "", "", "", "", "", "", "", ""))
-                    item.ShowDialog()
+                    Using item As New itemShortList
+                        item.ShowDialog()
+                    End Using
 
                     addBarcodeItem(bcode.Text, "multi", PCatNo, PItemNo)
                 Else
