@@ -151,9 +151,12 @@ Public Class tbillManagement
                 cmdBill.CommandText = "delete from salesBills where sBillNo=@sBillNo"
                 cmdBill.Parameters.AddWithValue("@sBillNo", transNum.Text)
                 Open_Con()
-                cmd.ExecuteNonQuery()
-                cmdBill.ExecuteNonQuery()
-                Close_Con()
+                Try
+                    cmd.ExecuteNonQuery()
+                    cmdBill.ExecuteNonQuery()
+                Finally
+                    Close_Con()
+                End Try
                 ' Empties the item grid and bill number, then reloads the list without the deleted
                 ' bill.
                 UpdatedDT.Clear()
@@ -190,6 +193,8 @@ Public Class tbillManagement
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            Close_Con()
         End Try
         Return result
     End Function
