@@ -34,6 +34,7 @@ Module transactions
             Close_Con()
 
         Catch ex As Exception
+            Close_Con()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -83,12 +84,13 @@ Module transactions
             cmd.ExecuteNonQuery()
             Close_Con()
         Catch ex As Exception
+            Close_Con()
             MsgBox(ex.Message)
         End Try
     End Sub
     ''' <summary>
-    ''' Returns 1 when at least one row matches every field = value pair and 0 otherwise. A query is
-    ''' only built when both arrays have the same nonzero length.
+    ''' Returns 1 when at least one row matches every field = value pair, 0 otherwise, and -1 when
+    ''' the check fails. A query is only built when both arrays have the same nonzero length.
     ''' </summary>
     Function avChecking(ByVal table As String, ByVal Cfields() As String, ByVal Cvalues() As String)
         Dim avFlag As Integer
@@ -122,6 +124,8 @@ Module transactions
             End If
             Close_Con()
         Catch ex As Exception
+            Close_Con()
+            avFlag = -1
             MsgBox(ex.Message)
         End Try
         Return avFlag
@@ -133,9 +137,10 @@ Module transactions
     ''' </summary>
     Sub saveIt(ByVal table As String, Optional ByVal Upset() As String = Nothing, Optional ByVal Upvalues As DataRow = Nothing, Optional ByVal CFields() As String = Nothing, Optional ByVal Cvalues() As Object = Nothing, Optional ByVal numPk As Integer = 0, Optional ByVal alt As Integer = 0, Optional ByVal chkfiled() As String = Nothing, Optional ByVal chkval() As String = Nothing)
 
-        If avChecking(table, chkfiled, chkval) = 1 Then
+        Dim found As Integer = avChecking(table, chkfiled, chkval)
+        If found = 1 Then
             updating(table, Upset, Upvalues, CFields, Cvalues, numPk, alt)
-        Else
+        ElseIf found = 0 Then
             insertion(Upvalues, table)
         End If
 
@@ -168,6 +173,7 @@ Module transactions
             cmd.ExecuteNonQuery()
             Close_Con()
         Catch ex As Exception
+            Close_Con()
             MsgBox(ex.Message)
             ' This dependent-records message is shown after every failure, whatever the actual
             ' cause.
@@ -198,6 +204,7 @@ Module transactions
             cmd.ExecuteNonQuery()
             Close_Con()
         Catch ex As Exception
+            Close_Con()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -233,6 +240,7 @@ Module transactions
             da.Fill(ds, table)
             Close_Con()
         Catch ex As Exception
+            Close_Con()
             MessageBox.Show(ex.Message)
         End Try
         Return ds
