@@ -53,7 +53,7 @@ Public Class cats
             diff.Reset()
             ' With no pending changes GetChanges returns Nothing, so the next line throws and the
             ' catch shows that message.
-            diff = DS.GetChanges
+            diff = DS.GetChanges(DataRowState.Added Or DataRowState.Modified)
             '****************************************
             Dim tbhel As DataTable = diff.Tables(0)
             ' This one row is refilled for each changed row and is never added to tbhel.

@@ -29,7 +29,7 @@ Public Class clientCompanies
             ds1.Reset()
             ' With no pending edits GetChanges returns Nothing, so the next line throws and the
             ' catch shows that message instead of the saved notice.
-            ds1 = DS.GetChanges
+            ds1 = DS.GetChanges(DataRowState.Added Or DataRowState.Modified)
             tbl = ds1.Tables(0)
             ' One scratch row is reused for every changed row; each pass overwrites all its
             ' columns before saveIt reads it.

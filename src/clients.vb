@@ -33,7 +33,7 @@ Public Class clients
         Try
             Me.dgrid.EndEdit()
             Me.dgrid.CurrentCell = Me.dgrid.Rows(dgrid.Rows.Count - 1).Cells(0)
-            Dim diff As DataSet = DS.GetChanges
+            Dim diff As DataSet = DS.GetChanges(DataRowState.Added Or DataRowState.Modified)
             Dim newrow As DataRow = diff.Tables(0).NewRow()
             chkfiled(0) = "clientNo"
             CondFileds(0) = "clientNo"

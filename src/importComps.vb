@@ -32,7 +32,7 @@ Public Class importComps
         Try
             Me.dgrid.EndEdit()
             Me.dgrid.CurrentCell = Me.dgrid.Rows(dgrid.Rows.Count - 1).Cells(0)
-            Dim diff As DataSet = DS.GetChanges
+            Dim diff As DataSet = DS.GetChanges(DataRowState.Added Or DataRowState.Modified)
             Dim newrow As DataRow = diff.Tables(0).NewRow()
             chkfiled(0) = "icompanyNo"
             CondFileds(0) = "icompanyNo"

@@ -78,6 +78,12 @@ Public Class BasicDataTests
             TypeRow(Grid(f), RowOf(Grid(f), 50), 50, "اسم جديد")
             Assert.Equal({"تم حفظ البيانات"}, Click(f, "save"))
             Assert.Equal("اسم جديد", nameOf50())
+            ' A row taken out with the Delete key is left out of the save; the rows after it are saved.
+            RowOf(Grid(f), 50).Selected = True
+            Invoke(Grid(f), "ProcessDeleteKey", Keys.Delete)
+            TypeRow(Grid(f), RowOf(Grid(f), 52), 52, "اسم 52")
+            Assert.Equal({"تم حفظ البيانات"}, Click(f, "save"))
+            Assert.Equal("اسم 52", Scalar("select " & name & " from " & table & " where " & key & "=52"))
             DeleteRow(f, 51)
             Assert.Equal(2, Scalar("select count(*) from " & table & " where " & key & " in (50, 51, 52)"))
         Finally
