@@ -177,9 +177,9 @@ Partial Public Class tBills
 
     Private Sub GenNew()
         UpdatedDT.Clear()
-        ' The date and time parts are joined without zero-padding, so month 1 and day 5 give "15"
-        ' and the number's length varies.
-        transNum.Text = Today.Year & Today.Month & Today.Day & Now.Hour & Now.Minute & Now.Second
+        ' The date and time parts are zero-padded, so month 1 and day 5 give "0105" and the number
+        ' always has the same length.
+        transNum.Text = Now.ToString("yyyyMMddHHmmss")
     End Sub
 
     Private Sub showInvoice(ByVal sbillNo As String)

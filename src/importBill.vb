@@ -602,9 +602,9 @@ Public Class importBill
     Private Sub genNewNumber()
         Try
 
-            ' Parts are joined without zero padding, so different moments can give the same
-            ' number. For example, month 1 day 12 and month 11 day 2 both produce "112".
-            transNum.Text = CStr(Today.Year) & CStr(Today.Month) & CStr(Today.Day) & CStr(Now.Hour) & CStr(Now.Minute) & CStr(Now.Second)
+            ' Parts are zero-padded, so different moments give different numbers. For example,
+            ' month 1 day 12 gives "0112" and month 11 day 2 gives "1102".
+            transNum.Text = Now.ToString("yyyyMMddHHmmss")
             purDG.Rows.Clear()
         Catch ex As Exception
             UpdatedDT.Clear()
