@@ -177,10 +177,15 @@ Public Class Prices
         Dim result As String
         ' This path is relative to the current working directory.
         result = System.IO.Directory.GetCurrentDirectory() & "\reps\pricesRep.rpt"
-        cryRpt.Load(result)
-        cryRpt.SetDataSource(pricesDT)
-        cryRpt.PrintOptions.PrinterName = printerName
-        ' This prints one uncollated copy, and pages 0 to 0 means all pages.
-        cryRpt.PrintToPrinter(1, False, 0, 0)
+        Try
+            cryRpt.Load(result)
+            cryRpt.SetDataSource(pricesDT)
+            cryRpt.PrintOptions.PrinterName = printerName
+            ' This prints one uncollated copy, and pages 0 to 0 means all pages.
+            cryRpt.PrintToPrinter(1, False, 0, 0)
+        Finally
+            cryRpt.Close()
+            cryRpt.Dispose()
+        End Try
     End Sub
 End Class

@@ -268,11 +268,16 @@ Public Class purTransaction
         Dim rep As New CrystalDecisions.CrystalReports.Engine.ReportDocument
         ' The report is looked up under the current working directory, not the program's folder.
         Dim path As String = IO.Directory.GetCurrentDirectory() & "\reps\purchaseRep.rpt"
-        rep.Load(path)
-        rep.SetDataSource(purchDT)
-        rep.PrintOptions.PrinterName = printerName
-        ' One copy, not collated; pages 0 to 0 print the whole report.
-        rep.PrintToPrinter(1, False, 0, 0)
+        Try
+            rep.Load(path)
+            rep.SetDataSource(purchDT)
+            rep.PrintOptions.PrinterName = printerName
+            ' One copy, not collated; pages 0 to 0 print the whole report.
+            rep.PrintToPrinter(1, False, 0, 0)
+        Finally
+            rep.Close()
+            rep.Dispose()
+        End Try
     End Sub
 
     Private Sub remZero_CheckedChanged(sender As Object, e As EventArgs) Handles remZero.CheckedChanged

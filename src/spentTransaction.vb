@@ -257,11 +257,16 @@ Public Class spentTransaction
         Dim ReportSLS As New CrystalDecisions.CrystalReports.Engine.ReportDocument()
         ' The path is relative to the working directory, which is not always the program's folder.
         Dim RPath As String = IO.Directory.GetCurrentDirectory & "\reps\spentRep.rpt"
-        ReportSLS.Load(RPath)
-        ReportSLS.SetDataSource(SpentDT)
-        ReportSLS.PrintOptions.PrinterName = printerName
-        ' This prints one copy, not collated, with page range 0 to 0 meaning all pages.
-        ReportSLS.PrintToPrinter(1, False, 0, 0)
+        Try
+            ReportSLS.Load(RPath)
+            ReportSLS.SetDataSource(SpentDT)
+            ReportSLS.PrintOptions.PrinterName = printerName
+            ' This prints one copy, not collated, with page range 0 to 0 meaning all pages.
+            ReportSLS.PrintToPrinter(1, False, 0, 0)
+        Finally
+            ReportSLS.Close()
+            ReportSLS.Dispose()
+        End Try
     End Sub
 
 End Class

@@ -402,9 +402,9 @@ Partial Public Class tBills
     End Sub
 
     Private Sub printBill()
+        Dim Rep As New CrystalDecisions.CrystalReports.Engine.ReportDocument
         Try
 
-            Dim Rep As New CrystalDecisions.CrystalReports.Engine.ReportDocument
             Dim ReportPath As String
 
             ' This path is resolved against the current working directory, so the reps folder must
@@ -419,6 +419,9 @@ Partial Public Class tBills
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            Rep.Close()
+            Rep.Dispose()
         End Try
 
 
