@@ -41,9 +41,14 @@ Public Class Findibill
             Msg.ResetText()
             ' With no matching rows, Rows(0) throws, so an empty result ends in the catch and
             ' shows the red "no records" message.
-            theName.AutoCompleteCustomSource.Add(CStr(dt.Rows(0)(0)))
+            Dim custName As String = dt.Rows(0)(1).ToString()
+            If Not theName.AutoCompleteCustomSource.Contains(custName) Then theName.AutoCompleteCustomSource.Add(custName)
             theName.AutoCompleteSource = AutoCompleteSource.CustomSource
 
+        Catch ex As SqlException
+            srchDT.Clear()
+            Msg.ForeColor = Color.Red
+            Msg.Text = ex.Message
         Catch ex As Exception
             Msg.ForeColor = Color.Red
             Msg.Text = "لا توجد سجلات"
