@@ -73,11 +73,12 @@ Partial Public Class tBills
             Open_Con()
             ' Now call ExecuteScalar to execute the SQL SELECT statement
             avd = Cmd.ExecuteScalar()
-            ' Close connection
-            Close_Con()
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            ' Close connection
+            Close_Con()
         End Try
         Return avd
     End Function
