@@ -91,9 +91,8 @@ Public Class currencyList
         systemVariables.CondFileds = New String(0) {}
         systemVariables.values = New String(0) {}
         Try
-            ' Style 4 shows Yes and No buttons; 6 is the Yes result.
-            Dim mo As Long = MsgBox("هل تريد حذف هذا العيادة", 4, "worning")
-            If mo = 6 Then
+            Dim mo As Long = MsgBox("هل تريد حذف هذا العيادة", MsgBoxStyle.YesNo, "worning")
+            If mo = vbYes Then
                 systemVariables.CondFileds(0) = "currencyNo"
                 ' With no current row this throws, and the catch shows the related-records
                 ' message.
@@ -111,8 +110,8 @@ Public Class currencyList
         systemVariables.values = New String(0) {}
         Try
 
-            Dim mo1 As Long = MsgBox("سيتم حذف كل العيادات!", 4, "worning")
-            If mo1 = 6 Then
+            Dim mo1 As Long = MsgBox("سيتم حذف كل العيادات!", MsgBoxStyle.YesNo, "worning")
+            If mo1 = vbYes Then
                 transactions.deletion("currency", Nothing, Nothing)
                 Call Disp()
             End If

@@ -516,8 +516,7 @@ Public Class importBill
             delcmd.Connection = Con
             Dim resp As Long
             resp = MsgBox("هل تريد حذف هذه الفاتورة ", MsgBoxStyle.YesNo, "worning")
-            ' 6 is MsgBoxResult.Yes.
-            If resp = 6 Then
+            If resp = vbYes Then
                 ' Detail lines are deleted before the header so none are left under a removed bill
                 ' number.
                 cmd.CommandText = "delete from ibillDetails where iBillNo=@billNo"

@@ -80,8 +80,7 @@ Public Class Insurance
         ReDim systemVariables.values(0)
         Try
             Dim res As Long = MsgBox("هل تريد حذف هذا العيادة", MsgBoxStyle.YesNo, "worning")
-            ' 6 is the Yes result of MsgBox.
-            If res = 6 Then
+            If res = vbYes Then
                 systemVariables.CondFileds(0) = "insuranceNo"
                 systemVariables.values(0) = dgrid.CurrentRow.Cells(0).Value
                 transactions.deletion("insurance", systemVariables.CondFileds, systemVariables.values)
@@ -97,7 +96,7 @@ Public Class Insurance
         ReDim systemVariables.values(0)
         Try
             Dim res As Long = MsgBox("سيتم حذف كل العيادات!", MsgBoxStyle.YesNo, "worning")
-            If res = 6 Then
+            If res = vbYes Then
                 transactions.deletion("insurance", Nothing, Nothing)
                 Disp()
             End If

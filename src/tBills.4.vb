@@ -475,8 +475,8 @@ Partial Public Class tBills
 
     Private Sub bcode_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles bcode.KeyDown
         Try
-            ' 13 is the Enter key, which ends a scan.
-            If e.KeyCode = 13 Then
+            ' Enter ends a scan.
+            If e.KeyCode = Keys.Enter Then
 
                 If countItems(bcode.Text) = 1 Then
                     addBarcodeItem(bcode.Text, "single", 0, 0)
