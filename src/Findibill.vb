@@ -29,6 +29,8 @@ Public Class Findibill
             Msg.Text = CStr(dt.Rows.Count)
             Dim dr As DataRow
             srchDT.Clear()
+            ' Unbound while refilled, so Mono's grid shows the new rows; it keeps stale rows otherwise.
+            dg.DataSource = Nothing
             For Each row As DataRow In dt.Rows
                 dr = srchDT.NewRow
                 dr(0) = row(0)
