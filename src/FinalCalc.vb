@@ -27,13 +27,10 @@ Public Class FinalCalc
     End Sub
     Private Sub fillData()
         Dim d1 As Date = DateTime.Today.Date
-        ' for test only 
-
-        d1 = CDate("5-5-2020")
         ' Remaining money on import bills is converted, while remaining money on invoices is added
         ' as stored.
         Dim totImport As Double = currency.CuConverter(GetCashDeskValues("remainedMoney", "importBills", "ibillDate", d1, DateTime.Today.Date), currency.PCurrency, "الجنيه السوداني") + GetCashDeskValues("remainMoney", "invoice", "invDate", d1, DateTime.Today.Date)
-        Dim totSales As Double = GetCashDeskValues("payedMoney", "salesBills", "sbillDate", d1, DateTime.Today.Date)
+        Dim totSales As Double = GetCashDeskValues("remainedMoney", "salesBills", "sbillDate", d1, DateTime.Today.Date)
         Dim rowItem As DataRow = finalDT.NewRow
         rowItem(0) = "الفترة من " & d1 & " الى" & DateTime.Today.Date
         rowItem(1) = currency.CuConverter(GetCashDeskValues("payedMoney", "importBills", "ibillDate", d1, DateTime.Today.Date), currency.PCurrency, "الجنيه السوداني")

@@ -138,6 +138,18 @@ Public Class AccountsTests
     End Sub
 
     <Fact>
+    Sub FinalAccountTakesTodaysBillsAndTheUnpaidSales()
+        Table("insert into salesBills (sbillNo, totalPrice, payedMoney, remainedMoney, sbillDate) values ('f1', 15, 10, 5, @p0), ('f2', 100, 100, 0, '2024-01-01')", Today)
+        Dim f = VeldaVik.My.MyProject.Forms.FinalCalc
+        Assert.Empty(Run(Sub() f.Show()))
+        Dim r = Grid(f.finalCRV).Rows(0)
+        f.Close()
+        Dim sums = Table("select sum(payedMoney), sum(remainedMoney) from salesBills where sbillDate = @p0", Today).Rows(0)
+        Table("delete from salesBills where sbillNo in ('f1', 'f2')")
+        Assert.Equal({CDbl(sums(0)), CDbl(sums(1))}, {CDbl(r("salesAc")), CDbl(r("loanOut"))})
+    End Sub
+
+    <Fact>
     Sub ZakatIsAQuarterOfATenthOfStockAndCashOfTheFinancialYear()
         Table("update settings set GFinancialYear = 2032")
         Bills("z1", New Date(2032, 5, 1), 1000, 400, 100) : Bills("z2", New Date(2033, 1, 1), 5000, 0, 0)
