@@ -451,9 +451,9 @@ Public Class importBill
             impos.Text = cotrolsfill.findname("importerName", "importers", "importerNo", billMast.Rows(0).Item(2))
             DTP1.Text = billMast.Rows(0).Item(6)
             currName.Text = billMast.Rows(0).Item(7)
+            toto.Text = billMast.Rows(0).Item(3)
             payed.Text = billMast.Rows(0).Item(4)
             remain.Text = billMast.Rows(0).Item(5)
-            toto.Text = billMast.Rows(0).Item(3)
             commen.Text = billMast.Rows(0).Item(8)
         Catch ex As Exception
             MsgBox(ex.Message)
