@@ -112,10 +112,9 @@ Public Class invoices
         Dim irow As Integer
         Dim sum As Double = 0
         Dim NumCount As Integer = purDG.Rows.Count
-        ' Sums the price column alone. Quantities do not weigh in, so prices 5 and 5 with quantity
-        ' 3 each still total 10.
+        ' Sums quantity times price, so prices 5 and 5 with quantity 3 each total 30.
         For irow = 0 To NumCount - 2
-            sum = sum + purDG.Rows(irow).Cells(3).Value
+            sum = sum + purDG.Rows(irow).Cells(1).Value * purDG.Rows(irow).Cells(3).Value
         Next irow
         toto.Text = sum
 
@@ -347,7 +346,7 @@ Public Class invoices
                     If IsDBNull(Srow.Cells(0).Value) Then
                         Continue For
                     Else
-                        total = total + Srow.Cells(3).Value
+                        total = total + Srow.Cells(1).Value * Srow.Cells(3).Value
                     End If
                 Next
 

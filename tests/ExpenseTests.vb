@@ -37,7 +37,7 @@ Public Class ExpenseTests
         Table("delete from category")
         Assert.Equal({"تم الحفظ", "تم الحفظ"}, m)
         Assert.Equal("200,120,80", first)
-        Assert.Equal("300,120,180", Rows("select totalPrice,payedMoney,remainMoney from invoice where invoiceNo=@p0", no))
+        Assert.Equal("550,120,430", Rows("select totalPrice,payedMoney,remainMoney from invoice where invoiceNo=@p0", no))
         Assert.Equal("3,1,2,1,250;3,2,1,1,50", Rows("select catNo,purItemNo,amount,unNo,cost from invoiceDetails where invoiceNo=@p0 order by purItemNo", no))
     End Sub
 
