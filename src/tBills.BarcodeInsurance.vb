@@ -40,6 +40,7 @@ Partial Public Class tBills
                 datc1 = barcR(2)
                 unNo = barcR(3)
             Loop
+            barcR.Close()
             clientNo = (Val(cotrolsfill.findnum("clientNo", "clients", "clientName", customer.Text, "", "", "", "", "", "", "", "")))
             price_ = CuConverter(findPrice(repoNo, catNo1, itemNo1, datc1), PCurrency, currName.Text)
             unNam = cotrolsfill.findname("itemname", "items", "catNo", catNo1, "itemNo", itemNo1, "", "", "", "", "", "")
@@ -286,7 +287,7 @@ Partial Public Class tBills
             End If
             Close_Con()
         Catch ex As System.Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub

@@ -114,6 +114,30 @@ Public Class SalesTests
         Assert.Equal(10, Q("select quantity from stock"))
     End Sub
 
+    ''' <summary>A sale with insurance stores the insurer's row; with the insurer gone the failure is shown.</summary>
+    <Fact>
+    Sub AnInsuredSaleStoresItsInsuranceRowOrSaysWhyNot()
+        Table("delete from insurance; insert into insurance values (1,N'التأمين',20)")
+        Dim f = VeldaVik.My.MyProject.Forms.tBills
+        Dim add = Sub() Run(Sub()
+                                f.refitems.PerformClick()
+                                f.CDGV.CurrentCell = f.CDGV.Rows(0).Cells(0)
+                                f.insItems.PerformClick()
+                            End Sub)
+        Run(Sub()
+                f.Show()
+                f.wIns.Checked = True
+            End Sub)
+        add()
+        Assert.Empty(Messages)
+        Assert.Equal("1 10", String.Join(" ", Table("select insuranceNo,payedMoney from sbillInsData").Rows(0).ItemArray))
+        Table("delete from insurance")
+        add()
+        Assert.Contains("Conversion from string """" to type 'Integer' is not valid.", Messages)
+        Assert.Equal("1 10", String.Join(" ", Table("select insuranceNo,payedMoney from sbillInsData").Rows(0).ItemArray))
+        Run(Sub() f.Close(), DialogResult.Yes)
+    End Sub
+
     <Fact>
     Sub SearchButtonShowsTheBillFoundByCustomerNameAndItsPrintNamesTheCustomer()
         BillB1()
