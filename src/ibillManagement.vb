@@ -36,7 +36,11 @@ Public Class ibillManagement
     Private Sub dgrid2_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgrid2.CellClick
         ' The grid's new row (*) holds no bill.
         If IsDBNull(dgrid2.CurrentRow.Cells(0).Value) OrElse dgrid2.CurrentRow.Cells(0).Value Is Nothing Then Exit Sub
-        showInvoice(dgrid2.CurrentRow.Cells(0).Value)
+        Try
+            showInvoice(dgrid2.CurrentRow.Cells(0).Value)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
     ''' <summary>
     ''' Loads one invoice by number into the item grid and the header fields. The edit boxes
@@ -72,7 +76,8 @@ Public Class ibillManagement
         ad2.SelectCommand.Parameters.AddWithValue("@ibillNo", ibillNum)
         ad2.Fill(reader2)
         ' Item indexes follow the importBills column order, because the query uses select *.
-        ' Rows(0) needs a header row; with none, IndexOutOfRangeException leaves this method.
+        ' Rows(0) needs a header row; with none, IndexOutOfRangeException leaves this method and
+        ' the caller shows it.
         transNum.Text = reader2.Rows(0).Item(0)
         ComName.Text = findname("icompanyName", "importCompanies", "icompanyNo", reader2.Rows(0).Item(1), "", "", "", "", "", "", "", "")
         imprtr.Text = findname("importerName", "importers", "importerNo", reader2.Rows(0).Item(2), "", "", "", "", "", "", "", "")

@@ -157,6 +157,10 @@ Public Class PurchaseTests
         f.dgrid2.CurrentCell = f.dgrid2.Rows(1).Cells(0)
         Invoke(f, "dgrid2_CellClick", Nothing, Nothing)
         Assert.Equal("", f.transNum.Text)
+        ' P3 deleted on the purchase bill screen while this list still shows it: a message, no crash.
+        Scalar("delete from ibillDetails; delete from importBills")
+        f.dgrid2.CurrentCell = f.dgrid2.Rows(0).Cells(0)
+        Assert.Single(Run(Sub() Invoke(f, "dgrid2_CellClick", Nothing, Nothing)))
         f.Close()
     End Sub
 
