@@ -277,10 +277,8 @@ Module transactions
         Dim td As Date
         td = Now
         Try
-            ' Parts are concatenated without zero padding, so lengths vary and values can repeat.
-            ' Month 1 with day 12 and month 11 with day 2 both give "112". Two calls in the same
-            ' second return the same number.
-            No = td.Year & td.Month & td.Day & td.Hour & td.Minute & td.Second
+            ' Two calls in the same second return the same number.
+            No = td.ToString("yyyyMMddHHmmss")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
