@@ -266,8 +266,8 @@ Partial Public Class tBills
         Dim custr As String = ""
         Dim com As New SqlClient.SqlCommand
         com.Connection = Con
-        ' The stored bill date is today's date, not the date picker's value.
-        Dim rDate = Today
+        ' The stored bill date is the date picker's value, as addNewBill stores it.
+        Dim rDate = DTP1.Value.Date
         Try
             If transNum.Text <> "" Then
                 If woutIns.Checked = True Then

@@ -46,6 +46,7 @@ Public Class SalesTests
         Dim f = VeldaVik.My.MyProject.Forms.tBills
         Dim shown = Run(Sub()
                             f.Show()
+                            f.DTP1.Value = Today.AddDays(-3)
                             f.refitems.PerformClick()
                             For Each r In {0, 0, 1, 0}
                                 f.CDGV.CurrentCell = f.CDGV.Rows(r).Cells(0)
@@ -64,6 +65,7 @@ Public Class SalesTests
         Assert.Equal({2.0, 20.0}, Table("select amount,totalPrice from sbillDetails where sbillNo=@p0 and itemNo=1", no).Rows(0).ItemArray.Select(Function(v) CDbl(v)))
         Assert.Equal(8, Q("select quantity from stock where itemNo=1"))
         Assert.Equal({25.0, 0.0}, Table("select totalPrice,clientNo from salesBills where sbillNo=@p0", no).Rows(0).ItemArray.Select(Function(v) CDbl(v)))
+        Assert.Equal(Today.AddDays(-3), Q("select sbillDate from salesBills where sbillNo=@p0", no))
         Assert.Empty(shown)
         ' Bill numbers are made from the time to the second; the next number must differ.
         Threading.Thread.Sleep(1100)
