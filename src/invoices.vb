@@ -266,6 +266,12 @@ Public Class invoices
 
         Dim mm As String
         Try
+            ' The invoice's lines are written anew from the grid, so a line removed from the grid
+            ' does not keep its old stored row.
+            Dim delcmd As New SqlCommand("delete from invoiceDetails where invoiceNo=@invNo", Con)
+            delcmd.Parameters.AddWithValue("@invNo", ibNo)
+            Open_Con()
+            delcmd.ExecuteNonQuery()
             For Each var As DataGridViewRow In purDG.Rows
                 If var.IsNewRow Then Continue For
                 ' Val turns a missing item lookup into 0.

@@ -1,4 +1,4 @@
-' Expense invoices: lines picked from an expense category's items, saved, changed and saved again.
+' Expense invoices: lines picked from an expense category's items, saved, changed or taken out and saved again.
 Public Class ExpenseTests
     Sub New()
         PrepareHere()
@@ -29,6 +29,7 @@ Public Class ExpenseTests
                         f.payed.Text = "120"
                         f.saveInvoice.PerformClick()
                         first = Rows("select totalPrice,payedMoney,remainMoney from invoice where invoiceNo=@p0", no)
+                        f.purDG.Rows.RemoveAt(1)
                         f.purDG.Rows(0).Cells(1).Value = 2
                         f.purDG.Rows(0).Cells(3).Value = 250
                         f.saveInvoice.PerformClick()
@@ -37,8 +38,8 @@ Public Class ExpenseTests
         Table("delete from category")
         Assert.Equal({"تم الحفظ", "تم الحفظ"}, m)
         Assert.Equal("200,120,80", first)
-        Assert.Equal("550,120,430", Rows("select totalPrice,payedMoney,remainMoney from invoice where invoiceNo=@p0", no))
-        Assert.Equal("3,1,2,1,250;3,2,1,1,50", Rows("select catNo,purItemNo,amount,unNo,cost from invoiceDetails where invoiceNo=@p0 order by purItemNo", no))
+        Assert.Equal("500,120,380", Rows("select totalPrice,payedMoney,remainMoney from invoice where invoiceNo=@p0", no))
+        Assert.Equal("3,1,2,1,250", Rows("select catNo,purItemNo,amount,unNo,cost from invoiceDetails where invoiceNo=@p0 order by purItemNo", no))
     End Sub
 
     <Fact>
