@@ -603,7 +603,7 @@ Public Class importBill
 
             ' Parts are zero-padded, so different moments give different numbers. For example,
             ' month 1 day 12 gives "0112" and month 11 day 2 gives "1102".
-            transNum.Text = Now.ToString("yyyyMMddHHmmss")
+            transNum.Text = GenTransNo()
             purDG.Rows.Clear()
         Catch ex As Exception
             UpdatedDT.Clear()

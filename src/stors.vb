@@ -20,7 +20,7 @@ Public Class stors
             ' The date and time parts are zero-padded, so month 3 gives "03" and the number
             ' always has the same length. The grid is cleared so that the new voucher
             ' starts empty.
-            transNum.Text = Now.ToString("yyyyMMddHHmmss")
+            transNum.Text = GenTransNo()
             purDG.Rows.Clear()
         Catch ex As Exception
             UpdatedDT.Clear()

@@ -180,7 +180,7 @@ Partial Public Class tBills
         UpdatedDT.Clear()
         ' The date and time parts are zero-padded, so month 1 and day 5 give "0105" and the number
         ' always has the same length.
-        transNum.Text = Now.ToString("yyyyMMddHHmmss")
+        transNum.Text = GenTransNo()
     End Sub
 
     Private Sub showInvoice(ByVal sbillNo As String)

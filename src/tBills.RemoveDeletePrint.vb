@@ -464,7 +464,7 @@ Partial Public Class tBills
         Try
             ' Parts are joined with zero padding, so the number always has 14 digits; hour 9,
             ' minute 5, second 7 add "090507".
-            transNum.Text = Now.ToString("yyyyMMddHHmmss", System.Globalization.CultureInfo.InvariantCulture)
+            transNum.Text = GenTransNo()
             UpdatedDT.Clear()
 
         Catch ex As Exception

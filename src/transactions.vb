@@ -277,8 +277,9 @@ Module transactions
         Dim td As Date
         td = Now
         Try
-            ' Two calls in the same second return the same number.
-            No = td.ToString("yyyyMMddHHmmss")
+            ' Zero-padded Gregorian date and time, 14 digits, whatever the user's culture. Two calls
+            ' in the same second return the same number.
+            No = td.ToString("yyyyMMddHHmmss", System.Globalization.CultureInfo.InvariantCulture)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
