@@ -133,7 +133,6 @@ Module cotrolsfill
                 If r.Read Then
                     number = r.GetValue(0)
                 End If
-                r.Close()
             End Using
             Close_Con()
         Catch ex As Exception
